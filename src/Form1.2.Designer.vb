@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem99 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem100 As ToolStripMenuItem
+    Friend WithEvents PictureBox6 As PictureBox
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents ToolStripMenuItem101 As ToolStripMenuItem
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents NotifyIcon1 As NotifyIcon
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents ProgressBar1 As ProgressBar
+    Friend WithEvents Timer2 As Timer
+    Friend WithEvents ProgressBar2 As ProgressBar
+    Friend WithEvents Timer3 As Timer
+    Friend WithEvents ProgressBar3 As ProgressBar
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents VitesseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AvanceRapiteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AvanceNormalToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AllaiAToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MiToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MiToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents MiToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents MiToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents MiToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents HToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AllezÀToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TrackBar1 As TrackBar
+    Friend WithEvents FenêtreToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AgrandirToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NormalToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MinimiserToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents Timer4 As Timer
+    Friend WithEvents ListBox1 As ListBox
+    Friend WithEvents HistoriqueToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents InformationDuMédiaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AideToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MisAJoursToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BugEtModifycationToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents AProposDuLecteurToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents AjoutéAuFavorisToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AfficherLesFavorisToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpuvrirUnFichierSurLeRésauxToolStripMenuItem As ToolStripMenuItem
+    Public WithEvents OpenFileDialog2 As OpenFileDialog
+    Friend WithEvents Timer5 As Timer
+    Friend WithEvents PlayToolStripMenuItem As ToolStripSeparator
+    Friend WithEvents Timer6 As Timer
+    Friend WithEvents Label2 As Label
+End Class

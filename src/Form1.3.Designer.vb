@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents DiffuserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StreamingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FilmStreamingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MusiqueStreamingToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LançerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LançerLeMiniLecteurToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LançerDictéeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LançerPlaylistToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AjoutéUnMarqueurToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AxWindowsMediaPlayer2 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents GunaMetroTrackBar1 As Guna.UI.WinForms.GunaMetroTrackBar
+    Friend WithEvents Timer7 As System.Windows.Forms.Timer
+    Friend WithEvents RaccourciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LançerEbookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DriveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents OpenFileDialog3 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents YoutubeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents Timer13 As System.Windows.Forms.Timer
+    Friend WithEvents Timer14 As System.Windows.Forms.Timer
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Timer15 As System.Windows.Forms.Timer
+    Friend WithEvents Timer16 As System.Windows.Forms.Timer
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer11 As System.Windows.Forms.Timer
+    Friend WithEvents Timer17 As System.Windows.Forms.Timer
+    Friend WithEvents NotifyIcon2 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents Timer18 As System.Windows.Forms.Timer
+    Friend WithEvents NotifyIcon3 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents LançerLaWidgetsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer19 As System.Windows.Forms.Timer
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents SériesStreamingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer10 As System.Windows.Forms.Timer
+    Friend WithEvents GunaAdvenceButton1 As Guna.UI.WinForms.GunaAdvenceButton
+    Friend WithEvents GunaAdvenceButton2 As Guna.UI.WinForms.GunaAdvenceButton
+    Friend WithEvents TchatEnLigneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangerDeProfilsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer8 As System.Windows.Forms.Timer
+    Friend WithEvents Timer12 As System.Windows.Forms.Timer
+End Class

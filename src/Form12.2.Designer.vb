@@ -1,0 +1,53 @@
+Partial Class Form12
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents ListBox1 As ListBox
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents FichierToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OuvrirUnDosierToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OptionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OuvrirLesOptionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents QuitterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents QuitterLaPlaylistToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToutQuitterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FenêtreToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MédiaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AgrnadireToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NormalToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MinimiserToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VolumeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PlayToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PauseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StopToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VolumeToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents A10ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A20ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A30ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A40ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A50ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A60ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A70ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A80ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A90ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A100ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VolumeMuteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As ToolStripMenuItem
+End Class

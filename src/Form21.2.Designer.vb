@@ -1,0 +1,52 @@
+Partial Class Form21
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents OptionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DictéeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FenêtreToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents OuvrirLéditeurDeTexteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents QuitterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents QuitterDictéeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToutQuitterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VolumeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VolumeToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents VolumeMuteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PlayToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PausseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StopToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A10ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A20ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A30ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A40ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A50ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A60ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A70ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A80ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A90ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A100ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem19 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem20 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem21 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As ToolStripMenuItem
+End Class

@@ -1,0 +1,47 @@
+Public Class selepagesseries
+    Dim nombrepasge As Integer = 1
+    Public pagesseleséries As Integer = 1
+
+    Private Sub selepagesseries_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim fichier() As String = IO.File.ReadAllLines(théme)
+        ' The first line of the theme file picks the colours: 2 gives fixed dark grey, 3 uses
+        ' Form1's custom colours, any other value keeps the designer colours.
+        If fichier(0) = 2 Then
+            BackColor = Color.FromArgb(64, 64, 64)
+            ComboBox1.BackColor = Color.FromArgb(64, 64, 64)
+            ComboBox1.ForeColor = Color.White
+        ElseIf fichier(0) = 3 Then
+            BackColor = Color.FromArgb(Form1.colorbackA, Form1.colorbackR, Form1.colorbackG, Form1.colorbackB)
+            ComboBox1.BackColor = Color.FromArgb(Form1.colorbackA, Form1.colorbackR, Form1.colorbackG, Form1.colorbackB)
+            ComboBox1.ForeColor = Color.FromArgb(Form1.themeforecoloA, Form1.themeforecoloR, Form1.themeforecoloG, Form1.themeforecoloB)
+        End If
+        Timer1.Start()
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' One page number is added per tick until the count matches séries.ListBox2, and the list
+        ' stays disabled until then.
+        If ComboBox1.Items.Count = séries.ListBox2.Items.Count Then
+            Timer1.Stop()
+            ComboBox1.Enabled = True
+        Else
+            ComboBox1.Items.Add(nombrepasge)
+            nombrepasge += 1
+        End If
+    End Sub
+
+    Private Sub ComboBox1_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
+        séries.ComboBox1.Items.Add("Taper ici pour rechercher")
+        séries.ComboBox1.Text = "Taper ici pour rechercher"
+        séries.ComboBox1.Size = New Size(731, 22)
+        ComboBox1.Enabled = False
+        ' pagesseleséries holds the picked page only while séries.selepages() runs, then goes back
+        ' to 1.
+        pagesseleséries = ComboBox1.SelectedItem
+        séries.selepages()
+        ComboBox1.Items.Clear()
+        pagesseleséries = 1
+        nombrepasge = 1
+        Me.Close()
+    End Sub
+End Class
