@@ -43,7 +43,8 @@ Partial Public Class Drive
 
             Catch ex As Exception
                 ListBox1.Items.Clear()
-                ftp()
+                Timer2.Start()
+                Exit Sub
             End Try
 
 
@@ -72,7 +73,8 @@ Partial Public Class Drive
 
             Catch ex As Exception
                 ListBox1.Items.Clear()
-                ftp()
+                Timer2.Start()
+                Exit Sub
             End Try
 
         End If
@@ -111,8 +113,8 @@ Partial Public Class Drive
         End If
     End Sub
 
-    Private Sub LireLeFichierSelectionnerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Form1.AxWindowsMediaPlayer1.URL = "http://192.168.1.29:81/Utilisateur/" & tcon & "/" & "Dirve" & "/" & ListBox1.SelectedItem
+    Sub lire()
+        Form1.AxWindowsMediaPlayer1.URL = ipsite & "Utilisateur/" & tcon & "/" & "Dirve" & TextBox1.Text & "/" & ListBox1.SelectedItem
         Form1.PictureBox1.Hide()
         Me.Close()
     End Sub

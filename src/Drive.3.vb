@@ -109,7 +109,7 @@ Partial Public Class Drive
                 MsgBox("Le caractère: # est interdit", vbCritical)
             Else
                 OpenFileDialog1.FileName = file
-                drive6.ShowDialog()
+                Drive4.ShowDialog()
 
 
             End If
@@ -231,7 +231,8 @@ Partial Public Class Drive
             Request.Credentials = New NetworkCredential("yoannsafe", passftp)
             Dim Response As FtpWebResponse = DirectCast(Request.GetResponse(), FtpWebResponse)
         Catch ex As Exception
-            deldossier2()
+            Timer3.Start()
+            Exit Sub
         End Try
         listb2ab = 0
         ListBox2.Items.Clear()

@@ -43,6 +43,8 @@ Partial Class Drive
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer3 = New System.Windows.Forms.Timer(Me.components)
         Me.ContextMenuStrip2 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.AccpterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RefuserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -314,6 +316,14 @@ Partial Class Drive
         '
         Me.Timer1.Interval = 1
         '
+        'Timer2
+        '
+        Me.Timer2.Interval = 1000
+        '
+        'Timer3
+        '
+        Me.Timer3.Interval = 1000
+        '
         'ContextMenuStrip2
         '
         Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AccpterToolStripMenuItem, Me.RefuserToolStripMenuItem})
@@ -368,6 +378,7 @@ Partial Class Drive
         '
         'ListBox1
         '
+        Me.ListBox1.AllowDrop = True
         Me.ListBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)

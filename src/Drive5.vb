@@ -78,12 +78,14 @@ Public Class Drive5
     End Sub
     Private Sub téléchargerfr2_UploadProgressChanged(sender As Object, e As UploadProgressChangedEventArgs) Handles téléchargerfr2.UploadProgressChanged
 
+        'la taille vient du fichier envoyé: le serveur FTP ne la donne pas toujours (TotalBytesToSend = -1)
+        Dim taille As Long = New IO.FileInfo(variable.compte + "(" & Drive.tcon & ")" & " " & Drive.ListBox1.SelectedItem).Length
         Dim DLSize As String = func_RoundTaille(e.BytesSent)
-        Dim FileSize As String = func_RoundTaille(e.TotalBytesToSend)
+        Dim FileSize As String = func_RoundTaille(taille)
 
         Label9.Text = DLSize & " / " & FileSize
 
-        Dim Pourcentage As Double = CDbl(e.BytesSent) / CDbl(e.TotalBytesToSend) * 100
+        Dim Pourcentage As Double = CDbl(e.BytesSent) / CDbl(taille) * 100
         ProgressBar1.Value = CInt(Pourcentage)
 
         Text = "Transférer a: " & Drive2.ComboBox1.SelectedItem & " " & Label1.Text & " " & DLSize & " / " & FileSize
@@ -188,13 +190,4 @@ Public Class Drive5
 
         End If
     End Sub
-    Function func_RoundTaille(ByVal LaTaille As Long) As String
-
-        Select Case LaTaille
-            Case Is < 1024 : Return Math.Round(LaTaille) & " Octets"
-            Case Is < 1048576 : Return Math.Round(LaTaille / 1024, 3) & " Ko"
-            Case Is < 1073741824 : Return Math.Round(LaTaille / 1048576, 3) & " Mo"
-            Case Else : Return Math.Round(LaTaille / 1073741824, 3) & " Go"
-        End Select
-    End Function
 End Class

@@ -160,7 +160,7 @@ Partial Public Class Form1
             'on teste si le fichier correspond
             If first.EndsWith(".mp4") Or first.EndsWith(".mkv") Or first.EndsWith(".avi") Or first.EndsWith(".mov") Or
                first.EndsWith(".wmv") Or first.EndsWith(".ts") Or first.EndsWith(".m4v") Or first.EndsWith(".AVI") _
-               Or first.EndsWith(".MP4") Or first.EndsWith(".MP4") Then
+               Or first.EndsWith(".MP4") Or first.EndsWith(".mp3") Then
                 e.Effect = DragDropEffects.All 'si le fichier correspond à l'un des formats, le glisser déposer est autorisé
             Else
                 e.Effect = DragDropEffects.None 'sinon il est refuser

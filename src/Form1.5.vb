@@ -45,7 +45,7 @@ Partial Public Class Form1
                 MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End Try
         ElseIf e.KeyData = Keys.F11 Then
-            plaine()
+            plaine2()
         ElseIf e.KeyData = Keys.F1 Then
             ' There is no ping here, so every failure is reported as no internet connection. That
             ' includes an unreachable status server or an exception from Process.Start.

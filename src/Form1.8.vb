@@ -99,7 +99,7 @@ Partial Public Class Form1
         Try
             Dim temps As String
 
-            If My.Computer.Network.Ping("ww.google.com") Then
+            If My.Computer.Network.Ping("www.google.com") Then
 
                 Dim temps2 As New WebClient
 

@@ -10,6 +10,8 @@ Public Class Form11
             repertoire = Application.StartupPath & "/lecteur média/"
             repertoireavis = Application.StartupPath & "/lecteur média/"
             repertoirebacup = Application.StartupPath & "/lecteur média backup/"
+            vrportable = 1
+            chemins()
 
 
         Else
@@ -105,6 +107,8 @@ Public Class Form11
             sw3mp.WriteLine(0)
             sw3mp.WriteLine(0)
             sw3mp.WriteLine(0)
+            sw3mp.WriteLine(0)
+            sw3mp.WriteLine(0)
             sw3mp.Close()
         End If
 
@@ -136,9 +140,21 @@ Public Class Form11
         End If
         If File.Exists(lastedbackup) Then
         Else
-            Dim hl As New StreamWriter(localhost)
+            Dim hl As New StreamWriter(lastedbackup)
             hl.WriteLine(0)
             hl.Close()
+        End If
+        If File.Exists(lançer) Then
+        Else
+            Dim lc As New StreamWriter(lançer)
+            lc.WriteLine(0)
+            lc.Close()
+        End If
+        If File.Exists(dosparamètres & "/autostop.txt") Then
+        Else
+            Dim ast As New StreamWriter(dosparamètres & "/autostop.txt")
+            ast.WriteLine(0)
+            ast.Close()
         End If
         If File.Exists(dosparamètres & "\widgets\" & "lançer.txt") Then
         Else
@@ -225,6 +241,17 @@ Public Class Form11
             Directory.CreateDirectory(Favoris1)
         Else
         End If
+        ' Le profil principal: default.txt à 1 et sa photo, que les paramètres lisent à chaque ouverture.
+        If Not Directory.Exists(dosprofils & nomprofils) Then
+            Directory.CreateDirectory(dosprofils & nomprofils)
+            Dim prof As New StreamWriter(dosprofils & nomprofils & "/default.txt")
+            prof.WriteLine(1)
+            prof.Close()
+            Dim photo As New Bitmap(128, 128)
+            photo.Save(dosprofils & nomprofils & "/photo.png", Imaging.ImageFormat.Png)
+            photo.Dispose()
+        End If
+        coutprofils = Directory.GetDirectories(dosprofils).Length
 
 
         ' historique starts with one empty line.

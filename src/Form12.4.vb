@@ -16,7 +16,7 @@ Partial Public Class Form12
     ''' Position of the current track, shared by mp3s and ListBox1.
     ''' </summary>
     Public index As Integer
-    Private Sub ToolStripMenuItem89_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem89_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem89.Click
         ' In these handlers the volume is one below the number in the item name.
         ' ToolStripMenuItem89 sets 88, up to ToolStripMenuItem101 setting 100.
         AxWindowsMediaPlayer1.settings.volume = 88
@@ -24,73 +24,73 @@ Partial Public Class Form12
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem90_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem90_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem90.Click
         AxWindowsMediaPlayer1.settings.volume = 89
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem91_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem91_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem91.Click
         AxWindowsMediaPlayer1.settings.volume = 90
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem92_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem92_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem92.Click
         AxWindowsMediaPlayer1.settings.volume = 91
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem93_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem93_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem93.Click
         AxWindowsMediaPlayer1.settings.volume = 92
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem94_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem94_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem94.Click
         AxWindowsMediaPlayer1.settings.volume = 93
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem95_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem95_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem95.Click
         AxWindowsMediaPlayer1.settings.volume = 94
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem96_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem96_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem96.Click
         AxWindowsMediaPlayer1.settings.volume = 95
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem97_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem97_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem97.Click
         AxWindowsMediaPlayer1.settings.volume = 96
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem98_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem98_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem98.Click
         AxWindowsMediaPlayer1.settings.volume = 97
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem99_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem99_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem99.Click
         AxWindowsMediaPlayer1.settings.volume = 98
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem100_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem100_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem100.Click
         AxWindowsMediaPlayer1.settings.volume = 99
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem101_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem101_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem101.Click
         AxWindowsMediaPlayer1.settings.volume = 100
         PictureBox6.Hide()
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
@@ -661,7 +661,7 @@ Partial Public Class Form12
     ''' with surrounding spaces, are refused. Any character from GetInvalidFileNameChars is refused,
     ''' and that set includes the path separators, so the name is a single path segment.
     ''' </summary>
-    Private Function nomplaylistvalide(n As String) As Boolean
+    Public Function nomplaylistvalide(n As String) As Boolean
         If String.IsNullOrWhiteSpace(n) Then Return False
         If n.Trim() = "." OrElse n.Trim() = ".." Then Return False
         Return n.IndexOfAny(Path.GetInvalidFileNameChars()) < 0

@@ -69,7 +69,7 @@ Partial Public Class Form12
     ''' This uses the same check as the other handlers, but a value of 1 calls langfr rather than
     ''' langfr2 or langfr3.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Dim str() As String = File.ReadAllLines(notification)
         If str(0) = 1 Then
             langfr()

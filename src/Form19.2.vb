@@ -11,7 +11,7 @@ Partial Public Class Form19
     ''' Reads the theme file on each load; its first line must exist and be numeric, or the read or
     ''' the comparison throws.
     ''' </summary>
-    Private Sub Form19_Load(sender As Object, e As EventArgs)
+    Private Sub Form19_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim themech As String() = IO.File.ReadAllLines(théme)
         ' 2 is a fixed dark grey with white text, 3 copies the custom colours held in Form1, and
         ' any other value keeps the designer colours.

@@ -1167,4 +1167,8 @@ Partial Public Class Form19
 
 
     End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        langfr()
+    End Sub
 End Class

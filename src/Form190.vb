@@ -51,7 +51,7 @@ Public Class Form190
         Catch ex As Exception
 
         End Try
-        File.Delete(dossérie & "/" & formséries.nom & "/\" & sele & ".zip")
+        File.Delete(dossérie & "/" & formséries.nom & "/" & sele & ".zip")
         ' Must be cleared before any Me.Close below, or the Closing handler cancels it.
         dl = 0
         formséries.dl = 0

@@ -178,142 +178,142 @@ Partial Public Class Form21
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem24.Click
         AxWindowsMediaPlayer1.settings.volume = 23
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem25.Click
         AxWindowsMediaPlayer1.settings.volume = 24
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem26.Click
         AxWindowsMediaPlayer1.settings.volume = 25
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem27.Click
         AxWindowsMediaPlayer1.settings.volume = 26
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click
         AxWindowsMediaPlayer1.settings.volume = 27
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
         AxWindowsMediaPlayer1.settings.volume = 28
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem30.Click
         AxWindowsMediaPlayer1.settings.volume = 29
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem31.Click
         AxWindowsMediaPlayer1.settings.volume = 30
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem32.Click
         AxWindowsMediaPlayer1.settings.volume = 31
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem33.Click
         AxWindowsMediaPlayer1.settings.volume = 32
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem34.Click
         AxWindowsMediaPlayer1.settings.volume = 33
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem35.Click
         AxWindowsMediaPlayer1.settings.volume = 34
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem36.Click
         AxWindowsMediaPlayer1.settings.volume = 35
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem37.Click
         AxWindowsMediaPlayer1.settings.volume = 36
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem38.Click
         AxWindowsMediaPlayer1.settings.volume = 37
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem39.Click
         AxWindowsMediaPlayer1.settings.volume = 38
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem40.Click
         AxWindowsMediaPlayer1.settings.volume = 39
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem41.Click
         AxWindowsMediaPlayer1.settings.volume = 40
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem42.Click
         AxWindowsMediaPlayer1.settings.volume = 41
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem43.Click
         AxWindowsMediaPlayer1.settings.volume = 42
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem44.Click
         AxWindowsMediaPlayer1.settings.volume = 43
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem45.Click
         AxWindowsMediaPlayer1.settings.volume = 44
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem46.Click
         AxWindowsMediaPlayer1.settings.volume = 45
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem47.Click
         AxWindowsMediaPlayer1.settings.volume = 46
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem48.Click
         AxWindowsMediaPlayer1.settings.volume = 47
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem49.Click
         AxWindowsMediaPlayer1.settings.volume = 48
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem50.Click
         AxWindowsMediaPlayer1.settings.volume = 49
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem51.Click
         ' Midpoint of the range: ToolStripMenuItem51 sets 50, and the label reads "volume: 50%".
         AxWindowsMediaPlayer1.settings.volume = 50
         ' The & operator turns the Integer volume into text with no decimals. A level of 50 always
@@ -321,244 +321,244 @@ Partial Public Class Form21
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem52.Click
         AxWindowsMediaPlayer1.settings.volume = 51
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem53.Click
         AxWindowsMediaPlayer1.settings.volume = 52
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem54.Click
         AxWindowsMediaPlayer1.settings.volume = 53
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem55.Click
         AxWindowsMediaPlayer1.settings.volume = 54
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem56.Click
         AxWindowsMediaPlayer1.settings.volume = 55
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem57.Click
         AxWindowsMediaPlayer1.settings.volume = 56
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem58.Click
         AxWindowsMediaPlayer1.settings.volume = 57
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem59.Click
         AxWindowsMediaPlayer1.settings.volume = 58
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem60.Click
         AxWindowsMediaPlayer1.settings.volume = 59
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem61.Click
         AxWindowsMediaPlayer1.settings.volume = 60
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem62.Click
         AxWindowsMediaPlayer1.settings.volume = 61
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem63.Click
         AxWindowsMediaPlayer1.settings.volume = 62
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem64.Click
         AxWindowsMediaPlayer1.settings.volume = 63
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem65.Click
         AxWindowsMediaPlayer1.settings.volume = 64
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem66.Click
         AxWindowsMediaPlayer1.settings.volume = 65
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem67.Click
         AxWindowsMediaPlayer1.settings.volume = 66
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem68.Click
         AxWindowsMediaPlayer1.settings.volume = 67
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem69.Click
         AxWindowsMediaPlayer1.settings.volume = 68
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem70.Click
         AxWindowsMediaPlayer1.settings.volume = 69
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem71.Click
         AxWindowsMediaPlayer1.settings.volume = 70
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem72.Click
         AxWindowsMediaPlayer1.settings.volume = 71
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem73_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem73_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem73.Click
         AxWindowsMediaPlayer1.settings.volume = 72
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem74.Click
         AxWindowsMediaPlayer1.settings.volume = 73
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem75.Click
         AxWindowsMediaPlayer1.settings.volume = 74
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem76.Click
         AxWindowsMediaPlayer1.settings.volume = 75
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem77.Click
         AxWindowsMediaPlayer1.settings.volume = 76
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem78.Click
         AxWindowsMediaPlayer1.settings.volume = 77
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem79.Click
         AxWindowsMediaPlayer1.settings.volume = 78
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem80.Click
         AxWindowsMediaPlayer1.settings.volume = 79
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem81.Click
         ' ToolStripMenuItem81 sets 80. All level handlers set an absolute value, so picking a
         ' level gives the same result whatever the previous volume was.
         AxWindowsMediaPlayer1.settings.volume = 80
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem82.Click
         AxWindowsMediaPlayer1.settings.volume = 81
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem83.Click
         AxWindowsMediaPlayer1.settings.volume = 82
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem84.Click
         AxWindowsMediaPlayer1.settings.volume = 83
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem85.Click
         AxWindowsMediaPlayer1.settings.volume = 84
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem86.Click
         AxWindowsMediaPlayer1.settings.volume = 85
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem87.Click
         AxWindowsMediaPlayer1.settings.volume = 86
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem88.Click
         AxWindowsMediaPlayer1.settings.volume = 87
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem89.Click
         AxWindowsMediaPlayer1.settings.volume = 88
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem90.Click
         AxWindowsMediaPlayer1.settings.volume = 89
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem91.Click
         AxWindowsMediaPlayer1.settings.volume = 90
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem92.Click
         AxWindowsMediaPlayer1.settings.volume = 91
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem93.Click
         AxWindowsMediaPlayer1.settings.volume = 92
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem94.Click
         AxWindowsMediaPlayer1.settings.volume = 93
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem95.Click
         AxWindowsMediaPlayer1.settings.volume = 94
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem96.Click
         AxWindowsMediaPlayer1.settings.volume = 95
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem97.Click
         AxWindowsMediaPlayer1.settings.volume = 96
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem98.Click
         AxWindowsMediaPlayer1.settings.volume = 97
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem99.Click
         AxWindowsMediaPlayer1.settings.volume = 98
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
@@ -566,7 +566,7 @@ Partial Public Class Form21
     ''' <summary>
     ''' Last item of the range: ToolStripMenuItem100 sets 99, the highest level the menu offers.
     ''' </summary>
-    Private Sub ToolStripMenuItem100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem100.Click
         AxWindowsMediaPlayer1.settings.volume = 99
         ' The label reads "volume: 99%". Every level handler writes its label right after setting
         ' the volume, so the label always matches the last level picked from the menu, unless mute

@@ -12,19 +12,19 @@ Partial Public Class Form21
     Friend WithEvents Process1 As Process
 
     Private volumep As Integer
-    Private Sub ToolStripMenuItem101_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem101_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem101.Click
         AxWindowsMediaPlayer1.settings.volume = 100
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         volumep = AxWindowsMediaPlayer1.settings.volume.ToString()
         volumep += 1
         AxWindowsMediaPlayer1.settings.volume = volumep
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         volumep = AxWindowsMediaPlayer1.settings.volume.ToString()
         volumep -= 1
         AxWindowsMediaPlayer1.settings.volume = volumep
@@ -40,7 +40,7 @@ Partial Public Class Form21
         End Try
     End Sub
 
-    Private Sub LireUnTexteToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LireUnTexteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LireUnTexteToolStripMenuItem.Click
         Form28.ShowDialog()
     End Sub
 
@@ -52,7 +52,7 @@ Partial Public Class Form21
     ''' After the launch file is reset and the tray icon is hidden, End stops the whole process, not
     ''' just this window.
     ''' </summary>
-    Private Sub Form21_Closed(sender As Object, e As EventArgs)
+    Private Sub Form21_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
         Dim f As New StreamWriter(lançer)
         f.WriteLine(0)
         f.Close()
@@ -60,7 +60,7 @@ Partial Public Class Form21
         End
     End Sub
 
-    Private Sub AjouterUneDictéeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AjouterUneDictéeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AjouterUneDictéeToolStripMenuItem.Click
         With OpenFileDialog1
             Dim wd As String
             wd = discté
@@ -94,7 +94,7 @@ Partial Public Class Form21
         End With
     End Sub
 
-    Private Sub SuppirmerUneDictéeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SuppirmerUneDictéeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SuppirmerUneDictéeToolStripMenuItem.Click
         ' Files in subfolders are counted too; the delete dialog opens only when at least one file
         ' exists.
         Dim fic As Integer = Directory.GetFiles(discté, "*.*",
@@ -118,7 +118,7 @@ Partial Public Class Form21
     ''' and only then the quit confirmation. Each earlier check cancels the close before the later
     ''' ones are reached.
     ''' </summary>
-    Private Sub Form21_Closing(sender As Object, e As CancelEventArgs)
+    Private Sub Form21_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
         Dim lines As String()
         lines = System.IO.File.ReadAllLines(settings1)
         If BCstart = 1 Then
@@ -176,7 +176,7 @@ Partial Public Class Form21
 
     End Sub
 
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
 
         ' Value is the playback position in whole seconds. Maximum is the media duration plus one,
         ' so a 90.4 s track gives 91.
@@ -188,7 +188,7 @@ Partial Public Class Form21
         End If
     End Sub
 
-    Private Sub GunaMetroTrackBar1_Scroll(sender As Object, e As ScrollEventArgs)
+    Private Sub GunaMetroTrackBar1_Scroll(sender As Object, e As ScrollEventArgs) Handles GunaMetroTrackBar1.Scroll
 
         ' Seeking only applies while media is playing or paused; in any other state the bar snaps
         ' back to 0.
@@ -199,7 +199,7 @@ Partial Public Class Form21
             GunaMetroTrackBar1.Value = 0
         End If
     End Sub
-    Private Sub Form21_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Form21_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         ' Space only toggles between playing and paused; in any other state the key does nothing.
         If e.KeyData = Keys.Space And AxWindowsMediaPlayer1.playState = WMPLib.WMPPlayState.wmppsPaused Then
             AxWindowsMediaPlayer1.Ctlcontrols.play()
@@ -217,7 +217,7 @@ Partial Public Class Form21
         End If
     End Sub
 
-    Private Sub DictéToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DictéToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DictéToolStripMenuItem.Click
         Try
             ' The status file holding 1 means the server is unavailable. A download failure, or
             ' content that cannot be compared with a number, lands in the Catch and shows the
@@ -238,7 +238,7 @@ Partial Public Class Form21
         End Try
     End Sub
 
-    Private Sub Timer3_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
         ' Stopping on the first tick makes this timer fire only once per start.
         Timer3.Stop()
     End Sub

@@ -1,5 +1,30 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class Form21
     Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+
+        ' Cet appel est requis par le concepteur.
+        InitializeComponent()
+
+        ' Ajoutez une initialisation quelconque après l'appel InitializeComponent().
+
+    End Sub
 
     'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
     'Peut être modifiée à l'aide du Concepteur Windows Form.  
@@ -1241,4 +1266,92 @@ Partial Class Form21
 
     End Sub
 
+    Friend WithEvents LireUnTexteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AjouterUneDictéeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DictéToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SuppirmerUneDictéeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem26 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem27 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem28 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem29 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem31 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem32 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem34 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem35 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem36 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem37 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem38 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem39 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem40 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem41 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem42 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem43 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem44 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem45 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem46 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem47 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem48 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem49 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem50 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem51 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem52 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem53 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem54 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem55 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem56 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem57 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem58 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem59 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem60 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem61 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem62 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem63 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem64 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem65 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem66 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem67 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem68 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem69 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem70 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem71 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem72 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem73 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem74 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem75 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem76 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem77 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem78 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem79 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem80 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem81 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem82 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem83 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem84 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem85 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem86 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem87 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem88 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem89 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem90 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem91 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem92 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem93 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem94 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem95 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem96 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem97 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem98 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem99 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem100 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem101 As ToolStripMenuItem
+    Friend WithEvents MinimiserToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents Timer2 As Timer
 End Class

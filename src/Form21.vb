@@ -6,7 +6,7 @@ Partial Class Form21
     ''' volume, then playback items. Each step reads a file or folder that can throw, and a failure
     ''' skips every step after it.
     ''' </summary>
-    Private Sub Form21_Load(sender As Object, e As EventArgs)
+    Private Sub Form21_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only the first line of the theme file is read. A missing file throws
         ' FileNotFoundException. A file with no lines has no strings(0), so the comparison below
         ' throws IndexOutOfRangeException.

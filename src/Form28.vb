@@ -7,7 +7,7 @@ Partial Public Class Form28
     ''' resets them. A control left out of a branch therefore keeps whatever colours it had before,
     ''' which on first load are the designer's.
     ''' </summary>
-    Private Sub Form28_Load(sender As Object, e As EventArgs)
+    Private Sub Form28_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only theme(0) is used; any other lines in the file are ignored here. The file is read
         ' again on every load, so an edit to it shows the next time this window opens. An empty
         ' file gives a zero-length array, and theme(0) then raises IndexOutOfRangeException. A

@@ -274,6 +274,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub Timer40_Tick(sender As Object, e As EventArgs) Handles Timer40.Tick
+        Timer40.Stop()
         Try
             Dim request As FtpWebRequest = WebRequest.Create(ipserver & "/" & "Utilisateur" & "/" & TextBox7.Text & "/pc/" & My.Computer.Name)
             request.Credentials = New NetworkCredential("ftpaccount", passftp)
@@ -281,7 +282,7 @@ Partial Public Class Form3
             Dim sr As New StreamReader(request.GetResponse().GetResponseStream())
             Dim line As String = sr.ReadLine
             Do Until line Is Nothing
-                Dim monrequetfille As FtpWebRequest = WebRequest.Create(ipserver & "/" & "Utilisateur" & "/" & TextBox7.Text & "/pc/" & line)
+                Dim monrequetfille As FtpWebRequest = WebRequest.Create(ipserver & "/" & "Utilisateur" & "/" & TextBox7.Text & "/pc/" & My.Computer.Name & "/" & line)
                 monrequetfille.Method = WebRequestMethods.Ftp.DeleteFile
                 monrequetfille.Credentials = New NetworkCredential("ftpaccount", passftp)
                 Dim response2 = CType(monrequetfille.GetResponse(), FtpWebResponse)

@@ -58,7 +58,7 @@ Partial Public Class Form3
     ''' The first line of the notification file selects playback: 0 plays without a tray notice, 1
     ''' plays with one, and any other value does nothing.
     ''' </summary>
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim car As String()
         car = System.IO.File.ReadAllLines(variable.notification)
         If car(0) = 0 Then
@@ -290,7 +290,7 @@ Partial Public Class Form3
         Me.Close()
     End Sub
 
-    Private Sub LireToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LireToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LireToolStripMenuItem.Click
         Dim car() As String
         car = System.IO.File.ReadAllLines(variable.notification)
         If car(0) = 0 Then

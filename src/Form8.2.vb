@@ -7,7 +7,7 @@ Partial Public Class Form8
     ''' Every file read here must exist and hold enough lines, or the exception leaves Load part-way
     ''' through.
     ''' </summary>
-    Private Sub Form8_Load(sender As Object, e As EventArgs)
+    Private Sub Form8_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only the first line of the theme file is used. A missing file throws
         ' FileNotFoundException. An empty file gives an array with no elements, so reading index 0
         ' below throws IndexOutOfRangeException.

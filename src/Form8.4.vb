@@ -16,7 +16,7 @@ Partial Public Class Form8
     ''' <summary>
     ''' Lowers the volume by one step; the mute icon is shown at 0 but is not hidden here.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         ' The volume comes back as text and is converted to Integer on assignment, e.g. "40"
         ' becomes 40, then 39.
         volumep = AxWindowsMediaPlayer1.settings.volume.ToString()
@@ -31,7 +31,7 @@ Partial Public Class Form8
     ''' <summary>
     ''' Raises the volume by one step and hides the mute icon as soon as the volume is above 0.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         volumep = AxWindowsMediaPlayer1.settings.volume.ToString()
         volumep += 1
         AxWindowsMediaPlayer1.settings.volume = volumep
@@ -51,7 +51,7 @@ Partial Public Class Form8
     ''' Both branches do the same thing, so a click always unmutes and restarts the volume at 1%,
     ''' whatever the mute state was.
     ''' </summary>
-    Private Sub PictureBox5_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
         If AxWindowsMediaPlayer1.settings.mute = True Then
             AxWindowsMediaPlayer1.settings.mute = False
             AxWindowsMediaPlayer1.settings.volume = 1
@@ -154,7 +154,7 @@ Partial Public Class Form8
         stop1()
     End Sub
 
-    Private Sub QuitteLeMiniLecteurToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub QuitteLeMiniLecteurToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuitteLeMiniLecteurToolStripMenuItem.Click
         ComboBox1.DropDownStyle = ComboBoxStyle.Simple
         ComboBox1.SelectedText = ""
         ComboBox1.DropDownStyle = ComboBoxStyle.DropDownList
@@ -164,11 +164,11 @@ Partial Public Class Form8
         Me.Hide()
     End Sub
 
-    Private Sub ToutQuiterToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ToutQuiterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToutQuiterToolStripMenuItem.Click
         Close()
     End Sub
 
-    Private Sub MinimizerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MinimizerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MinimizerToolStripMenuItem.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
@@ -176,7 +176,7 @@ Partial Public Class Form8
         Me.WindowState = FormWindowState.Normal
     End Sub
 
-    Private Sub OurirLeOptionToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OurirLeOptionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OurirLeOptionToolStripMenuItem.Click
         Form9.ShowDialog()
     End Sub
 

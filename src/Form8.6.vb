@@ -476,7 +476,7 @@ Partial Public Class Form8
 
     End Sub
 
-    Private Sub Form8_Closing(sender As Object, e As CancelEventArgs)
+    Private Sub Form8_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
         ' settings1 is read before any check, so it must exist and hold at least five lines even
         ' when a backup or download blocks the close.
         Dim lignes As String() = File.ReadAllLines(settings1)
@@ -562,7 +562,7 @@ Partial Public Class Form8
         End If
     End Sub
 
-    Private Sub Form8_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Form8_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         ' KeyData equals Keys.Space only with no modifier keys, so Shift+Space or Ctrl+Space does
         ' nothing. Space does nothing when stopped.
         If e.KeyData = Keys.Space And AxWindowsMediaPlayer1.playState = WMPPlayState.wmppsPaused Then

@@ -1,5 +1,30 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class Form8
     Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+
+        ' Cet appel est requis par le concepteur.
+        InitializeComponent()
+
+        ' Ajoutez une initialisation quelconque après l'appel InitializeComponent().
+
+    End Sub
 
     'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
@@ -1337,6 +1362,7 @@ Partial Class Form8
         Me.Controls.Add(Me.AxWindowsMediaPlayer1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MainMenuStrip = Me.MenuStrip1
         Me.MaximizeBox = False
         Me.MaximumSize = New System.Drawing.Size(363, 147)
@@ -1357,4 +1383,131 @@ Partial Class Form8
 
     End Sub
 
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents FichierToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OuvrirUneMusiqueToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OptionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OurirLeOptionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FenêtreToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MinimizerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents QuitterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents QuitteLeMiniLecteurToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToutQuiterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MédiaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VolumeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VolumeToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents A10ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As ToolStripMenuItem
+    Friend WithEvents A20ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem19 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem20 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem21 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As ToolStripMenuItem
+    Friend WithEvents A30ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem26 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem27 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem28 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem29 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem31 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem32 As ToolStripMenuItem
+    Friend WithEvents A40ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem34 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem35 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem36 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem37 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem38 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem39 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem40 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem41 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem42 As ToolStripMenuItem
+    Friend WithEvents A50ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem43 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem44 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem45 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem46 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem47 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem48 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem49 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem50 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem51 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem52 As ToolStripMenuItem
+    Friend WithEvents A60ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem53 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem54 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem55 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem56 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem57 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem58 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem59 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem60 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem61 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem62 As ToolStripMenuItem
+    Friend WithEvents A70ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem63 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem64 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem65 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem66 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem67 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem68 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem69 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem70 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem71 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem72 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem73 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem74 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem75 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem76 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem77 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem78 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem79 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem80 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem81 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem82 As ToolStripMenuItem
+    Friend WithEvents A90ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem83 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem84 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem85 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem86 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem87 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem88 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem89 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem90 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem91 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem92 As ToolStripMenuItem
+    Friend WithEvents A100ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem93 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem94 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem95 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem96 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem97 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem98 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem99 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem100 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem101 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem102 As ToolStripMenuItem
+    Friend WithEvents VolumeMuteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents PictureBox1 As PictureBox
 End Class

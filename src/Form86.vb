@@ -43,8 +43,12 @@ Public Class Form86
     End Sub
 
     Private Sub Form86_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
-        ' Image is never Nothing here because the designer assigns a default. Disposing it
-        ' releases the lock Image.FromFile holds on photo.png.
-        PictureBox1.Image.Dispose()
+        ' Disposing the image releases the lock Image.FromFile holds on photo.png. The disposed
+        ' image is removed too, or the next opening of this window would draw it again; so after
+        ' a first closing the designer's default image is gone and Image can be Nothing here.
+        If PictureBox1.Image IsNot Nothing Then
+            PictureBox1.Image.Dispose()
+            PictureBox1.Image = Nothing
+        End If
     End Sub
 End Class

@@ -18,7 +18,7 @@ Partial Public Class le_mystère_du_cercle_rouge_2
     ''' Each volume entry sets one fixed level, one percent apart. The level is the item number
     ''' minus 23, so item 106 gives 83 and item 123 gives 100.
     ''' </summary>
-    Private Sub ToolStripMenuItem106_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem106_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem106.Click
         ' Setting Value raises ValueChanged only when the new value differs from the current one.
         ' Choosing the same preset twice in a row therefore runs no ValueChanged handler the
         ' second time.
@@ -28,87 +28,87 @@ Partial Public Class le_mystère_du_cercle_rouge_2
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem107_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem107_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem107.Click
         TrackBar1volume.Value = 84
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem108_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem108_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem108.Click
         TrackBar1volume.Value = 85
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem109_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem109_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem109.Click
         TrackBar1volume.Value = 86
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem110_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem110_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem110.Click
         TrackBar1volume.Value = 87
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem111_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem111_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem111.Click
         TrackBar1volume.Value = 88
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem112_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem112_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem112.Click
         TrackBar1volume.Value = 89
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem113_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem113_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem113.Click
         TrackBar1volume.Value = 90
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem114_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem114_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem114.Click
         TrackBar1volume.Value = 91
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem115_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem115_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem115.Click
         TrackBar1volume.Value = 92
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem116_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem116_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem116.Click
         TrackBar1volume.Value = 93
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem117_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem117_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem117.Click
         TrackBar1volume.Value = 94
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem118_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem118_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem118.Click
         TrackBar1volume.Value = 95
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem119_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem119_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem119.Click
         TrackBar1volume.Value = 96
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem120_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem120_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem120.Click
         TrackBar1volume.Value = 97
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem121_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem121_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem121.Click
         TrackBar1volume.Value = 98
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem122_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem122_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem122.Click
         TrackBar1volume.Value = 99
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub
 
-    Private Sub ToolStripMenuItem123_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem123_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem123.Click
         TrackBar1volume.Value = 100
         Labelvolume.Text = "volume: " & TrackBar1volume.Value & "%"
     End Sub

@@ -74,9 +74,6 @@ Public Class ouvrirplaylist
             Form12.Text = "Playlist: " & Form12.AxWindowsMediaPlayer1.currentMedia.name
             ' A history entry looks like "song.mp3 : date : time".
             Form1.ListBox1.Items.Add(mp3In.Name & " : " & Today & " : " & TimeOfDay)
-            For Each hist In Form1.ListBox1.Items
-            Next
-            fichierhist.Close()
             Form12.PictureBox4.Hide()
             Form12.PictureBox3.Show()
             Form12.PictureBox7.Show()
@@ -89,6 +86,11 @@ Public Class ouvrirplaylist
 
             Form12.ListBox1.SetSelected(0, True)
         Next
+        ' L'historique reçoit toutes les lignes de la liste de Form1, comme QuitterLaPlaylist l'écrit.
+        For Each hist In Form1.ListBox1.Items
+            fichierhist.WriteLine(hist)
+        Next
+        fichierhist.Close()
 
         Form1.NotifyIcon1.BalloonTipTitle = "lecteur média"
         Form1.NotifyIcon1.BalloonTipText = "vous écouter: " & Form12.AxWindowsMediaPlayer1.currentMedia.name
@@ -115,9 +117,6 @@ Public Class ouvrirplaylist
             Form12.TextBox2.Text = Form12.mp3s(0)
             Form12.Text = "Playlist: " & Form12.AxWindowsMediaPlayer1.currentMedia.name
             Form1.ListBox1.Items.Add(mp3In.Name & " : " & Today & " : " & TimeOfDay)
-            For Each hist In Form1.ListBox1.Items
-            Next
-            fichierhist.Close()
             Form12.PictureBox4.Hide()
             Form12.PictureBox3.Show()
             Form12.PictureBox7.Show()
@@ -131,6 +130,11 @@ Public Class ouvrirplaylist
             Form12.ListBox1.SetSelected(0, True)
             Form12.Timer1.Start()
         Next
+        ' L'historique reçoit toutes les lignes de la liste de Form1, comme QuitterLaPlaylist l'écrit.
+        For Each hist In Form1.ListBox1.Items
+            fichierhist.WriteLine(hist)
+        Next
+        fichierhist.Close()
 
     End Sub
 End Class

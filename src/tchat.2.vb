@@ -43,7 +43,7 @@ Partial Public Class tchat
         amislist = ListBox3.Items.Count
     End Sub
 
-    Private Sub Timer19_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer19_Tick(sender As Object, e As EventArgs) Handles Timer19.Tick
         Timer19.Stop()
         Dim requestFTPServer As FtpWebRequest
         Try
@@ -57,7 +57,7 @@ Partial Public Class tchat
         End Try
     End Sub
 
-    Private Sub Timer20_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer20_Tick(sender As Object, e As EventArgs) Handles Timer20.Tick
         Timer20.Stop()
         Dim requestFTPServer As FtpWebRequest
         Try
@@ -71,7 +71,7 @@ Partial Public Class tchat
         End Try
     End Sub
 
-    Private Sub Timer21_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer21_Tick(sender As Object, e As EventArgs) Handles Timer21.Tick
         Timer21.Stop()
         Dim requestFTPServer As FtpWebRequest
         Try
@@ -89,7 +89,7 @@ Partial Public Class tchat
         End Try
     End Sub
 
-    Private Sub Timer22_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer22_Tick(sender As Object, e As EventArgs) Handles Timer22.Tick
         Timer22.Stop()
         Dim requestFTPServer As FtpWebRequest
         Try
@@ -107,7 +107,7 @@ Partial Public Class tchat
         End Try
     End Sub
 
-    Private Sub Timer23_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer23_Tick(sender As Object, e As EventArgs) Handles Timer23.Tick
         Timer23.Stop()
         Try
             My.Computer.Network.UploadFile(cozip + "code.txt", ipserver & "/utilisateur/" & ListBox3.SelectedItem & "/amis/mes amis/" & utilisateurnom & "/code.txt")
@@ -116,7 +116,7 @@ Partial Public Class tchat
             Timer23.Start()
         End Try
     End Sub
-    Private Sub Timer24_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer24_Tick(sender As Object, e As EventArgs) Handles Timer24.Tick
         Timer24.Stop()
         Try
             My.Computer.Network.UploadFile(cozip + "code.txt", ipserver & "/utilisateur/" & utilisateurnom & "/amis/mes amis/" & ListBox3.SelectedItem & "/code.txt")
@@ -144,7 +144,7 @@ Partial Public Class tchat
             Timer25.Start()
         End Try
     End Sub
-    Private Sub Timer25_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer25_Tick(sender As Object, e As EventArgs) Handles Timer25.Tick
         Timer25.Stop()
         Try
             My.Computer.Network.DownloadFile(ipsite & "/utilisateur/" & utilisateurnom & "/amis/mes amis/" & ListBox1.SelectedItem & "/code.txt", cozip + "code.txt")
@@ -158,8 +158,9 @@ Partial Public Class tchat
     End Sub
     Public Sub recupcode2()
         Timer26.Start()
+        Timer27.Start()
     End Sub
-    Private Sub Timer26_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer26_Tick(sender As Object, e As EventArgs) Handles Timer26.Tick
         Timer26.Stop()
         If ListBox1.SelectedItem = "" Then
         Else
@@ -175,7 +176,7 @@ Partial Public Class tchat
         End If
     End Sub
 
-    Private Sub Timer27_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer27_Tick(sender As Object, e As EventArgs) Handles Timer27.Tick
         Timer27.Stop()
         Try
             Dim onwriting As New WebClient
@@ -218,7 +219,7 @@ Partial Public Class tchat
             End Try
         End If
     End Sub
-    Private Sub Timer28_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer28_Tick(sender As Object, e As EventArgs) Handles Timer28.Tick
         Timer28.Stop()
         Try
             My.Computer.Network.UploadFile(cozip + utilisateurnom + ".txt", ipserver & "message/" & coderecup & "/" & utilisateurnom & "/" & utilisateurnom & ".txt")
@@ -228,7 +229,7 @@ Partial Public Class tchat
         End Try
     End Sub
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         If TextBox2.Text = "" Then
             TextBox3.Clear()
             MsgBox("Vous ne pouvez pas rien envoyer", MsgBoxStyle.Exclamation)
@@ -249,7 +250,7 @@ Partial Public Class tchat
         End If
     End Sub
 
-    Private Sub Timer29_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer29_Tick(sender As Object, e As EventArgs) Handles Timer29.Tick
         Timer29.Stop()
         Try
             My.Computer.Network.UploadFile(cozip + "message.txt", ipserver & "message/" & coderecup & "/message.txt")
@@ -261,14 +262,14 @@ Partial Public Class tchat
         End Try
     End Sub
 
-    Private Sub tchat_Closing(sender As Object, e As CancelEventArgs)
+    Private Sub tchat_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
         opentchat = 0
         TextBox1.Clear()
         TextBox2.Clear()
         TextBox3.Clear()
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem5.Click
         If ListBox1.SelectedItem = "" Then
             MsgBox("Merci de sélectionnez une discussion")
         Else
@@ -291,7 +292,7 @@ Partial Public Class tchat
         End If
     End Sub
 
-    Private Sub Timer30_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer30_Tick(sender As Object, e As EventArgs) Handles Timer30.Tick
         Timer30.Stop()
         Try
             My.Computer.Network.UploadFile(cozip + "message.txt", ipserver & "message/" & coderecup & "/message.txt")

@@ -71,7 +71,7 @@ Partial Public Class tchat
             End If
         End If
     End Sub
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
         If ListBox2.SelectedItem = "" Then
             MsgBox("Merci de sélectionnez un ami", MsgBoxStyle.Exclamation)
         Else
@@ -81,6 +81,7 @@ Partial Public Class tchat
                 Dim ligne() As String
                 ligne = File.ReadAllLines(cozip + "code.txt")
                 delcoderecup = ligne(0).ToString()
+                File.Delete(cozip + "code.txt")
                 delamis()
             Catch ex As Exception
                 Timer31.Start()
@@ -89,7 +90,7 @@ Partial Public Class tchat
         End If
         'nous délette l'amis du message
     End Sub
-    Private Sub Timer31_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer31_Tick(sender As Object, e As EventArgs) Handles Timer31.Tick
         Timer31.Stop()
         Try
             'recuperation code pour enregistrer 
@@ -97,6 +98,7 @@ Partial Public Class tchat
             Dim ligne() As String
             ligne = File.ReadAllLines(cozip + "code.txt")
             delcoderecup = ligne(0).ToString()
+            File.Delete(cozip + "code.txt")
             delamis()
         Catch ex As Exception
             Timer31.Start()
@@ -105,7 +107,7 @@ Partial Public Class tchat
     Sub delamis()
         Dim rep = MsgBox("Voulez-vous vraiment supprimer " & ListBox2.SelectedItem & " de vos amis", MsgBoxStyle.YesNo)
         If rep = MsgBoxResult.Yes Then
-            delamis8()
+            delamis2()
         Else
             MsgBox("Action annuler", MsgBoxStyle.Information)
         End If
@@ -122,7 +124,7 @@ Partial Public Class tchat
             Timer32.Start()
         End Try
     End Sub
-    Private Sub Timer32_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer32_Tick(sender As Object, e As EventArgs) Handles Timer32.Tick
         Timer32.Stop()
         Try
             Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/message.txt"), Net.FtpWebRequest)
@@ -146,7 +148,7 @@ Partial Public Class tchat
             Timer33.Start()
         End Try
     End Sub
-    Private Sub Timer33_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer33_Tick(sender As Object, e As EventArgs) Handles Timer33.Tick
         Timer33.Stop()
         Try
             Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & ListBox2.SelectedItem & "/" & ListBox2.SelectedItem & ".txt"), Net.FtpWebRequest)
@@ -170,7 +172,7 @@ Partial Public Class tchat
             Timer34.Start()
         End Try
     End Sub
-    Private Sub Timer34_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer34_Tick(sender As Object, e As EventArgs) Handles Timer34.Tick
         Timer34.Stop()
         Try
             Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & utilisateurnom & "/" & utilisateurnom & ".txt"), Net.FtpWebRequest)
@@ -185,7 +187,7 @@ Partial Public Class tchat
     Sub delamis5()
 
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & ListBox2.SelectedItem & "/" & ListBox2.SelectedItem & "/"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & ListBox2.SelectedItem & "/"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.RemoveDirectory
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)
@@ -194,10 +196,10 @@ Partial Public Class tchat
             Timer35.Start()
         End Try
     End Sub
-    Private Sub Timer35_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer35_Tick(sender As Object, e As EventArgs) Handles Timer35.Tick
         Timer35.Stop()
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & ListBox2.SelectedItem & "/" & ListBox2.SelectedItem & "/"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & ListBox2.SelectedItem & "/"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.RemoveDirectory
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)
@@ -208,7 +210,7 @@ Partial Public Class tchat
     End Sub
     Sub delamis6()
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & utilisateurnom & "/" & utilisateurnom & "/"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & utilisateurnom & "/"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.RemoveDirectory
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)
@@ -217,10 +219,10 @@ Partial Public Class tchat
             Timer36.Start()
         End Try
     End Sub
-    Private Sub Timer36_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer36_Tick(sender As Object, e As EventArgs) Handles Timer36.Tick
         Timer36.Stop()
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & utilisateurnom & "/" & utilisateurnom & "/"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & utilisateurnom & "/"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.RemoveDirectory
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)
@@ -240,7 +242,7 @@ Partial Public Class tchat
             Timer37.Start()
         End Try
     End Sub
-    Private Sub Timer37_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer37_Tick(sender As Object, e As EventArgs) Handles Timer37.Tick
         Timer37.Stop()
         Try
             Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/"), Net.FtpWebRequest)
@@ -265,7 +267,7 @@ Partial Public Class tchat
             Timer38.Start()
         End Try
     End Sub
-    Private Sub Timer38_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer38_Tick(sender As Object, e As EventArgs) Handles Timer38.Tick
         Timer38.Stop()
         Try
             Dim requestDel = CType(Net.WebRequest.Create(ipserver & "utilisateur/" & ListBox2.SelectedItem & "/amis/mes amis/" & utilisateurnom & "/code.txt"), Net.FtpWebRequest)

@@ -41,7 +41,7 @@ Partial Public Class tchat
     Dim start As Integer
     Private amislist As Integer
 
-    Private Sub tchat_Load(sender As Object, e As EventArgs)
+    Private Sub tchat_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Set before anything can fail, so it stays 1 even when the rest of Load throws.
         opentchat = 1
         Dim line3() As String = IO.File.ReadAllLines(théme)
@@ -218,6 +218,8 @@ Partial Public Class tchat
                     Form1.NotifyIcon1.ShowBalloonTip(1)
                     amislist = ListBox3.Items.Count
                 End If
+                'actualise les listes et les demandes d'amis
+                Timer44.Start()
             Else
                 For Each foldertchat As String In Directory.GetDirectories(cozip)
                     Dim foldertchatinfo As New IO.DirectoryInfo(foldertchat)

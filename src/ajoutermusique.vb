@@ -1,0 +1,40 @@
+Imports System.IO
+
+''' <summary>
+''' Ajoute la musique que Form12 joue (Form12.TextBox2) dans le dossier d'une playlist.
+''' </summary>
+Public Class ajoutermusique
+    Private Sub ajoutermusique_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' 2 = thème sombre, 3 = couleurs de Form1, autre valeur = couleurs du concepteur.
+        Dim themes = File.ReadAllLines(théme)
+        If themes(0) = 2 Then
+            Me.BackColor = Color.FromArgb(64, 64, 64)
+            ComboBox1.BackColor = Color.FromArgb(64, 64, 64)
+            Label1.ForeColor = Color.White
+            ComboBox1.ForeColor = Color.White
+        ElseIf themes(0) = 3 Then
+            Me.BackColor = Color.FromArgb(Form1.colorbackA, Form1.colorbackR, Form1.colorbackG, Form1.colorbackB)
+            ComboBox1.BackColor = Color.FromArgb(Form1.colorbackA, Form1.colorbackR, Form1.colorbackG, Form1.colorbackB)
+            Label1.ForeColor = Color.FromArgb(Form1.themeforecoloA, Form1.themeforecoloR, Form1.themeforecoloG, Form1.themeforecoloB)
+            ComboBox1.ForeColor = Color.FromArgb(Form1.themeforecoloA, Form1.themeforecoloR, Form1.themeforecoloG, Form1.themeforecoloB)
+        End If
+
+        ComboBox1.Items.Clear()
+        For Each dossier In Directory.GetDirectories(dosplaylist)
+            Dim directoryIn As New DirectoryInfo(dossier)
+            ComboBox1.Items.Add(directoryIn.Name)
+        Next
+    End Sub
+
+    Private Sub ComboBox1_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
+        Dim musique As New FileInfo(Form12.TextBox2.Text)
+        If File.Exists(dosplaylist & ComboBox1.SelectedItem & "\" & musique.Name) Then
+            MsgBox("La musique: " & musique.Name & " est déjà dans la playlist: " & ComboBox1.SelectedItem, MsgBoxStyle.Critical)
+        Else
+            File.Copy(musique.FullName, dosplaylist & ComboBox1.SelectedItem & "\" & musique.Name)
+            MsgBox("La musique: " & musique.Name & " a bien été ajouter a la playlist: " & ComboBox1.SelectedItem, MsgBoxStyle.Information)
+            Me.Close()
+        End If
+    End Sub
+End Class
