@@ -4,15 +4,19 @@ set -u
 cd "$(dirname "$0")"
 bash ./preparer.sh || exit 1
 dotnet build tests/tests.vbproj -nologo -v q || exit 1
+# Le lanceur d'xunit tourne depuis le dossier des tests, qui devient le dossier du programme
+# (Application.StartupPath): les programmes remplaçants y sont aussi.
+sortie=tests/bin/Debug/net48
+cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* $sortie/
+cp src/bin/Debug/net48/{rememarage,rememarage.exe,widgets.exe,"widget restart",utilitaires,"SYNC lecteur média.exe",actionsysteme} $sortie/
 export MONO_IOMAP=all
 export XDG_CONFIG_HOME=$(mktemp -d)
-rm -f /tmp/lecteur-tests.xml
-xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
-  tests/bin/Debug/net48/tests.dll -noshadow -noappdomain -xml /tmp/lecteur-tests.xml "$@"
+export RESULTATS=$(mktemp --suffix=.xml)
+xvfb-run -a mono $sortie/xunit.console.exe $sortie/tests.dll -noshadow -noappdomain -xml $RESULTATS "$@"
 /usr/bin/python3 - <<'PY'
-import xml.etree.ElementTree as ET, sys
+import xml.etree.ElementTree as ET, sys, os
 try:
-    a = ET.parse('/tmp/lecteur-tests.xml').getroot().find('assembly')
+    a = ET.parse(os.environ['RESULTATS']).getroot().find('assembly')
     passed, failed = int(a.get('passed')), int(a.get('failed')) + int(a.get('errors', 0))
 except Exception:
     passed, failed = 0, 1
