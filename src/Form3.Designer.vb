@@ -731,6 +731,7 @@ Partial Class Form3
         'CheckBox1
         '
         Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.ForeColor = System.Drawing.Color.White
         Me.CheckBox1.Location = New System.Drawing.Point(20, 20)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Text = "Volume au démarrage :"
@@ -749,6 +750,7 @@ Partial Class Form3
         'GunaLabel7
         '
         Me.GunaLabel7.AutoSize = True
+        Me.GunaLabel7.ForeColor = System.Drawing.Color.White
         Me.GunaLabel7.Location = New System.Drawing.Point(20, 62)
         Me.GunaLabel7.Name = "GunaLabel7"
         Me.GunaLabel7.Text = "Afficher la liste des radios"
@@ -768,6 +770,7 @@ Partial Class Form3
         'GunaLabel8
         '
         Me.GunaLabel8.AutoSize = True
+        Me.GunaLabel8.ForeColor = System.Drawing.Color.White
         Me.GunaLabel8.Location = New System.Drawing.Point(450, 62)
         Me.GunaLabel8.Name = "GunaLabel8"
         Me.GunaLabel8.Text = "Désactivée"
@@ -776,6 +779,7 @@ Partial Class Form3
         'GunaLabel3
         '
         Me.GunaLabel3.AutoSize = True
+        Me.GunaLabel3.ForeColor = System.Drawing.Color.White
         Me.GunaLabel3.Location = New System.Drawing.Point(20, 97)
         Me.GunaLabel3.Name = "GunaLabel3"
         Me.GunaLabel3.Text = "Lancer lecteur média au démarrage de Windows"
@@ -795,6 +799,7 @@ Partial Class Form3
         'GunaLabel4
         '
         Me.GunaLabel4.AutoSize = True
+        Me.GunaLabel4.ForeColor = System.Drawing.Color.White
         Me.GunaLabel4.Location = New System.Drawing.Point(450, 97)
         Me.GunaLabel4.Name = "GunaLabel4"
         Me.GunaLabel4.Text = "Désactivée"
@@ -803,6 +808,7 @@ Partial Class Form3
         'GunaLabel5
         '
         Me.GunaLabel5.AutoSize = True
+        Me.GunaLabel5.ForeColor = System.Drawing.Color.White
         Me.GunaLabel5.Location = New System.Drawing.Point(20, 132)
         Me.GunaLabel5.Name = "GunaLabel5"
         Me.GunaLabel5.Text = "Confirmer avant de quitter"
@@ -822,6 +828,7 @@ Partial Class Form3
         'GunaLabel6
         '
         Me.GunaLabel6.AutoSize = True
+        Me.GunaLabel6.ForeColor = System.Drawing.Color.White
         Me.GunaLabel6.Location = New System.Drawing.Point(450, 132)
         Me.GunaLabel6.Name = "GunaLabel6"
         Me.GunaLabel6.Text = "Désactivée"

@@ -11,6 +11,8 @@ Public Module Ecran
     Private porteur As Control
     Private ReadOnly verrou As New Object
     Private ReadOnly réponsesEnAttente As New Queue(Of DialogResult)
+    Private ReadOnly fichiersEnAttente As New Queue(Of String)
+    Private ReadOnly textesEnAttente As New Queue(Of String)
     Public ReadOnly Messages As New List(Of String)
 
     ''' <summary>
@@ -35,6 +37,9 @@ Public Module Ecran
             fil.Start()
             prêt.WaitOne()
         End SyncLock
+        ' L'écran de bienvenue (Form77) a déjà été vu: « Ne plus afficher » (startpage à 22).
+        Directory.CreateDirectory(variable.repertoire)
+        File.WriteAllText(variable.startpage, "22" & vbCrLf)
         Lancer(Sub() lecteur_média.My.MyProject.Forms.Form4.Show())
         If Not Attendre(Function() lecteur_média.My.MyProject.Forms.Form1.Visible, 60) Then
             Throw New Exception("Form1 ne s'est pas ouverte: " & String.Join(" | ", Messages))
@@ -79,6 +84,26 @@ Public Module Ecran
         End SyncLock
     End Sub
 
+    ''' <summary>Le prochain choix de fichier (ou de dossier) recevra ce chemin; sans chemin prévu, il est annulé.</summary>
+    Public Sub RepondreFichier(chemin As String)
+        SyncLock fichiersEnAttente
+            fichiersEnAttente.Enqueue(chemin)
+        End SyncLock
+    End Sub
+
+    ''' <summary>La prochaine InputBox recevra ce texte; sans texte prévu, elle est annulée.</summary>
+    Public Sub RepondreTexte(texte As String)
+        SyncLock textesEnAttente
+            textesEnAttente.Enqueue(texte)
+        End SyncLock
+    End Sub
+
+    Private Function Prochain(file As Queue(Of String)) As String
+        SyncLock file
+            Return If(file.Count > 0, file.Dequeue(), Nothing)
+        End SyncLock
+    End Function
+
     Public Function DernierMessage() As String
         SyncLock Messages
             Return If(Messages.Count = 0, "", Messages(Messages.Count - 1))
@@ -95,13 +120,36 @@ Public Module Ecran
     ''' Ferme chaque boîte de message ouverte: la réponse prévue, sinon Non pour une question et OK pour le reste.
     ''' </summary>
     Private Sub RepondreAuxMessages(sender As Object, e As EventArgs)
+        Const prive = BindingFlags.NonPublic Or BindingFlags.Instance
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name <> "MessageBoxForm" OrElse Not f.Visible Then Continue For
-            Dim type = f.GetType()
-            Dim texte = CStr(type.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-            Dim boutons = CType(type.GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), MessageBoxButtons)
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "DialogForm" Then
+                Dim dialogue = f.GetType().GetField("owner", prive).GetValue(f)
+                Dim chemin = Prochain(fichiersEnAttente)
+                If chemin Is Nothing Then
+                    f.DialogResult = DialogResult.Cancel
+                ElseIf TypeOf dialogue Is FileDialog Then
+                    CType(GetType(FileDialog).GetField("fileNameComboBox", prive).GetValue(dialogue), ComboBox).Text = chemin
+                    GetType(FileDialog).GetMethod("OnClickOpenSaveButton", prive).Invoke(dialogue, {Nothing, EventArgs.Empty})
+                Else
+                    GetType(FolderBrowserDialog).GetField("selectedPath", prive).SetValue(dialogue, chemin)
+                    f.DialogResult = DialogResult.OK
+                End If
+                Continue For
+            End If
+            If f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox).Any() Then
+                Dim texte = Prochain(textesEnAttente)
+                If texte IsNot Nothing Then f.Controls.OfType(Of TextBox).First().Text = texte
+                For Each bouton In f.Controls.OfType(Of Button)()
+                    If bouton.Text = If(texte Is Nothing, "Cancel", "OK") Then bouton.PerformClick()
+                Next
+                Continue For
+            End If
+            If f.GetType().Name <> "MessageBoxForm" Then Continue For
+            Dim message = CStr(f.GetType().GetField("msgbox_text", prive).GetValue(f))
+            Dim boutons = CType(f.GetType().GetField("msgbox_buttons", prive).GetValue(f), MessageBoxButtons)
             SyncLock Messages
-                Messages.Add(texte)
+                Messages.Add(message)
             End SyncLock
             Dim réponse As DialogResult = If(boutons = MessageBoxButtons.YesNo OrElse boutons = MessageBoxButtons.YesNoCancel, DialogResult.No, DialogResult.OK)
             SyncLock réponsesEnAttente
