@@ -150,6 +150,21 @@ Public Class Form11
             lc.WriteLine(0)
             lc.Close()
         End If
+        ' Les réglages des films (1 ligne) et des séries (action de fin de téléchargement, puis 1/0), que
+        ' Form1 nomme settingfilm et settingseries.
+        If File.Exists(dosparamètres & "\film.txt") Then
+        Else
+            Dim sf As New StreamWriter(dosparamètres & "\film.txt")
+            sf.WriteLine(1)
+            sf.Close()
+        End If
+        If File.Exists(dosparamètres & "\séries.txt") Then
+        Else
+            Dim ss As New StreamWriter(dosparamètres & "\séries.txt")
+            ss.WriteLine(0)
+            ss.WriteLine(1)
+            ss.Close()
+        End If
         If File.Exists(dosparamètres & "/autostop.txt") Then
         Else
             Dim ast As New StreamWriter(dosparamètres & "/autostop.txt")
