@@ -87,5 +87,8 @@ Public Class Form177
         Else
             Form179.ShowDialog()
         End If
+        ' Form178 et Form179 ferment déjà cette fenêtre, mais Mono ignore la fermeture d'une fenêtre
+        ' désactivée par la fenêtre modale qui est au-dessus d'elle
+        Me.Close()
     End Sub
 End Class

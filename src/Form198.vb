@@ -38,7 +38,7 @@ Public Class Form198
         Using g As Graphics = Graphics.FromImage(photo)
             g.Clear(Color.Gray)
         End Using
-        photo.Save(dosprofils & TextBox1.Text & "\photo.png", Imaging.ImageFormat.Png)
+        photo.Save(dosprofils & TextBox1.Text & "/photo.png", Imaging.ImageFormat.Png)
         photo.Dispose()
         coutprofils = Directory.GetDirectories(dosprofils).Length
         Form3.Label43.Text = "Nombre de profils: " & coutprofils

@@ -117,6 +117,9 @@ Public Class Form23
         Form3.Button42.Text = "Désactiver"
         Me.Visible = False
         Form22.ShowDialog()
+        ' Form22 ferme déjà cette fenêtre, mais Mono ignore la fermeture d'une fenêtre désactivée par
+        ' la fenêtre modale qui est au-dessus d'elle, et une fenêtre modale cachée y reste ouverte
+        Me.Close()
 
     End Sub
 End Class

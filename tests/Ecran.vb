@@ -75,6 +75,15 @@ Public Module Ecran
         Return False
     End Function
 
+    ''' <summary>
+    ''' Attend que les fenêtres modales déjà fermées aient fini leur ShowDialog: sous Mono, une fenêtre fermée
+    ''' quitte Application.OpenForms tout de suite mais un nouveau ShowDialog échoue sans bruit jusque-là.
+    ''' </summary>
+    Public Sub Calme()
+        Dim champs = GetType(lecteur_média.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.Instance)
+        Attendre(Function() Not champs.Select(Function(c) TryCast(c.GetValue(Fenetres), Form)).Any(Function(f) f IsNot Nothing AndAlso f.Modal AndAlso Not f.Visible))
+    End Sub
+
     ''' <summary>Les prochaines boîtes de message recevront ces réponses, dans l'ordre.</summary>
     Public Sub Repondre(ParamArray réponses As DialogResult())
         SyncLock réponsesEnAttente

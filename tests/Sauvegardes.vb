@@ -1,0 +1,311 @@
+Imports System.IO.Compression
+
+''' <summary>
+''' Les sauvegardes, les profils et le contrôle parental des options (Form3).
+''' </summary>
+Public Class Sauvegardes
+    Public Sub New()
+        Ecran.Demarrer()
+    End Sub
+
+    Private Sub Ouvrir(page As Func(Of TabPage), Optional sousPage As Func(Of TabPage) = Nothing)
+        Calme()
+        OublierMessages()
+        Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
+        Assert.True(Attendre(Function() Fenetres.Form3.Visible, 30), DernierMessage() & Executer(Function() " f1 " & Fenetres.Form1.Enabled & " f3 " & Fenetres.Form3.Modal & Fenetres.Form3.IsHandleCreated & Fenetres.Form3.Enabled & " " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & f.Visible & f.Enabled & f.Modal))))
+        Onglet(page, sousPage)
+    End Sub
+
+    Private Sub Onglet(page As Func(Of TabPage), Optional sousPage As Func(Of TabPage) = Nothing)
+        Executer(Sub()
+                     CType(page().Parent, TabControl).SelectedTab = page()
+                     If sousPage IsNot Nothing Then CType(sousPage().Parent, TabControl).SelectedTab = sousPage()
+                 End Sub)
+    End Sub
+
+    Private Sub Fermer()
+        Calme()
+        Executer(Sub() Fenetres.Form3.Close())
+        Assert.True(Attendre(Function() Not Fenetres.Form3.Visible))
+    End Sub
+
+    ''' <summary>Clique sans attendre (le bouton ouvre une fenêtre modale) puis attend la fenêtre.</summary>
+    Private Sub Ouvrir(bouton As Func(Of Button), fenetre As Func(Of Form))
+        Calme()
+        Lancer(Sub() bouton().PerformClick())
+        Assert.True(Attendre(Function() fenetre().Visible), Ecrans())
+    End Sub
+
+    Private Function Ecrans() As String
+        Return DernierMessage() & " / " & Executer(Function() String.Join(",", Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).Select(Function(f) f.GetType().Name & " " & f.Text & If(f.Enabled, "", "(off)"))))
+    End Function
+
+    Private Function Sauvegardes() As String()
+        Return Directory.GetFiles(variable.mesbacup)
+    End Function
+
+#Region "sauvegardes"
+    <Fact>
+    Public Sub Programmer_une_sauvegarde_puis_la_desactiver()
+        Dim avant = Sauvegardes()
+        Ouvrir(Function() Fenetres.Form3.Buckup, Function() Fenetres.Form3.TabPage3)
+        Ouvrir(Function() Fenetres.Form3.Button25, Function() Fenetres.Form177)
+        Executer(Sub()
+                     Fenetres.Form177.ComboBox1.SelectedItem = "Tous les mois"
+                     Fenetres.Form177.NumericUpDown1.Value = 21
+                     Fenetres.Form177.NumericUpDown2.Value = 5
+                     Fenetres.Form177.NumericUpDown3.Value = 12
+                     Fenetres.Form177.ComboBox2.SelectedIndex = 1
+                 End Sub)
+        Lancer(Sub() Fenetres.Form177.Button1.PerformClick())
+        Assert.True(Attendre(Function() Not Fenetres.Form177.Visible, 60))
+        Assert.Equal("La sauvegarde en cours c'est effectuer avec sucées", DernierMessage())
+        Assert.Equal({"2", "21", "5", "12", "2"}, File.ReadAllLines(variable.fichierconfigbackup))
+        Dim nouvelles = Sauvegardes().Except(avant).ToArray()
+        Assert.Single(nouvelles)
+        Assert.Equal("Le jours: 12", Executer(Function() Fenetres.Form3.Label40.Text))
+        Assert.True(Executer(Function() Fenetres.Form3.Button26.Visible))
+
+        Executer(Sub() Fenetres.Form3.Button26.PerformClick())
+        Assert.Equal({"0", "0", "0", "0", "0"}, File.ReadAllLines(variable.fichierconfigbackup))
+        Assert.False(Executer(Function() Fenetres.Form3.Button26.Visible Or Fenetres.Form3.Label37.Visible Or Fenetres.Form3.Label40.Visible))
+        Fermer()
+        File.Delete(nouvelles(0))
+    End Sub
+
+    <Fact>
+    Public Sub Sauvegarder_maintenant_puis_supprimer_la_sauvegarde()
+        Dim avant = Sauvegardes()
+        Ouvrir(Function() Fenetres.Form3.Buckup, Function() Fenetres.Form3.TabPage4)
+        Executer(Sub() Fenetres.Form3.ListBox5.ClearSelected())
+        Executer(Sub() Fenetres.Form3.Button29.PerformClick())
+        Assert.Equal("Merci de sélectionnez une sauvegarde", DernierMessage())
+        Ouvrir(Function() Fenetres.Form3.Button27, Function() Fenetres.Form182)
+        Assert.True(Attendre(Function() Not Fenetres.Form182.Visible, 60))
+        Dim nouvelle = Path.GetFileName(Sauvegardes().Except(avant).Single())
+        Using zip = ZipFile.OpenRead(variable.mesbacup & "/" & nouvelle)
+            Assert.Contains(zip.Entries, Function(e) e.FullName = "settings1.txt")
+        End Using
+        Assert.Contains(nouvelle, Executer(Function() Fenetres.Form3.ListBox5.Items.Cast(Of String).ToArray()))
+
+        Executer(Sub() Fenetres.Form3.ListBox5.SelectedItem = nouvelle)
+        Repondre(DialogResult.Yes)
+        Executer(Sub() Fenetres.Form3.Button29.PerformClick())
+        Assert.Equal("La sauvegarde: " & nouvelle & " a bien été supprimer", DernierMessage())
+        Assert.False(File.Exists(variable.mesbacup & "/" & nouvelle))
+        Assert.DoesNotContain(nouvelle, Executer(Function() Fenetres.Form3.ListBox5.Items.Cast(Of String).ToArray()))
+        Fermer()
+    End Sub
+#End Region
+
+#Region "profils"
+    Private Sub CreerProfil(nom As String)
+        Ouvrir(Function() Fenetres.Form3.Button36, Function() Fenetres.Form198)
+        Executer(Sub() Fenetres.Form198.TextBox1.Text = nom)
+        Executer(Sub() Fenetres.Form198.Button1.PerformClick())
+    End Sub
+
+    Private Sub SupprimerProfil(nom As String)
+        Ouvrir(Function() Fenetres.Form3.Button37, Function() Fenetres.Form199)
+        Executer(Sub() Fenetres.Form199.ComboBox1.SelectedItem = nom)
+        Repondre(DialogResult.Yes)
+        Executer(Sub() Fenetres.Form199.Button1.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub Creer_un_profil_puis_le_supprimer()
+        Ouvrir(Function() Fenetres.Form3.TabPage10, Function() Fenetres.Form3.TabPage12)
+        CreerProfil("Denise")
+        Assert.Equal("Le profil: Denise a bien été créer", DernierMessage())
+        Assert.False(Executer(Function() Fenetres.Form198.Visible))
+        Assert.Equal("0", File.ReadAllLines(variable.dosprofils & "Denise/default.txt")(0))
+        Assert.True(File.Exists(variable.dosprofils & "Denise/photo.png"))
+        Assert.Equal("Nombre de profils: 2", Executer(Function() Fenetres.Form3.Label43.Text))
+        ' un second profil du même nom est refusé
+        CreerProfil("Denise")
+        Assert.Equal("Le profil existe déjà merci d'entrer un autre nom", DernierMessage())
+        Executer(Sub() Fenetres.Form198.Close())
+
+        SupprimerProfil("Denise")
+        Assert.Equal("Le profil: Denise a bien été supprimer", DernierMessage())
+        Assert.False(Directory.Exists(variable.dosprofils & "Denise"))
+        Assert.Equal("Nombre de profils: 1", Executer(Function() Fenetres.Form3.Label43.Text))
+        Fermer()
+    End Sub
+
+    Private Sub Renommer(nom As String)
+        Ouvrir(Function() Fenetres.Form3.TabPage10, Function() Fenetres.Form3.TabPage11)
+        Executer(Sub() Fenetres.Form3.Button34.PerformClick())
+        Executer(Sub() Fenetres.Form3.TextBox13.Text = nom)
+        Executer(Sub() Fenetres.Form3.Button34.PerformClick())
+        Assert.Equal("Merci de fermer les paramètres pour enregistrer votre nom", DernierMessage())
+        Fermer()
+    End Sub
+
+    <Fact>
+    Public Sub Renommer_le_profil_a_la_fermeture_des_options()
+        Dim ancien = variable.nomprofils
+        Renommer("Ernest")
+        Assert.Equal("Ernest", variable.nomprofils)
+        Assert.True(File.Exists(variable.dosprofils & "Ernest/default.txt"))
+        Assert.False(Directory.Exists(variable.dosprofils & ancien))
+        Assert.Equal("Nom de votre profil: Ernest", Executer(Function() Fenetres.Form3.Label42.Text))
+        Renommer(ancien)
+        Assert.True(Directory.Exists(variable.dosprofils & ancien))
+    End Sub
+
+    <Fact>
+    Public Sub Proteger_le_profil_par_un_mot_de_passe()
+        Dim passe = variable.dosprofils & variable.nomprofils & "/passe.txt"
+        Ouvrir(Function() Fenetres.Form3.TabPage10, Function() Fenetres.Form3.TabPage11)
+        Ouvrir(Function() Fenetres.Form3.Button38, Function() Fenetres.Form201)
+        Executer(Sub()
+                     Fenetres.Form201.TextBox2.Text = "clef"
+                     Fenetres.Form201.TextBox3.Text = "clef"
+                     Fenetres.Form201.Button1.PerformClick()
+                 End Sub)
+        Assert.Equal("Le mot de passe a bien été créer", DernierMessage())
+        Assert.True(File.Exists(passe))
+        Assert.NotEqual("clef", File.ReadAllLines(passe)(0))
+        Assert.Equal("Modifier votre mots de passe", Executer(Function() Fenetres.Form3.Button38.Text))
+        ' le modifier demande l'ancien
+        Ouvrir(Function() Fenetres.Form3.Button38, Function() Fenetres.Form201)
+        Executer(Sub()
+                     Fenetres.Form201.TextBox1.Text = "faux"
+                     Fenetres.Form201.TextBox2.Text = "autre"
+                     Fenetres.Form201.TextBox3.Text = "autre"
+                     Fenetres.Form201.Button1.PerformClick()
+                 End Sub)
+        Assert.Equal("Mots de passe incorrect", DernierMessage())
+        Executer(Sub() Fenetres.Form201.Close())
+
+        Executer(Sub() Fenetres.Form3.Button39.PerformClick())
+        Assert.False(File.Exists(passe))
+        Assert.Equal("Créer un mot de passe", Executer(Function() Fenetres.Form3.Button38.Text))
+        Fermer()
+    End Sub
+
+    <Fact>
+    Public Sub Exporter_le_profil_puis_importer_un_profil()
+        Dim profil = variable.dosprofils & variable.nomprofils
+        Dim dossier = Path.Combine(Path.GetTempPath(), "profils exportés " & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dossier)
+        ' le profil principal n'exporte pas (Button40 désactivé): les options d'un profil secondaire
+        File.WriteAllText(profil & "/default.txt", "0" & vbCrLf)
+        Executer(Sub() Fenetres.Form3.Dispose())
+        Ouvrir(Function() Fenetres.Form3.TabPage10, Function() Fenetres.Form3.TabPage11)
+        RepondreFichier(dossier)
+        Ouvrir(Function() Fenetres.Form3.Button40, Function() Fenetres.Form202)
+        Assert.True(Attendre(Function() Not Fenetres.Form202.Visible, 30), Ecrans())
+        Dim export = dossier & "/exportation du profil de " & variable.nomprofils & ".zip"
+        Assert.Equal("Exportation du profil: " & variable.nomprofils & " est terminer", DernierMessage())
+        Using zip = ZipFile.OpenRead(export)
+            Assert.Equal(variable.nomprofils, New StreamReader(zip.GetEntry("nom.txt").Open()).ReadLine())
+            Assert.NotNull(zip.GetEntry("photo.png"))
+        End Using
+        Assert.False(File.Exists(profil & "/nom.txt"))
+        Fermer()
+        File.WriteAllText(profil & "/default.txt", "1" & vbCrLf)
+        Executer(Sub() Fenetres.Form3.Dispose())
+
+        ' un profil exporté ailleurs, « Denise », importé dans le profil principal
+        Dim denise = dossier & "/Denise"
+        Directory.CreateDirectory(denise)
+        File.WriteAllText(denise & "/nom.txt", "Denise")
+        File.WriteAllText(denise & "/default.txt", "0")
+        File.Copy(profil & "/photo.png", denise & "/photo.png")
+        ZipFile.CreateFromDirectory(denise, dossier & "/Denise.zip")
+        Ouvrir(Function() Fenetres.Form3.TabPage10, Function() Fenetres.Form3.TabPage12)
+        RepondreFichier(dossier & "/Denise.zip")
+        Ouvrir(Function() Fenetres.Form3.Button41, Function() Fenetres.Form202)
+        Assert.True(Attendre(Function() Not Fenetres.Form202.Visible, 30), Ecrans())
+        Assert.Equal("Le profil: Denise a bien été importer", DernierMessage())
+        Assert.True(File.Exists(variable.dosprofils & "Denise/photo.png"))
+        Assert.False(File.Exists(variable.dosprofils & "Denise/nom.txt"))
+        Assert.False(Directory.Exists(variable.dosprofils & "temp"))
+        ' le même profil une seconde fois est refusé
+        RepondreFichier(dossier & "/Denise.zip")
+        Ouvrir(Function() Fenetres.Form3.Button41, Function() Fenetres.Form202)
+        Assert.True(Attendre(Function() Not Fenetres.Form202.Visible, 30), Ecrans())
+        Assert.Equal("Le profil: Denise existe déjà", DernierMessage())
+        SupprimerProfil("Denise")
+        Fermer()
+        Directory.Delete(dossier, True)
+    End Sub
+#End Region
+
+#Region "contrôle parental"
+    Private Sub Activer(passe As String)
+        Ouvrir(Function() Fenetres.Form3.Button42, Function() Fenetres.Form23)
+        Executer(Sub()
+                     Fenetres.Form23.TextBox1.Text = "parent@exemple.fr"
+                     Fenetres.Form23.TextBox2.Text = passe
+                     Fenetres.Form23.TextBox3.Text = passe
+                 End Sub)
+        Ouvrir(Function() Fenetres.Form23.Button1, Function() Fenetres.Form22)
+    End Sub
+
+    Private Sub Desactiver(passe As String)
+        ' Form22 a retiré puis remis l'onglet Historique: sous Mono un autre onglet est alors affiché
+        Onglet(Function() Fenetres.Form3.TabPage19)
+        Ouvrir(Function() Fenetres.Form3.Button42, Function() Fenetres.Form24)
+        Executer(Sub() Fenetres.Form24.TextBox1.Text = passe)
+        Executer(Sub() Fenetres.Form24.Button1.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub Mettre_en_place_verifier_et_desactiver_le_controle_parental()
+        Ouvrir(Function() Fenetres.Form3.TabPage19)
+        Activer("parent")
+        Assert.True(File.Exists(variable.doscontroleparantal & "active.txt"))
+        Executer(Sub() Fenetres.Form22.GunaGoogleSwitch1.Checked = True)
+        Executer(Sub() Fenetres.Form22.Close())
+        Assert.True(Attendre(Function() Not Fenetres.Form23.Visible))
+        Assert.Equal("1", File.ReadAllLines(variable.optioncontrleparantal)(0))
+        Fermer()
+        ' la radio est bloquée
+        Assert.False(Executer(Function() Fenetres.Form1.ComboBox1.Enabled))
+        Ouvrir(Function() Fenetres.Form3.TabPage19)
+        Assert.True(Executer(Function() Fenetres.Form3.Button43.Visible))
+
+        ' vérifier: le mot de passe ouvre les réglages, un faux est refusé
+        Ouvrir(Function() Fenetres.Form3.Button43, Function() Fenetres.Form24)
+        Executer(Sub() Fenetres.Form24.TextBox1.Text = "faux")
+        Executer(Sub() Fenetres.Form24.Button1.PerformClick())
+        Assert.Equal("Mots de passe incorrect", DernierMessage())
+        Executer(Sub() Fenetres.Form24.TextBox1.Text = "parent")
+        Lancer(Sub() Fenetres.Form24.Button1.PerformClick())
+        Assert.True(Attendre(Function() Fenetres.Form22.Visible))
+        Assert.True(Executer(Function() Fenetres.Form22.GunaGoogleSwitch1.Checked))
+        Executer(Sub() Fenetres.Form22.Close())
+
+        Desactiver("parent")
+        Assert.Equal("Le control parental a bien été désactiver", DernierMessage())
+        Assert.False(File.Exists(variable.doscontroleparantal & "active.txt"))
+        Assert.Equal("0", File.ReadAllLines(variable.optioncontrleparantal)(0))
+        Assert.False(Executer(Function() Fenetres.Form3.Button43.Visible))
+        Fermer()
+        Assert.True(Executer(Function() Fenetres.Form1.ComboBox1.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub Debloquer_un_film_du_controle_parental()
+        Dim bloque = variable.doscontroleparantal & "film/Le grand film"
+        Ouvrir(Function() Fenetres.Form3.TabPage19)
+        Activer("parent")
+        Executer(Sub() Fenetres.Form22.GunaGoogleSwitch2.Checked = True)
+        File.WriteAllText(bloque, "")
+        Ouvrir(Function() Fenetres.Form22.Button1, Function() Fenetres.Form33)
+        Assert.Equal({"Le grand film"}, Executer(Function() Fenetres.Form33.ListBox1.Items.Cast(Of String).ToArray()))
+        Executer(Sub() Fenetres.Form33.ListBox1.SelectedIndex = 0)
+        Executer(Sub() Fenetres.Form33.Button1.PerformClick())
+        Assert.Equal("Le grand film a bien été débloquer", DernierMessage())
+        Assert.False(File.Exists(bloque))
+        Assert.Empty(Executer(Function() Fenetres.Form33.ListBox1.Items.Cast(Of String).ToArray()))
+        Executer(Sub() Fenetres.Form33.Close())
+        Executer(Sub() Fenetres.Form22.Close())
+        Desactiver("parent")
+        Fermer()
+    End Sub
+#End Region
+End Class
