@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Le compte en ligne des options (Form3, onglet Compte): inscription, connexion, déconnexion.
 ''' </summary>
@@ -20,7 +18,7 @@ Public Class Compte
         Calme()
         OublierMessages()
         Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
-        Assert.True(Attendre(Function() Fenetres.Form3.Visible, 30), DernierMessage() & Executer(Function() " f1 " & Fenetres.Form1.Enabled & " f3 " & Fenetres.Form3.Modal & Fenetres.Form3.IsHandleCreated & Fenetres.Form3.Enabled & " " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & f.Visible & f.Enabled & f.Modal))))
+        Assert.True(Attendre(Function() Fenetres.Form3.Visible, 30), DernierMessage())
         Executer(Sub() Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2)
     End Sub
 
@@ -28,12 +26,6 @@ Public Class Compte
         Calme()
         Executer(Sub() Fenetres.Form3.Close())
         Assert.True(Attendre(Function() Not Fenetres.Form3.Visible))
-    End Sub
-
-    ''' <summary>Le clic sur un lien (sans attendre: il peut ouvrir une fenêtre modale).</summary>
-    Private Sub CliquerLien(lien As LinkLabel)
-        Lancer(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).
-                   Invoke(lien, {New LinkLabelLinkClickedEventArgs(lien.Links(0))}))
     End Sub
 
     Private Sub Remplir(nom As String, passe As String, mail As String, conditions As Boolean)
@@ -50,17 +42,18 @@ Public Class Compte
     Public Sub Creer_un_compte_l_enregistre_sur_le_serveur()
         OuvrirCompte()
         Executer(Sub() Fenetres.Form3.Button12.PerformClick())
-        CliquerLien(Executer(Function() Fenetres.Form3.LinkLabel1))
+        CliquerLien(Function() Fenetres.Form3.LinkLabel1)
         Assert.True(Attendre(Function() Fenetres.condition_d_utilisation.Visible))
         Executer(Sub() Fenetres.condition_d_utilisation.Close())
-        Remplir("claire", "secret", "claire@exemple.fr", True)
+        Remplir("claire", "motdepasse", "claire@exemple.fr", True)
         Executer(Sub() Fenetres.Form3.Button6.PerformClick())
         Assert.True(Attendre(Function() DernierMessage().StartsWith("Votre compte: claire a bien été créer"), 30), DernierMessage())
         For Each chemin In {"pc/index.php", "Dirve/index.php", "Dictée", "driveattfile", "pass.txt", "mail.txt", "historique.txt", "co.zip"}
             Assert.True(File.Exists(utilisateurs & "claire/" & chemin) Or Directory.Exists(utilisateurs & "claire/" & chemin), chemin)
         Next
         Assert.Equal({"0", "2"}, File.ReadAllLines(utilisateurs & "claire/setting.txt"))
-        Assert.NotEqual("secret", File.ReadAllLines(utilisateurs & "claire/pass.txt")(0))
+        ' crypté comme celui de bob, qui a le même mot de passe et se connecte avec
+        Assert.Equal(File.ReadAllLines(utilisateurs & "bob/pass.txt"), File.ReadAllLines(utilisateurs & "claire/pass.txt"))
         ' retour à la connexion, le nom déjà rempli
         Assert.Equal("claire", Executer(Function() Fenetres.Form3.TextBox7.Text))
         Assert.True(Executer(Function() Fenetres.Form3.TextBox7.Visible And Not Fenetres.Form3.TextBox4.Visible))
@@ -151,7 +144,7 @@ Public Class Compte
         Dim avant = Directory.GetFiles(courrier).Length
         OuvrirCompte()
         Executer(Sub() Fenetres.Form3.TextBox7.Text = "gaston")
-        CliquerLien(Executer(Function() Fenetres.Form3.LinkLabel2))
+        CliquerLien(Function() Fenetres.Form3.LinkLabel2)
         Assert.True(Attendre(Function() DernierMessage() = "Votre mot de passe a été envoyé sur votre l'adresse mail", 30), DernierMessage())
         Dim mail = File.ReadAllText(Directory.GetFiles(courrier).OrderBy(Function(f) File.GetLastWriteTime(f)).Last())
         Assert.Equal(avant + 1, Directory.GetFiles(courrier).Length)

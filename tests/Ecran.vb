@@ -84,6 +84,12 @@ Public Module Ecran
         Attendre(Function() Not champs.Select(Function(c) TryCast(c.GetValue(Fenetres), Form)).Any(Function(f) f IsNot Nothing AndAlso f.Modal AndAlso Not f.Visible))
     End Sub
 
+    ''' <summary>Le clic sur un lien, sans attendre (il peut ouvrir une fenêtre modale).</summary>
+    Public Sub CliquerLien(lien As Func(Of LinkLabel))
+        Lancer(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).
+                   Invoke(lien(), {New LinkLabelLinkClickedEventArgs(lien().Links(0))}))
+    End Sub
+
     ''' <summary>Les prochaines boîtes de message recevront ces réponses, dans l'ordre.</summary>
     Public Sub Repondre(ParamArray réponses As DialogResult())
         SyncLock réponsesEnAttente

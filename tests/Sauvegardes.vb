@@ -12,7 +12,7 @@ Public Class Sauvegardes
         Calme()
         OublierMessages()
         Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
-        Assert.True(Attendre(Function() Fenetres.Form3.Visible, 30), DernierMessage() & Executer(Function() " f1 " & Fenetres.Form1.Enabled & " f3 " & Fenetres.Form3.Modal & Fenetres.Form3.IsHandleCreated & Fenetres.Form3.Enabled & " " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & f.Visible & f.Enabled & f.Modal))))
+        Assert.True(Attendre(Function() Fenetres.Form3.Visible, 30), Ecrans())
         Onglet(page, sousPage)
     End Sub
 
@@ -87,14 +87,50 @@ Public Class Sauvegardes
             Assert.Contains(zip.Entries, Function(e) e.FullName = "settings1.txt")
         End Using
         Assert.Contains(nouvelle, Executer(Function() Fenetres.Form3.ListBox5.Items.Cast(Of String).ToArray()))
-
         Executer(Sub() Fenetres.Form3.ListBox5.SelectedItem = nouvelle)
+
+        ' l'exporter dans un dossier, où elle ne peut aller qu'une fois
+        Dim dossier = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        For Each attendu In {"La sauvegarde: " & nouvelle & " a bien été exporter", "Le fichier exister déjà merci de sélectionnez un autre dossier"}
+            RepondreFichier(dossier)
+            Lancer(Sub() Fenetres.Form3.Button30.PerformClick())
+            Assert.True(Attendre(Function() DernierMessage() = attendu), DernierMessage())
+        Next
+        Assert.True(File.Exists(dossier & "/" & nouvelle))
+        Directory.Delete(dossier, True)
+
         Repondre(DialogResult.Yes)
         Executer(Sub() Fenetres.Form3.Button29.PerformClick())
         Assert.Equal("La sauvegarde: " & nouvelle & " a bien été supprimer", DernierMessage())
         Assert.False(File.Exists(variable.mesbacup & "/" & nouvelle))
         Assert.DoesNotContain(nouvelle, Executer(Function() Fenetres.Form3.ListBox5.Items.Cast(Of String).ToArray()))
         Fermer()
+    End Sub
+    <Fact>
+    Public Sub Exporter_une_partie_du_lecteur()
+        Dim avant = Directory.GetFiles(variable.dosentère)
+        Ouvrir(Function() Fenetres.Form3.Buckup, Function() Fenetres.Form3.TabPage5)
+        Onglet(Function() Fenetres.Form3.TabPage7)
+        Executer(Sub() Fenetres.Form3.ComboBox2.SelectedItem = "Une partie du lecteur média")
+        Executer(Sub() Fenetres.Form3.Button32.PerformClick())
+        Assert.Equal("Merci de sélectionnez ce que vous voulez exporter", DernierMessage())
+        Executer(Sub()
+                     Fenetres.Form3.CheckBox22.Checked = True
+                     Fenetres.Form3.Button32.PerformClick()
+                 End Sub)
+        Assert.True(Attendre(Function() DernierMessage() = "L'exportation est terminer", 60), DernierMessage())
+        Dim export = Directory.GetFiles(variable.dosentère).Except(avant).Single()
+        Using zip = ZipFile.OpenRead(export)
+            Assert.All(zip.Entries, Sub(e) Assert.StartsWith("profils/", e.FullName))
+            Assert.Contains(zip.Entries, Function(e) e.FullName = "profils/" & variable.nomprofils & "/default.txt")
+        End Using
+        Assert.Contains(Path.GetFileName(export), Executer(Function() Fenetres.Form3.ListBox6.Items.Cast(Of String).ToArray()))
+        Executer(Sub()
+                     Fenetres.Form3.CheckBox22.Checked = False
+                     Fenetres.Form3.ComboBox2.SelectedItem = "Tout le lecteur média"
+                 End Sub)
+        Fermer()
+        File.Delete(export)
     End Sub
 #End Region
 
@@ -273,6 +309,14 @@ Public Class Sauvegardes
         Executer(Sub() Fenetres.Form24.TextBox1.Text = "faux")
         Executer(Sub() Fenetres.Form24.Button1.PerformClick())
         Assert.Equal("Mots de passe incorrect", DernierMessage())
+        ' oublié: il part par courrier à l'adresse donnée
+        Dim courrier = Environment.GetEnvironmentVariable("LECTEUR_SERVEUR") & "/courrier"
+        Dim avant = Directory.GetFiles(courrier)
+        CliquerLien(Function() Fenetres.Form24.LinkLabel1)
+        Assert.True(Attendre(Function() DernierMessage() = "Votre mot de passe a été envoyé sur votre l'adresse mail", 30), DernierMessage())
+        Dim mail = File.ReadAllText(Directory.GetFiles(courrier).Except(avant).Single())
+        Assert.Contains("To: parent@exemple.fr", mail)
+        Assert.Contains("Le mots de passe est: parent", mail)
         Executer(Sub() Fenetres.Form24.TextBox1.Text = "parent")
         Lancer(Sub() Fenetres.Form24.Button1.PerformClick())
         Assert.True(Attendre(Function() Fenetres.Form22.Visible))
