@@ -313,7 +313,7 @@ Partial Public Class Form3
             GunaCirclePictureBox1.Image.Dispose()
             GunaCirclePictureBox1.Image = Image.FromFile(OpenFileDialog5.FileName)
             IO.File.Delete(dosprofils & nomprofils & "\photo.png")
-            GunaCirclePictureBox1.Image.Save(dosprofils & nomprofils & "\photo.png")
+            GunaCirclePictureBox1.Image.Save(dosprofils & nomprofils & "/photo.png")
             MsgBox("Votre photo de profil a bien été changer", vbInformation)
         End If
     End Sub

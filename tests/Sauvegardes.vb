@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.IO.Compression
 
 ''' <summary>
@@ -191,6 +192,28 @@ Public Class Sauvegardes
     End Sub
 
     <Fact>
+    Public Sub Changer_la_photo_du_profil()
+        Dim photo = variable.dosprofils & variable.nomprofils & "/photo.png"
+        Dim ancienne = File.ReadAllBytes(photo)
+        ' seule dans son dossier et sans extension d'image: le choix de fichier de Mono fait des vignettes
+        ' des images du dossier sur un autre fil, qui plante le processus quand le choix se ferme aussitôt
+        Dim nouvelle = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName & "/photo"
+        Using image As New Bitmap(32, 16)
+            image.Save(nouvelle, Imaging.ImageFormat.Png)
+        End Using
+        Ouvrir(Function() Fenetres.Form3.TabPage10, Function() Fenetres.Form3.TabPage11)
+        RepondreFichier(nouvelle)
+        Lancer(Sub() Fenetres.Form3.Button35.PerformClick())
+        Assert.True(Attendre(Function() DernierMessage() = "Votre photo de profil a bien été changer"), DernierMessage())
+        Using enregistree = Image.FromStream(New MemoryStream(File.ReadAllBytes(photo)))
+            Assert.Equal(32, enregistree.Width)
+        End Using
+        Fermer()
+        File.WriteAllBytes(photo, ancienne)
+        Directory.Delete(Path.GetDirectoryName(nouvelle), True)
+    End Sub
+
+    <Fact>
     Public Sub Proteger_le_profil_par_un_mot_de_passe()
         Dim passe = variable.dosprofils & variable.nomprofils & "/passe.txt"
         Ouvrir(Function() Fenetres.Form3.TabPage10, Function() Fenetres.Form3.TabPage11)
@@ -282,8 +305,6 @@ Public Class Sauvegardes
     End Sub
 
     Private Sub Desactiver(passe As String)
-        ' Form22 a retiré puis remis l'onglet Historique: sous Mono un autre onglet est alors affiché
-        Onglet(Function() Fenetres.Form3.TabPage19)
         Ouvrir(Function() Fenetres.Form3.Button42, Function() Fenetres.Form24)
         Executer(Sub() Fenetres.Form24.TextBox1.Text = passe)
         Executer(Sub() Fenetres.Form24.Button1.PerformClick())
