@@ -2,6 +2,7 @@
 # Prépare tout (preparer.sh), puis lance les tests sous Mono et Xvfb; finit par « N passed, N failed ».
 set -u
 cd "$(dirname "$0")"
+export LECTEUR_SERVEUR=${LECTEUR_SERVEUR:-/tmp/lecteur-serveur}
 bash ./preparer.sh || exit 1
 dotnet build tests/tests.vbproj -nologo -v q || exit 1
 # Le lanceur d'xunit tourne depuis le dossier des tests, qui devient le dossier du programme
