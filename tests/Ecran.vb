@@ -66,6 +66,11 @@ Public Module Ecran
         porteur.BeginInvoke(action)
     End Sub
 
+    ''' <summary>Un clic sur un contrôle sans PerformClick (liste, image): son événement Click, sur le fil d'interface.</summary>
+    Public Sub Cliquer(controle As Control)
+        Executer(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {EventArgs.Empty}))
+    End Sub
+
     Public Function Attendre(condition As Func(Of Boolean), Optional secondes As Integer = 15) As Boolean
         Dim fin = DateTime.Now.AddSeconds(secondes)
         Do
