@@ -71,6 +71,38 @@ Public Module Ecran
         Executer(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {EventArgs.Empty}))
     End Sub
 
+    ''' <summary>Connexion par l'onglet compte des paramètres (mot de passe des comptes de départ: motdepasse).</summary>
+    Public Sub Connecter(compte As String)
+        OublierMessages()
+        Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
+        Assert.True(Attendre(Function() Fenetres.Form3.Visible))
+        Executer(Sub() Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2)
+        Executer(Sub()
+                     Fenetres.Form3.TextBox7.Text = compte
+                     Fenetres.Form3.TextBox8.Text = "motdepasse"
+                 End Sub)
+        Lancer(Sub() Fenetres.Form3.Button11.PerformClick())
+        Assert.True(Attendre(Function() Messages.Contains("Vous êtes bien connecter au compte: " & compte), 30), String.Join(" | ", Messages))
+        Executer(Sub() Fenetres.Form3.Close())
+    End Sub
+
+    ''' <summary>Form3.Button13; la déconnexion relance le lecteur après 30 s (Form1.Timer13, puis End): le test l'en empêche.</summary>
+    Public Sub Deconnecter(compte As String)
+        OublierMessages()
+        Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
+        Assert.True(Attendre(Function() Fenetres.Form3.Visible))
+        Executer(Sub() Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2)
+        Repondre(DialogResult.Yes)
+        Lancer(Sub() Fenetres.Form3.Button13.PerformClick())
+        Assert.True(Attendre(Function() Messages.Contains("Vous être bien déconnecter du compte: " & compte), 30), String.Join(" | ", Messages))
+        Executer(Sub()
+                     Fenetres.Form1.Timer13.Stop()
+                     Fenetres.Form1.MenuStrip1.Enabled = True
+                     Fenetres.Form3.Close()
+                 End Sub)
+        Assert.Equal("0", File.ReadAllLines(variable.comtpeco2)(0))
+    End Sub
+
     Public Function Attendre(condition As Func(Of Boolean), Optional secondes As Integer = 15) As Boolean
         Dim fin = DateTime.Now.AddSeconds(secondes)
         Do

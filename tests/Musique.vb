@@ -46,39 +46,6 @@ Public Class Musique
     End Sub
 
     ' alice (administratrice) se connecte par l'onglet compte des paramètres (Form3).
-    Private Sub Connecter()
-        ' le dossier pc/ que l'inscription crée (Form3.10.vb:175) manque à l'arbre de départ
-        Directory.CreateDirectory(Path.Combine(arbre, "Utilisateur/alice/pc"))
-        OublierMessages()
-        Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
-        Assert.True(Attendre(Function() Fenetres.Form3.Visible))
-        Executer(Sub() Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2)
-        Executer(Sub()
-                     Fenetres.Form3.TextBox7.Text = "alice"
-                     Fenetres.Form3.TextBox8.Text = "motdepasse"
-                 End Sub)
-        Lancer(Sub() Fenetres.Form3.Button11.PerformClick())
-        Assert.True(Attendre(Function() Messages.Contains("Vous êtes bien connecter au compte: alice"), 30), String.Join(" | ", Messages))
-        Executer(Sub() Fenetres.Form3.Close())
-    End Sub
-
-    ' Form3.Button13; la déconnexion relance le lecteur après 30 s (Form1.Timer13, puis End): le test l'en empêche.
-    Private Sub Deconnecter()
-        OublierMessages()
-        Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
-        Assert.True(Attendre(Function() Fenetres.Form3.Visible))
-        Executer(Sub() Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2)
-        Repondre(DialogResult.Yes)
-        Lancer(Sub() Fenetres.Form3.Button13.PerformClick())
-        Assert.True(Attendre(Function() Messages.Contains("Vous être bien déconnecter du compte: alice"), 30), String.Join(" | ", Messages))
-        Executer(Sub()
-                     Fenetres.Form1.Timer13.Stop()
-                     Fenetres.Form1.MenuStrip1.Enabled = True
-                     Fenetres.Form3.Close()
-                 End Sub)
-        Assert.Equal("0", File.ReadAllLines(variable.comtpeco2)(0))
-    End Sub
-
     <Fact>
     Public Sub Le_streaming_liste_les_genres_joue_met_en_pause_et_arrete()
         Dim f = Ouvrir()
@@ -176,7 +143,7 @@ Public Class Musique
         Dim source = Path.Combine(Path.GetTempPath(), "Nouvelle chanson.mp3")
         File.Copy(Path.Combine(arbre, "Musique/Autre", titre, titre & ".mp3"), source, True)
         Dim rap = Path.Combine(arbre, "Musique/Rap/Nouvelle chanson")
-        Connecter()
+        Connecter("alice")
         Dim copie = Sauver()
         Try
             Dim f = Ouvrir()
@@ -199,7 +166,7 @@ Public Class Musique
                 File.Delete(source)
             End Try
         Finally
-            Deconnecter()
+            Deconnecter("alice")
         End Try
     End Sub
 
@@ -207,7 +174,7 @@ Public Class Musique
     Public Sub L_administrateur_supprime_la_musique_et_previent_par_mail_celui_qui_l_a_publiee()
         Dim courrier = Path.Combine(serveur, "courrier")
         Dim reçus = Directory.GetFiles(courrier)
-        Connecter()
+        Connecter("alice")
         Dim copie = Sauver()
         Try
             Dim f = Ouvrir()
@@ -239,7 +206,7 @@ Public Class Musique
                 Restaurer(copie)
             End Try
         Finally
-            Deconnecter()
+            Deconnecter("alice")
         End Try
     End Sub
 End Class
