@@ -7,7 +7,12 @@ Imports System.IO
 ''' </summary>
 Module Programme
     Sub Main(arguments As String())
-        Dim chemin As String = Path.GetFullPath(Reflection.Assembly.GetEntryAssembly().Location.Replace("\", "/"))
+        Dim lieu As String = Reflection.Assembly.GetEntryAssembly().Location.Replace("\", "/")
+        ' Lancé par un chemin Windows (« C:\Program Files (x86)\... », ouvert grâce à MONO_IOMAP), Mono le met à la suite
+        ' du dossier courant: le chemin reprend à la racine après la lettre du lecteur
+        Dim lecteur As Integer = lieu.IndexOf(":/")
+        If lecteur > 0 Then lieu = lieu.Substring(lecteur + 1)
+        Dim chemin As String = Path.GetFullPath(lieu)
         Dim dossier As String = Path.GetDirectoryName(chemin)
         Dim nom As String = Path.GetFileName(chemin)
         File.AppendAllText(Path.Combine(dossier, "programmes lancés.txt"), nom & " " & String.Join(" ", arguments) & vbLf)
