@@ -125,6 +125,12 @@ Public Module Ecran
             If Not f.Visible Then Continue For
             If f.GetType().Name = "DialogForm" Then
                 Dim dialogue = f.GetType().GetField("owner", prive).GetValue(f)
+                ' Mono lit le dossier sur un autre fil: fermer avant la fin de la lecture fait tomber le processus
+                If TypeOf dialogue Is FileDialog Then
+                    Dim vfs = GetType(FileDialog).GetField("vfs", prive).GetValue(dialogue)
+                    Dim lecture = CType(vfs.GetType().GetField("worker", prive).GetValue(vfs), Thread)
+                    If lecture IsNot Nothing AndAlso lecture.IsAlive Then Continue For
+                End If
                 Dim chemin = Prochain(fichiersEnAttente)
                 If chemin Is Nothing Then
                     f.DialogResult = DialogResult.Cancel
