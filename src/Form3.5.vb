@@ -31,12 +31,16 @@ Partial Public Class Form3
         CheckBox1.Checked = False
 
         ' StreamWriter truncates the file. After a reset it holds 0, 1, 0, 0, which also turns
-        ' start-with-Windows off.
+        ' start-with-Windows off, then 0, 1, 5 for the lines the start adds to an older file
+        ' (confirmation, automatic marker and its time), which Form3, Form1 and Form8 read.
         Dim sw1 As New StreamWriter(settings1)
         sw1.WriteLine(file)
         sw1.WriteLine(repeat)
         sw1.WriteLine(droite)
         sw1.WriteLine(gauche)
+        sw1.WriteLine(0)
+        sw1.WriteLine(1)
+        sw1.WriteLine(5)
         sw1.Close()
         file = 0
         repeat = 0
@@ -48,10 +52,21 @@ Partial Public Class Form3
 
     ''' <summary>
     ''' Both lists are emptied on close, so whatever fills them must refill them on the next show.
+    ''' So are the lists Load and finiload fill; ComboBox3 keeps its first two items, Clair and
+    ''' Sombre.
     ''' </summary>
     Private Sub Form3_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ListBox1.Items.Clear()
         ListBox2.Items.Clear()
+        ComboBox5.Items.Clear()
+        ComboBox6.Items.Clear()
+        ComboBox9.Items.Clear()
+        ComboBox13.Items.Clear()
+        ComboBox15.Items.Clear()
+        ComboBox16.Items.Clear()
+        Do While ComboBox3.Items.Count > 2
+            ComboBox3.Items.RemoveAt(2)
+        Loop
     End Sub
 
     ''' <summary>
@@ -104,7 +119,7 @@ Partial Public Class Form3
         End If
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim sw As New StreamWriter(variable.Favoris1)
+        Dim sw As New StreamWriter(variable.Favoris2)
         ListBox1.Items.Clear()
         For Each line In ListBox1.Items
 
@@ -158,7 +173,7 @@ Partial Public Class Form3
             ' Example entry: "clip : 01/02/2024 : 14:05:00", using Today and TimeOfDay in the
             ' current culture's format.
             Form1.ListBox1.Items.Add(Form1.AxWindowsMediaPlayer1.currentMedia.name & " : " & Today & " : " & TimeOfDay)
-            For Each line In ListBox1.Items
+            For Each line In Form1.ListBox1.Items
 
                 sw.WriteLine(line)
 
@@ -176,7 +191,7 @@ Partial Public Class Form3
 
 
             Form1.ListBox1.Items.Add(Form1.AxWindowsMediaPlayer1.currentMedia.name & " : " & Today & " : " & TimeOfDay)
-            For Each line In ListBox1.Items
+            For Each line In Form1.ListBox1.Items
 
                 sw.WriteLine(line)
 
@@ -244,7 +259,7 @@ Partial Public Class Form3
 
             Form1.ListBox1.Items.Add(Form1.AxWindowsMediaPlayer1.currentMedia.name & " : " & Today & " : " & TimeOfDay)
 
-            For Each line In ListBox1.Items
+            For Each line In Form1.ListBox1.Items
 
                 sw.WriteLine(line)
 
@@ -262,7 +277,7 @@ Partial Public Class Form3
 
             Form1.ListBox1.Items.Add(Form1.AxWindowsMediaPlayer1.currentMedia.name & " : " & Today & " : " & TimeOfDay)
 
-            For Each line In ListBox1.Items
+            For Each line In Form1.ListBox1.Items
 
                 sw.WriteLine(line)
 
@@ -336,7 +351,7 @@ Partial Public Class Form3
 
     Private Sub ToutSupprimerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToutSupprimerToolStripMenuItem.Click
 
-        Dim sw As New StreamWriter(variable.Favoris1)
+        Dim sw As New StreamWriter(variable.Favoris2)
         ListBox1.Items.Remove(ListBox1.SelectedItem)
         For Each line In ListBox1.Items
             sw.WriteLine(line)

@@ -354,6 +354,8 @@ Partial Public Class Form3
         ' Button2 stays hidden when the marker folder holds no files.
         If ComboBox9.Items.Count = 0 Then
             Button2.Hide()
+        Else
+            Button2.Show()
         End If
         '___________________________________________________________________________________________________________
         'verification des radio dans les playlists radio
