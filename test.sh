@@ -12,8 +12,11 @@ cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* $sortie/
 cp src/bin/Debug/net48/{rememarage,rememarage.exe,widgets.exe,"widget restart",utilitaires,"SYNC lecteur média.exe",actionsysteme} $sortie/
 export MONO_IOMAP=all
 export XDG_CONFIG_HOME=$(mktemp -d)
+# Mono garde le dernier dossier des choix de fichier dans ~/.mono: un HOME à soi pour chaque passage.
+export HOME=$(mktemp -d)
+mkdir -p "$HOME/Desktop"
 export RESULTATS=$(mktemp --suffix=.xml)
-xvfb-run -a mono $sortie/xunit.console.exe $sortie/tests.dll -noshadow -noappdomain -xml $RESULTATS "$@"
+xvfb-run -a -s "-screen 0 1280x1024x24" mono $sortie/xunit.console.exe $sortie/tests.dll -noshadow -noappdomain -xml $RESULTATS "$@"
 /usr/bin/python3 - <<'PY'
 import xml.etree.ElementTree as ET, sys, os
 try:

@@ -76,17 +76,20 @@ Public Module Ecran
         OublierMessages()
         Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
         Assert.True(Attendre(Function() Fenetres.Form3.Visible))
-        Executer(Sub() Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2)
         Executer(Sub()
+                     Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2
                      Fenetres.Form3.TextBox7.Text = compte
                      Fenetres.Form3.TextBox8.Text = "motdepasse"
                  End Sub)
         Lancer(Sub() Fenetres.Form3.Button11.PerformClick())
         Assert.True(Attendre(Function() Messages.Contains("Vous êtes bien connecter au compte: " & compte), 30), String.Join(" | ", Messages))
-        Executer(Sub() Fenetres.Form3.Close())
+        FermerParametres()
     End Sub
 
-    ''' <summary>Form3.Button13; la déconnexion relance le lecteur après 30 s (Form1.Timer13, puis End): le test l'en empêche.</summary>
+    ''' <summary>
+    ''' Form3.Button13. La déconnexion relance le lecteur après 30 s (Form1.Timer13, puis End): le test l'en
+    ''' empêche et remet le menu comme au redémarrage.
+    ''' </summary>
     Public Sub Deconnecter(compte As String)
         OublierMessages()
         Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
@@ -98,9 +101,17 @@ Public Module Ecran
         Executer(Sub()
                      Fenetres.Form1.Timer13.Stop()
                      Fenetres.Form1.MenuStrip1.Enabled = True
-                     Fenetres.Form3.Close()
+                     Fenetres.Form1.DriveToolStripMenuItem.Visible = False
+                     Fenetres.Form1.TchatEnLigneToolStripMenuItem.Visible = False
                  End Sub)
+        FermerParametres()
         Assert.Equal("0", File.ReadAllLines(variable.comtpeco2)(0))
+    End Sub
+
+    ''' <summary>Form3 est modale: sous Mono, son ShowDialog finit un peu après Close; on l'attend avant de la rouvrir.</summary>
+    Public Sub FermerParametres()
+        Executer(Sub() Fenetres.Form3.Close())
+        Assert.True(Attendre(Function() Not Fenetres.Form3.Modal))
     End Sub
 
     Public Function Attendre(condition As Func(Of Boolean), Optional secondes As Integer = 15) As Boolean

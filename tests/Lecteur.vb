@@ -310,6 +310,7 @@ Public Class Lecteur
         Assert.True(Attendre(Function() Fenetres.Form94.Visible))
         Assert.Equal("20:00", Executer(Function() Fenetres.Form94.Label2.Text))
         Executer(Sub() Fenetres.Form94.Button1.PerformClick())
+        Assert.True(Attendre(Function() Not Fenetres.Form94.Modal))
         Assert.Equal(film, Executer(Function() F.AxWindowsMediaPlayer1.URL))
         Assert.InRange(Position(), 1200, 1202)
         Assert.False(File.Exists(marque))

@@ -23,46 +23,7 @@ Public Class Tchat
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Executer(Sub() If Fenetres.tchat.Visible Then Fenetres.tchat.Close())
-        If File.ReadAllLines(variable.compteco)(0) <> "0" Then Deconnecter()
-    End Sub
-
-    ' Form3.Button11, comme un utilisateur: nom et mot de passe dans l'onglet compte.
-    ' Le compte a son dossier pc, comme l'inscription le crée (l'arbre de départ n'en a pas).
-    Private Shared Sub Connecter(nom As String)
-        Directory.CreateDirectory(Serveur($"Utilisateur/{nom}/pc"))
-        Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
-        Assert.True(Attendre(Function() Fenetres.Form3.Visible))
-        Executer(Sub()
-                     Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2
-                     Fenetres.Form3.TextBox7.Text = nom
-                     Fenetres.Form3.TextBox8.Text = "motdepasse"
-                 End Sub)
-        Lancer(Sub() Fenetres.Form3.Button11.PerformClick())
-        Assert.True(Attendre(Function() Messages.Contains("Vous êtes bien connecter au compte: " & nom), 30), String.Join(" | ", Messages))
-        Fermer()
-    End Sub
-
-    ' Form3 est modale: on attend que son ShowDialog soit fini avant de la rouvrir.
-    Private Shared Sub Fermer()
-        Executer(Sub() Fenetres.Form3.Close())
-        Assert.True(Attendre(Function() Not Fenetres.Form3.Modal))
-    End Sub
-
-    ' Form3.Button13; la déconnexion relance le lecteur après 30 s (Form1.Timer13, puis End): le test l'en empêche.
-    Private Shared Sub Deconnecter()
-        Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
-        Assert.True(Attendre(Function() Fenetres.Form3.Visible))
-        Executer(Sub() Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2)
-        Repondre(DialogResult.Yes)
-        Lancer(Sub() Fenetres.Form3.Button13.PerformClick())
-        Assert.True(Attendre(Function() Messages.Any(Function(m) m.StartsWith("Vous être bien déconnecter du compte")), 30), String.Join(" | ", Messages))
-        Executer(Sub()
-                     Fenetres.Form1.Timer13.Stop()
-                     Fenetres.Form1.MenuStrip1.Enabled = True
-                     Fenetres.Form1.DriveToolStripMenuItem.Visible = False
-                     Fenetres.Form1.TchatEnLigneToolStripMenuItem.Visible = False
-                 End Sub)
-        Fermer()
+        If File.ReadAllLines(variable.compteco)(0) <> "0" Then Deconnecter(File.ReadAllLines(variable.compteco)(0))
     End Sub
 
     Private Shared Function Ouvrir() As lecteur_média.tchat
