@@ -109,7 +109,7 @@ Partial Public Class Drive
                 MsgBox("Le caractère: # est interdit", vbCritical)
             Else
                 OpenFileDialog1.FileName = file
-                Drive4.ShowDialog()
+                drive6.ShowDialog()
 
 
             End If

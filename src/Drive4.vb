@@ -46,18 +46,16 @@ Public Class Drive4
     End Sub
 
     Private Sub envoyerfr_UploadProgressChanged(sender As Object, e As UploadProgressChangedEventArgs) Handles envoyerfr.UploadProgressChanged
-        'la taille vient du fichier: le serveur FTP ne la donne pas toujours (TotalBytesToSend = -1)
-        Dim taille As Long = New FileInfo(Drive.OpenFileDialog1.FileName).Length
         Dim DLSize As String = func_RoundTaille(e.BytesSent)
-        Dim FileSize As String = func_RoundTaille(taille)
+        Dim FileSize As String = func_RoundTaille(e.TotalBytesToSend)
 
         Label9.Text = DLSize & " / " & FileSize
 
-        If taille > 0 Then
-            ProgressBar1.Value = CInt(Math.Min(100, CDbl(e.BytesSent) / CDbl(taille) * 100))
-        End If
-        Label1.Text = ProgressBar1.Value & "%"
+        Dim Pourcentage As Double = CDbl(e.BytesSent) / CDbl(e.TotalBytesToSend) * 100
+        ProgressBar1.Value = CInt(Pourcentage)
+
         Text = "Envoi: " & Path.GetFileName(Drive.OpenFileDialog1.FileName) & " " & DLSize & " / " & FileSize
+        Label1.Text = ProgressBar1.Value & "%"
     End Sub
 
     Private Sub envoyerfr_UploadFileCompleted(sender As Object, e As UploadFileCompletedEventArgs) Handles envoyerfr.UploadFileCompleted

@@ -78,14 +78,12 @@ Public Class Drive5
     End Sub
     Private Sub téléchargerfr2_UploadProgressChanged(sender As Object, e As UploadProgressChangedEventArgs) Handles téléchargerfr2.UploadProgressChanged
 
-        'la taille vient du fichier envoyé: le serveur FTP ne la donne pas toujours (TotalBytesToSend = -1)
-        Dim taille As Long = New IO.FileInfo(variable.compte + "(" & Drive.tcon & ")" & " " & Drive.ListBox1.SelectedItem).Length
         Dim DLSize As String = func_RoundTaille(e.BytesSent)
-        Dim FileSize As String = func_RoundTaille(taille)
+        Dim FileSize As String = func_RoundTaille(e.TotalBytesToSend)
 
         Label9.Text = DLSize & " / " & FileSize
 
-        Dim Pourcentage As Double = CDbl(e.BytesSent) / CDbl(taille) * 100
+        Dim Pourcentage As Double = CDbl(e.BytesSent) / CDbl(e.TotalBytesToSend) * 100
         ProgressBar1.Value = CInt(Pourcentage)
 
         Text = "Transférer a: " & Drive2.ComboBox1.SelectedItem & " " & Label1.Text & " " & DLSize & " / " & FileSize
