@@ -75,6 +75,11 @@ Public Module Ecran
         Return False
     End Function
 
+    ''' <summary>Clique, sur le fil d'interface, un contrôle sans PerformClick (image, étiquette).</summary>
+    Public Sub Cliquer(controle As Func(Of Control))
+        Executer(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle(), {EventArgs.Empty}))
+    End Sub
+
     ''' <summary>Les prochaines boîtes de message recevront ces réponses, dans l'ordre.</summary>
     Public Sub Repondre(ParamArray réponses As DialogResult())
         SyncLock réponsesEnAttente
@@ -125,6 +130,12 @@ Public Module Ecran
             If Not f.Visible Then Continue For
             If f.GetType().Name = "DialogForm" Then
                 Dim dialogue = f.GetType().GetField("owner", prive).GetValue(f)
+                ' Mono lit le dossier sur un autre fil: répondre avant qu'il ait fini fait planter le programme.
+                If TypeOf dialogue Is FileDialog Then
+                    Dim vfs = GetType(FileDialog).GetField("vfs", prive).GetValue(dialogue)
+                    Dim lecture = CType(vfs.GetType().GetField("worker", prive).GetValue(vfs), Thread)
+                    If lecture IsNot Nothing AndAlso lecture.IsAlive Then Continue For
+                End If
                 Dim chemin = Prochain(fichiersEnAttente)
                 If chemin Is Nothing Then
                     f.DialogResult = DialogResult.Cancel
