@@ -37,6 +37,9 @@ Public Module Ecran
             fil.Start()
             prêt.WaitOne()
         End SyncLock
+        ' Le choix de fichier de Mono revient au Bureau quand son dernier dossier (~/.mono/mwf_config) a
+        ' été effacé; sans Bureau, il ouvre une boîte d'erreur au milieu de la réponse et tout s'arrête.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         ' L'écran de bienvenue (Form77) a déjà été vu: « Ne plus afficher » (startpage à 22).
         Directory.CreateDirectory(variable.repertoire)
         File.WriteAllText(variable.startpage, "22" & vbCrLf)

@@ -24,6 +24,7 @@ Public Class Playlist
 
     ''' <summary>Revient au lecteur comme l'utilisateur (Quitter la playlist) et retire les playlists des tests.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
+        If compteAvant IsNot Nothing Then File.WriteAllText(variable.compteco, compteAvant)
         Executer(Sub()
                      ' une fenêtre restée ouverte par un test qui échoue (store, mise en ligne…)
                      For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).Reverse().ToList()
@@ -40,6 +41,17 @@ Public Class Playlist
         Next
     End Sub
 
+    ''' <summary>
+    ''' Ouvre le dossier des trois mp3 (Fichier > Ouvrir un dossier) et attend qu'il soit chargé: chaque
+    ''' musique ouverte entre dans l'historique de Form1 (la liste de Form12 peut déjà venir d'un autre test).
+    ''' </summary>
+    Private Sub OuvrirLeDossier()
+        Dim avant = Executer(Function() Fenetres.Form1.ListBox1.Items.Count)
+        RepondreFichier(musiques)
+        Lancer(Sub() Fenetres.Form12.OuvrirUnDosierToolStripMenuItem.PerformClick())
+        Assert.True(Attendre(Function() Fenetres.Form1.ListBox1.Items.Count = avant + 3))
+    End Sub
+
     Private Function Titre() As String
         Return Executer(Function() Fenetres.Form12.Text)
     End Function
@@ -54,9 +66,7 @@ Public Class Playlist
 
     <Fact>
     Public Sub Ouvrir_un_dossier_puis_musique_suivante_et_precedente()
-        RepondreFichier(musiques)
-        Lancer(Sub() Fenetres.Form12.OuvrirUnDosierToolStripMenuItem.PerformClick())
-        Assert.True(Attendre(Function() Fenetres.Form12.ListBox1.Items.Count = 3))
+        OuvrirLeDossier()
         Dim mp3s = Executer(Function() Fenetres.Form12.mp3s)
         Assert.Equal(mp3s(0), Executer(Function() Fenetres.Form12.AxWindowsMediaPlayer1.URL))
         Assert.True(Attendre(Function() Fenetres.Form12.AxWindowsMediaPlayer1.playState = WMPLib.WMPPlayState.wmppsPlaying))
@@ -94,9 +104,7 @@ Public Class Playlist
         Lancer(Sub() Fenetres.Form12.OuvrirUnePlaylistToolStripMenuItem.PerformClick())
         Assert.True(Attendre(Function() DernierMessage() = "Aucune playlist trouvez"))
         OublierMessages()
-        RepondreFichier(musiques)
-        Lancer(Sub() Fenetres.Form12.OuvrirUnDosierToolStripMenuItem.PerformClick())
-        Assert.True(Attendre(Function() Fenetres.Form12.ListBox1.Items.Count = 3))
+        OuvrirLeDossier()
         Lancer(Sub() Fenetres.Form12.AjjouterLaMusiqueEnCoursAUnePlalistToolStripMenuItem.PerformClick())
         Assert.True(Attendre(Function() DernierMessage() = "Aucune playlist trouvez"))
         Assert.False(Executer(Function() Fenetres.ajoutermusique.Visible))
@@ -105,9 +113,7 @@ Public Class Playlist
     <Fact>
     Public Sub Ajouter_la_musique_en_cours_a_une_playlist()
         CreerPlaylist("favoris", "deux")
-        RepondreFichier(musiques)
-        Lancer(Sub() Fenetres.Form12.OuvrirUnDosierToolStripMenuItem.PerformClick())
-        Assert.True(Attendre(Function() Fenetres.Form12.ListBox1.Items.Count = 3))
+        OuvrirLeDossier()
         Dim enCours = Executer(Function() Path.GetFileName(Fenetres.Form12.TextBox2.Text))
         Lancer(Sub() Fenetres.Form12.AjjouterLaMusiqueEnCoursAUnePlalistToolStripMenuItem.PerformClick())
         Assert.True(Attendre(Function() Fenetres.ajoutermusique.Visible))
@@ -202,10 +208,8 @@ Public Class Playlist
     End Sub
 
     <Fact>
-    Public Sub Options_aller_a_et_information_du_media()
-        RepondreFichier(musiques)
-        Lancer(Sub() Fenetres.Form12.OuvrirUnDosierToolStripMenuItem.PerformClick())
-        Assert.True(Attendre(Function() Fenetres.Form12.ListBox1.Items.Count = 3))
+    Public Sub Aller_a_une_position_et_information_du_media()
+        OuvrirLeDossier()
         ' aller à 0 h 10 min
         Lancer(Sub() Fenetres.Form12.AllerÀToolStripMenuItem.PerformClick())
         Assert.True(Attendre(Function() Fenetres.Form20.Visible))
@@ -221,7 +225,11 @@ Public Class Playlist
         Assert.True(Attendre(Function() Fenetres.Form69.Visible))
         Assert.Equal(Executer(Function() Fenetres.Form12.AxWindowsMediaPlayer1.currentMedia.name), Executer(Function() Fenetres.Form69.Label2.Text))
         Executer(Sub() Fenetres.Form69.Close())
-        ' options: volume 40, liste cachée; settings3 est remis comme avant
+    End Sub
+
+    <Fact>
+    Public Sub Les_options_s_enregistrent_et_s_appliquent()
+        ' volume 40, liste cachée; settings3 et le lecteur sont remis comme avant
         Dim avant = File.ReadAllLines(variable.settings3)
         Dim volume = Executer(Function() Fenetres.Form12.AxWindowsMediaPlayer1.settings.volume)
         Lancer(Sub() Fenetres.Form12.OuvrirLesOptionToolStripMenuItem.PerformClick())
@@ -281,8 +289,14 @@ Public Class Playlist
                              End Function))
     End Sub
 
-    ''' <summary>Connecté au compte alice (administratrice) comme la connexion de Form3 l'écrit: compteco.</summary>
+    Private compteAvant As String
+
+    ''' <summary>
+    ''' Connecté au compte alice (administratrice) comme la connexion de Form3 l'écrit: compteco. Dispose
+    ''' remet le fichier comme avant (la déconnexion du lecteur le redémarre).
+    ''' </summary>
     Private Sub Connecter()
+        compteAvant = File.ReadAllText(variable.compteco)
         File.WriteAllText(variable.compteco, "alice" & vbCrLf)
     End Sub
 
@@ -357,29 +371,25 @@ Public Class Playlist
     Public Sub Mettre_en_ligne_une_playlist()
         CreerPlaylist("route", "une", "deux")
         Connecter()
-        Try
-            OuvrirLeStore()
-            Lancer(Sub() Fenetres.playliststore.Button1.PerformClick())
-            Assert.True(Attendre(Function() Fenetres.Form192.Visible))
-            Lancer(Sub() Fenetres.Form192.ComboBox1.SelectedItem = "route")
-            Assert.True(Attendre(Function() Fenetres.Form191.Visible))
-            Assert.Equal("autre", Executer(Function() Fenetres.Form191.ComboBox1.SelectedItem))
-            Lancer(Sub() Fenetres.Form191.Button1.PerformClick())
-            Assert.True(Attendre(Function() DernierMessage() = "La playlist: route a bien été mis en ligne", 30))
-            Assert.True(Attendre(Function() Not Fenetres.Form191.Visible AndAlso Not Fenetres.Form192.Visible))
-            Dim dossier = arbre & "playlist/autre/route/"
-            Assert.Equal("alice", File.ReadAllLines(dossier & "info.txt")(0))
-            Assert.Equal({"deux.mp3", "une.mp3"}, File.ReadAllLines(dossier & "musique.txt").OrderBy(Function(n) n))
-            Assert.True(File.Exists(dossier & "info2.txt"))
-            Using archive = ZipFile.OpenRead(dossier & "route.zip")
-                Assert.Equal({"deux.mp3", "nom.txt", "une.mp3"}, archive.Entries.Select(Function(e) e.Name).OrderBy(Function(n) n))
-            End Using
-            ' la playlist est dans « vos playlist en ligne »
-            Assert.True(Attendre(Function() Fenetres.playliststore.ListBox8.Items.Contains("route - catégorie - autre")))
-            Executer(Sub() Fenetres.playliststore.Close())
-        Finally
-            File.WriteAllText(variable.compteco, "0" & vbCrLf)
-        End Try
+        OuvrirLeStore()
+        Lancer(Sub() Fenetres.playliststore.Button1.PerformClick())
+        Assert.True(Attendre(Function() Fenetres.Form192.Visible))
+        Lancer(Sub() Fenetres.Form192.ComboBox1.SelectedItem = "route")
+        Assert.True(Attendre(Function() Fenetres.Form191.Visible))
+        Assert.Equal("autre", Executer(Function() Fenetres.Form191.ComboBox1.SelectedItem))
+        Lancer(Sub() Fenetres.Form191.Button1.PerformClick())
+        Assert.True(Attendre(Function() DernierMessage() = "La playlist: route a bien été mis en ligne", 30))
+        Assert.True(Attendre(Function() Not Fenetres.Form191.Visible AndAlso Not Fenetres.Form192.Visible))
+        Dim dossier = arbre & "playlist/autre/route/"
+        Assert.Equal("alice", File.ReadAllLines(dossier & "info.txt")(0))
+        Assert.Equal({"deux.mp3", "une.mp3"}, File.ReadAllLines(dossier & "musique.txt").OrderBy(Function(n) n))
+        Assert.True(File.Exists(dossier & "info2.txt"))
+        Using archive = ZipFile.OpenRead(dossier & "route.zip")
+            Assert.Equal({"deux.mp3", "nom.txt", "une.mp3"}, archive.Entries.Select(Function(e) e.Name).OrderBy(Function(n) n))
+        End Using
+        ' la playlist est dans « vos playlist en ligne »
+        Assert.True(Attendre(Function() Fenetres.playliststore.ListBox8.Items.Contains("route - catégorie - autre")))
+        Executer(Sub() Fenetres.playliststore.Close())
     End Sub
 
     <Fact>
@@ -387,31 +397,27 @@ Public Class Playlist
         PublierSurLeServeur("jazz", "nuit", "bob")
         PublierSurLeServeur("rap", "matin", "alice")
         Connecter()
-        Try
-            OuvrirLeStore()
-            Assert.True(Attendre(Function() Fenetres.playliststore.ListBox8.Items.Contains("matin - catégorie - rap")))
-            Repondre(DialogResult.Yes)
-            Executer(Sub()
-                         Fenetres.playliststore.ListBox8.SelectedItem = "matin - catégorie - rap"
-                         Fenetres.playliststore.SupprimerLaPlaylisteSelectionnezDuStoreToolStripMenuItem.PerformClick()
-                     End Sub)
-            Assert.True(Attendre(Function() DernierMessage() = "La playlist: matin a bien été supprimer du store"))
-            Assert.False(Directory.Exists(arbre & "playlist/rap/matin"))
-            Assert.False(Directory.Exists(arbre & "Utilisateur/alice/playlist/matin - catégorie - rap"))
-            ListesAJour()
-            ' alice est administratrice: elle supprime la playlist de bob
-            Repondre(DialogResult.Yes)
-            Executer(Sub()
-                         Assert.True(Fenetres.playliststore.SupprimerLaPlaylistSelectionnezToolStripMenuItem2.Available)
-                         Fenetres.playliststore.ListBox3.SelectedItem = "nuit"
-                         Fenetres.playliststore.SupprimerLaPlaylistSelectionnezToolStripMenuItem2.PerformClick()
-                     End Sub)
-            Assert.True(Attendre(Function() DernierMessage() = "La playlist: nuit a bien été supprimer du store"))
-            Assert.False(Directory.Exists(arbre & "playlist/jazz/nuit"))
-            Assert.False(Directory.Exists(arbre & "Utilisateur/bob/playlist/nuit - catégorie - jazz"))
-            Executer(Sub() Fenetres.playliststore.Close())
-        Finally
-            File.WriteAllText(variable.compteco, "0" & vbCrLf)
-        End Try
+        OuvrirLeStore()
+        Assert.True(Attendre(Function() Fenetres.playliststore.ListBox8.Items.Contains("matin - catégorie - rap")))
+        Repondre(DialogResult.Yes)
+        Executer(Sub()
+                     Fenetres.playliststore.ListBox8.SelectedItem = "matin - catégorie - rap"
+                     Fenetres.playliststore.SupprimerLaPlaylisteSelectionnezDuStoreToolStripMenuItem.PerformClick()
+                 End Sub)
+        Assert.True(Attendre(Function() DernierMessage() = "La playlist: matin a bien été supprimer du store"))
+        Assert.False(Directory.Exists(arbre & "playlist/rap/matin"))
+        Assert.False(Directory.Exists(arbre & "Utilisateur/alice/playlist/matin - catégorie - rap"))
+        ListesAJour()
+        ' alice est administratrice: elle supprime la playlist de bob
+        Repondre(DialogResult.Yes)
+        Executer(Sub()
+                     Assert.True(Fenetres.playliststore.SupprimerLaPlaylistSelectionnezToolStripMenuItem2.Available)
+                     Fenetres.playliststore.ListBox3.SelectedItem = "nuit"
+                     Fenetres.playliststore.SupprimerLaPlaylistSelectionnezToolStripMenuItem2.PerformClick()
+                 End Sub)
+        Assert.True(Attendre(Function() DernierMessage() = "La playlist: nuit a bien été supprimer du store"))
+        Assert.False(Directory.Exists(arbre & "playlist/jazz/nuit"))
+        Assert.False(Directory.Exists(arbre & "Utilisateur/bob/playlist/nuit - catégorie - jazz"))
+        Executer(Sub() Fenetres.playliststore.Close())
     End Sub
 End Class
