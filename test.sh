@@ -2,6 +2,7 @@
 # Prépare tout (preparer.sh), puis lance les tests sous Mono et Xvfb; finit par « N passed, N failed ».
 set -u
 cd "$(dirname "$0")"
+export LECTEUR_SERVEUR=${LECTEUR_SERVEUR:-/tmp/lecteur-serveur}
 bash ./preparer.sh || exit 1
 dotnet build tests/tests.vbproj -nologo -v q || exit 1
 # Le lanceur d'xunit tourne depuis le dossier des tests, qui devient le dossier du programme
@@ -11,8 +12,11 @@ cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* $sortie/
 cp src/bin/Debug/net48/{rememarage,rememarage.exe,widgets.exe,"widget restart",utilitaires,"SYNC lecteur média.exe",actionsysteme} $sortie/
 export MONO_IOMAP=all
 export XDG_CONFIG_HOME=$(mktemp -d)
+# Mono garde le dernier dossier des choix de fichier dans ~/.mono: un HOME à soi pour chaque passage.
+export HOME=$(mktemp -d)
+mkdir -p "$HOME/Desktop"
 export RESULTATS=$(mktemp --suffix=.xml)
-xvfb-run -a mono $sortie/xunit.console.exe $sortie/tests.dll -noshadow -noappdomain -xml $RESULTATS "$@"
+xvfb-run -a -s "-screen 0 1280x1024x24" mono $sortie/xunit.console.exe $sortie/tests.dll -noshadow -noappdomain -xml $RESULTATS "$@"
 /usr/bin/python3 - <<'PY'
 import xml.etree.ElementTree as ET, sys, os
 try:

@@ -37,9 +37,6 @@ Public Module Ecran
             fil.Start()
             prêt.WaitOne()
         End SyncLock
-        ' Le choix de fichier de Mono revient au Bureau quand son dernier dossier (~/.mono/mwf_config) a
-        ' été effacé; sans Bureau, il ouvre une boîte d'erreur au milieu de la réponse et tout s'arrête.
-        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         ' L'écran de bienvenue (Form77) a déjà été vu: « Ne plus afficher » (startpage à 22).
         Directory.CreateDirectory(variable.repertoire)
         File.WriteAllText(variable.startpage, "22" & vbCrLf)
@@ -69,6 +66,54 @@ Public Module Ecran
         porteur.BeginInvoke(action)
     End Sub
 
+    ''' <summary>Un clic sur un contrôle sans PerformClick (liste, image): son événement Click, sur le fil d'interface.</summary>
+    Public Sub Cliquer(controle As Control)
+        Executer(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {EventArgs.Empty}))
+    End Sub
+
+    ''' <summary>Connexion par l'onglet compte des paramètres (mot de passe des comptes de départ: motdepasse).</summary>
+    Public Sub Connecter(compte As String)
+        OublierMessages()
+        Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
+        Assert.True(Attendre(Function() Fenetres.Form3.Visible))
+        Executer(Sub()
+                     Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2
+                     Fenetres.Form3.TextBox7.Text = compte
+                     Fenetres.Form3.TextBox8.Text = "motdepasse"
+                 End Sub)
+        Lancer(Sub() Fenetres.Form3.Button11.PerformClick())
+        Assert.True(Attendre(Function() Messages.Contains("Vous êtes bien connecter au compte: " & compte), 30), String.Join(" | ", Messages))
+        FermerParametres()
+    End Sub
+
+    ''' <summary>
+    ''' Form3.Button13. La déconnexion relance le lecteur après 30 s (Form1.Timer13, puis End): le test l'en
+    ''' empêche et remet le menu comme au redémarrage.
+    ''' </summary>
+    Public Sub Deconnecter(compte As String)
+        OublierMessages()
+        Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
+        Assert.True(Attendre(Function() Fenetres.Form3.Visible))
+        Executer(Sub() Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2)
+        Repondre(DialogResult.Yes)
+        Lancer(Sub() Fenetres.Form3.Button13.PerformClick())
+        Assert.True(Attendre(Function() Messages.Contains("Vous être bien déconnecter du compte: " & compte), 30), String.Join(" | ", Messages))
+        Executer(Sub()
+                     Fenetres.Form1.Timer13.Stop()
+                     Fenetres.Form1.MenuStrip1.Enabled = True
+                     Fenetres.Form1.DriveToolStripMenuItem.Visible = False
+                     Fenetres.Form1.TchatEnLigneToolStripMenuItem.Visible = False
+                 End Sub)
+        FermerParametres()
+        Assert.Equal("0", File.ReadAllLines(variable.comtpeco2)(0))
+    End Sub
+
+    ''' <summary>Form3 est modale: sous Mono, son ShowDialog finit un peu après Close; on l'attend avant de la rouvrir.</summary>
+    Public Sub FermerParametres()
+        Executer(Sub() Fenetres.Form3.Close())
+        Assert.True(Attendre(Function() Not Fenetres.Form3.Modal))
+    End Sub
+
     Public Function Attendre(condition As Func(Of Boolean), Optional secondes As Integer = 15) As Boolean
         Dim fin = DateTime.Now.AddSeconds(secondes)
         Do
@@ -77,11 +122,6 @@ Public Module Ecran
         Loop While DateTime.Now < fin
         Return False
     End Function
-
-    ''' <summary>Clique, sur le fil d'interface, un contrôle sans PerformClick (image, étiquette).</summary>
-    Public Sub Cliquer(controle As Func(Of Control))
-        Executer(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle(), {EventArgs.Empty}))
-    End Sub
 
     ''' <summary>Les prochaines boîtes de message recevront ces réponses, dans l'ordre.</summary>
     Public Sub Repondre(ParamArray réponses As DialogResult())
@@ -133,7 +173,7 @@ Public Module Ecran
             If Not f.Visible Then Continue For
             If f.GetType().Name = "DialogForm" Then
                 Dim dialogue = f.GetType().GetField("owner", prive).GetValue(f)
-                ' Mono lit le dossier sur un autre fil: répondre avant qu'il ait fini fait planter le programme.
+                ' Mono lit le dossier sur un autre fil: fermer avant la fin de la lecture fait tomber le processus
                 If TypeOf dialogue Is FileDialog Then
                     Dim vfs = GetType(FileDialog).GetField("vfs", prive).GetValue(dialogue)
                     Dim lecture = CType(vfs.GetType().GetField("worker", prive).GetValue(vfs), Thread)

@@ -24,14 +24,16 @@ Public Class Playlist
 
     ''' <summary>Revient au lecteur comme l'utilisateur (Quitter la playlist) et retire les playlists des tests.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        If compteAvant IsNot Nothing Then File.WriteAllText(variable.compteco, compteAvant)
+        ' une fenêtre restée ouverte par un test qui échoue (store, mise en ligne…)
         Executer(Sub()
-                     ' une fenêtre restée ouverte par un test qui échoue (store, mise en ligne…)
                      For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).Reverse().ToList()
                          f.Close()
                      Next
-                     Fenetres.Form12.QuitterLaPlaylistToolStripMenuItem.PerformClick()
                  End Sub)
+        ' sous Mono, ShowDialog finit un peu après Close: le test suivant pourra rouvrir la fenêtre
+        Assert.True(Attendre(Function() Not Application.OpenForms.Cast(Of Form).Any(Function(x) x.Modal)))
+        If connecté Then Deconnecter("alice")
+        Executer(Sub() Fenetres.Form12.QuitterLaPlaylistToolStripMenuItem.PerformClick())
         ' les playlists locales et celles du store (catégories et dossiers des comptes)
         Dim dossiers = Directory.GetDirectories(variable.dosplaylist).ToList()
         dossiers.AddRange(Directory.GetDirectories(arbre & "playlist").SelectMany(Function(c) Directory.GetDirectories(c)))
@@ -70,17 +72,17 @@ Public Class Playlist
         Dim mp3s = Executer(Function() Fenetres.Form12.mp3s)
         Assert.Equal(mp3s(0), Executer(Function() Fenetres.Form12.AxWindowsMediaPlayer1.URL))
         Assert.True(Attendre(Function() Fenetres.Form12.AxWindowsMediaPlayer1.playState = WMPLib.WMPPlayState.wmppsPlaying))
-        Cliquer(Function() Fenetres.Form12.PictureBox8)
+        Cliquer(Executer(Function() Fenetres.Form12.PictureBox8))
         Assert.Equal(mp3s(1), Executer(Function() Fenetres.Form12.TextBox2.Text))
         Assert.Equal(1, Executer(Function() Fenetres.Form12.ListBox1.SelectedIndex))
         Assert.Equal("Playlist: " & Path.GetFileNameWithoutExtension(mp3s(1)), Titre())
         ' avant la première musique, on revient à la dernière
-        Cliquer(Function() Fenetres.Form12.PictureBox7)
-        Cliquer(Function() Fenetres.Form12.PictureBox7)
+        Cliquer(Executer(Function() Fenetres.Form12.PictureBox7))
+        Cliquer(Executer(Function() Fenetres.Form12.PictureBox7))
         Assert.Equal(mp3s(2), Executer(Function() Fenetres.Form12.AxWindowsMediaPlayer1.URL))
         Assert.Equal(2, Executer(Function() Fenetres.Form12.ListBox1.SelectedIndex))
         ' après la dernière, la première
-        Cliquer(Function() Fenetres.Form12.PictureBox8)
+        Cliquer(Executer(Function() Fenetres.Form12.PictureBox8))
         Assert.Equal(mp3s(0), Executer(Function() Fenetres.Form12.AxWindowsMediaPlayer1.URL))
     End Sub
 
@@ -289,15 +291,12 @@ Public Class Playlist
                              End Function))
     End Sub
 
-    Private compteAvant As String
+    ' connecté à alice (administratrice) par les paramètres, comme l'utilisateur; Dispose déconnecte
+    Private connecté As Boolean
 
-    ''' <summary>
-    ''' Connecté au compte alice (administratrice) comme la connexion de Form3 l'écrit: compteco. Dispose
-    ''' remet le fichier comme avant (la déconnexion du lecteur le redémarre).
-    ''' </summary>
-    Private Sub Connecter()
-        compteAvant = File.ReadAllText(variable.compteco)
-        File.WriteAllText(variable.compteco, "alice" & vbCrLf)
+    Private Sub ConnecterAlice()
+        Connecter("alice")
+        connecté = True
     End Sub
 
     <Fact>
@@ -370,7 +369,7 @@ Public Class Playlist
     <Fact>
     Public Sub Mettre_en_ligne_une_playlist()
         CreerPlaylist("route", "une", "deux")
-        Connecter()
+        ConnecterAlice()
         OuvrirLeStore()
         Lancer(Sub() Fenetres.playliststore.Button1.PerformClick())
         Assert.True(Attendre(Function() Fenetres.Form192.Visible))
@@ -396,7 +395,7 @@ Public Class Playlist
     Public Sub Supprimer_du_store_sa_playlist_et_en_administrateur()
         PublierSurLeServeur("jazz", "nuit", "bob")
         PublierSurLeServeur("rap", "matin", "alice")
-        Connecter()
+        ConnecterAlice()
         OuvrirLeStore()
         Assert.True(Attendre(Function() Fenetres.playliststore.ListBox8.Items.Contains("matin - catégorie - rap")))
         Repondre(DialogResult.Yes)

@@ -21,7 +21,7 @@ cp -a "$ici/arbre" "$travail/arbre"
 cd "$travail/arbre"
 mkdir -p message Musique/Rap Musique/Classique Musique/Pop Musique/Youtube Musique/Jazz "Musique/Libre de droit" \
   playlist/autre playlist/classique playlist/jazz playlist/rap playlist/youtube "playlist/libre de droit" \
-  Utilisateur/alice/driveattfile Utilisateur/alice/playlist Utilisateur/bob/driveattfile Utilisateur/bob/playlist
+  Utilisateur/alice/driveattfile Utilisateur/alice/playlist Utilisateur/alice/pc Utilisateur/bob/driveattfile Utilisateur/bob/playlist Utilisateur/bob/pc
 cd - > /dev/null
 programme="$ici/../programmes/bin/Debug/net48/programme.exe"
 [ -f "$programme" ] && cp "$programme" "$travail/arbre/app/lecteur média update.exe"
