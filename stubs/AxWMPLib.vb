@@ -2,7 +2,7 @@
 ' C'est un simple moteur d'état : il ne décode rien et ne joue aucun son, mais il garde l'état que les
 ' appels lui donnent (média, état de lecture, position, volume) et lève les événements dans l'ordre
 ' d'un vrai lecteur, sur le fil de l'interface : lecture (3), pause (2), arrêt (1), fin du média (8).
-' La position avance pendant la lecture ; la durée n'est lue que dans l'en-tête des fichiers .wav
+' La position avance pendant la lecture ; la durée n'est lue que dans l'en-tête des fichiers WAV
 ' (0 pour les autres médias et les flux, qui ne finissent donc jamais seuls).
 Imports System.ComponentModel
 Imports System.IO
@@ -166,11 +166,11 @@ Namespace AxWMPLib
             RaiseEvent KeyDownEvent(Me, New _WMPOCXEvents_KeyDownEvent(CShort(e.KeyCode), CShort(maj)))
         End Sub
 
-        ' Durée d'un fichier .wav : taille du bloc "data" divisée par les octets par seconde de l'en-tête
+        ' Durée d'un fichier WAV (quel que soit son nom) : taille du bloc "data" divisée par les octets par seconde de l'en-tête
         Private Shared Function DuréeWav(ByVal fichier As String) As Double
-            If Not fichier.ToLower.EndsWith(".wav") Then Return 0
             Using lecteur As New BinaryReader(File.OpenRead(fichier))
-                lecteur.ReadBytes(12)
+                If lecteur.BaseStream.Length < 12 OrElse New String(lecteur.ReadChars(4)) <> "RIFF" Then Return 0
+                lecteur.ReadBytes(8)
                 Dim octetsParSeconde As Integer = 0
                 While lecteur.BaseStream.Position + 8 <= lecteur.BaseStream.Length
                     Dim bloc As String = New String(lecteur.ReadChars(4))
