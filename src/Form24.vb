@@ -13,7 +13,7 @@ Public Class Form24
             Button1.Text = "Afficher l'historique"
         End If
         Dim lines2 As String() = IO.File.ReadAllLines(théme)
-        If lines2(0) = 2 Then
+        If lines2(0) = 3 Then
             Me.BackColor = System.Drawing.Color.FromArgb(Form1.colorbackA, Form1.colorbackR, Form1.colorbackG, Form1.colorbackB)
             Me.TextBox1.BackColor = System.Drawing.Color.FromArgb(Form1.colorbackA, Form1.colorbackR, Form1.colorbackG, Form1.colorbackB)
             Me.Button1.BackColor = System.Drawing.Color.FromArgb(Form1.colorbackA, Form1.colorbackR, Form1.colorbackG, Form1.colorbackB)

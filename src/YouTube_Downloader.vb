@@ -195,12 +195,12 @@ Public Class YouTube_Downloader
             Dim youTube As VideoLibrary.YouTube = VideoLibrary.YouTube.Default
             Dim video As VideoLibrary.YouTubeVideo = youTube.GetVideo(link)
             Dim fileName As String = System.IO.Path.GetFileName(video.FullName)
-            If System.IO.File.Exists(compte & "\" & fileName) = True Then
-                MsgBox("Le ficher: " & compte & "\" & fileName & " existe déjà", MsgBoxStyle.Exclamation)
+            If System.IO.File.Exists(compte & fileName) = True Then
+                MsgBox("Le ficher: " & compte & fileName & " existe déjà", MsgBoxStyle.Exclamation)
                 Exit Sub
             Else
                 Text = "Téléchargement de: " & video.FullName
-                System.IO.File.WriteAllBytes(compte & "\" & fileName, video.GetBytes())
+                System.IO.File.WriteAllBytes(compte & fileName, video.GetBytes())
                 Text = "Importation de: " & video.FullName
                 My.Computer.Network.UploadFile(compte & fileName, ipserver & "/utilisateur/" & Lines(0) & "/Dirve/" & fileName)
                 System.IO.File.Delete(compte & fileName)
