@@ -22,9 +22,11 @@ Partial Class Form162
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.Label3 = New System.Windows.Forms.Label()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'Label1
@@ -53,6 +55,10 @@ Partial Class Form162
         Me.Label3.TabIndex = 2
         Me.Label3.Text = "0 %"
         '
+        'Timer1
+        '
+        Me.Timer1.Interval = 1
+        '
         'Form162
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -77,4 +83,5 @@ Partial Class Form162
     Friend WithEvents Label1 As Label
     Friend WithEvents ProgressBar1 As ProgressBar
     Friend WithEvents Label3 As Label
+    Friend WithEvents Timer1 As Timer
 End Class

@@ -6,7 +6,8 @@ Imports System.Net
 ''' Téléchargement de la mise à jour quand elle s'installe toute seule (testdev2 = 1): le chemin de Form72
 ''' sans ses boutons, avec le paquet de développement quand form162misdev vaut 1. Pendant le
 ''' téléchargement misdlno vaut 1 (les fenêtres du lecteur ne se ferment pas). À la fin l'installateur est
-''' téléchargé lui aussi, puis Form1.NotifyIcon3 propose de l'installer, maintenant ou à la fermeture.
+''' téléchargé lui aussi, lancé, et le lecteur se termine comme avec Form72; sauf si l'installation a été
+''' remise à la fermeture du lecteur par Form1.NotifyIcon3 (misdlok = 1).
 ''' </summary>
 Public Class Form162
     Private misa As Integer = 0
@@ -84,15 +85,53 @@ Public Class Form162
             echec()
             Exit Sub
         End Try
-
         misa = 0
         misdlno = 0
-        'NotifyIcon3 (Form1) demande s'il faut installer maintenant ou à la fermeture du lecteur
-        Form1.NotifyIcon3.Visible = True
-        Form1.NotifyIcon3.BalloonTipTitle = "Mise à jour"
-        Form1.NotifyIcon3.BalloonTipText = "Téléchargement terminé: cliquer sur l'icône pour installer la mise à jour"
-        Form1.NotifyIcon3.ShowBalloonTip(0)
-        Me.Close()
+
+        'remise à la fermeture du lecteur par NotifyIcon3 (Form1): fermature lancera l'installateur
+        If misdlok = 1 Then
+            Me.Close()
+            Exit Sub
+        End If
+
+        'comme Form72: l'installateur remplace le lecteur, qui se termine
+        Dim newMyFile As New System.IO.StreamWriter(misajours & "appli.txt")
+        newMyFile.WriteLine(My.Application.Info.DirectoryPath)
+        newMyFile.Close()
+
+        Dim newMyFile5 As New System.IO.StreamWriter(lançer)
+        newMyFile5.WriteLine(0)
+        newMyFile5.Close()
+
+        Form1.NotifyIcon1.Visible = False
+        Form1.NotifyIcon3.Visible = False
+
+        Dim telecharger() As String
+        telecharger = System.IO.File.ReadAllLines(dosparamètres & "\widgets\lançer.txt")
+        If telecharger(0) = 1 Then
+            Form72.killProcess("widgets.exe")
+        End If
+
+        Dim newMyFile7 As New System.IO.StreamWriter(dosparamètres & "\widgets\lançer.txt")
+        newMyFile7.WriteLine(0)
+        newMyFile7.Close()
+
+        Try
+            Process.Start(misajours & "lecteur média update.exe")
+            End
+        Catch ex As Exception
+            Timer1.Start()
+        End Try
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Stop()
+        Try
+            Process.Start(misajours & "lecteur média update.exe")
+            End
+        Catch ex As Exception
+            Timer1.Start()
+        End Try
     End Sub
 
     ''' <summary>
