@@ -14,6 +14,8 @@ Public Module Ecran
     Private ReadOnly fichiersEnAttente As New Queue(Of String)
     Private ReadOnly textesEnAttente As New Queue(Of String)
     Public ReadOnly Messages As New List(Of String)
+    Private dialogueOuvert As Form
+    Private attente As Integer
 
     ''' <summary>
     ''' Démarre le lecteur une seule fois: Form4, puis Form11 qui ouvre Form1.
@@ -84,6 +86,8 @@ Public Module Ecran
         Lancer(Sub() Fenetres.Form3.Button11.PerformClick())
         Assert.True(Attendre(Function() Messages.Contains("Vous êtes bien connecter au compte: " & compte), 30), String.Join(" | ", Messages))
         Executer(Sub() Fenetres.Form3.Close())
+        ' la boucle modale de Form3 doit finir avant sa prochaine ouverture (sinon: déjà affichée en modal)
+        Assert.True(Attendre(Function() Not Fenetres.Form3.Modal))
     End Sub
 
     ''' <summary>Form3.Button13; la déconnexion relance le lecteur après 30 s (Form1.Timer13, puis End): le test l'en empêche.</summary>
@@ -100,6 +104,7 @@ Public Module Ecran
                      Fenetres.Form1.MenuStrip1.Enabled = True
                      Fenetres.Form3.Close()
                  End Sub)
+        Assert.True(Attendre(Function() Not Fenetres.Form3.Modal))
         Assert.Equal("0", File.ReadAllLines(variable.comtpeco2)(0))
     End Sub
 
@@ -161,6 +166,12 @@ Public Module Ecran
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible Then Continue For
             If f.GetType().Name = "DialogForm" Then
+                ' Mono liste le dossier du dialogue sur un autre fil, qui fait tomber le processus s'il finit après la
+                ' fermeture (poignée détruite): le dialogue reste ouvert une demi-seconde.
+                attente = If(f Is dialogueOuvert, attente + 1, 0)
+                dialogueOuvert = f
+                If attente < 10 Then Continue For
+                dialogueOuvert = Nothing
                 Dim dialogue = f.GetType().GetField("owner", prive).GetValue(f)
                 Dim chemin = Prochain(fichiersEnAttente)
                 If chemin Is Nothing Then

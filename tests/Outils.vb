@@ -311,6 +311,7 @@ Public Class Outils
             Assert.Contains("Message de: " & variable.nomprofils & " (lecteur média version " & variable.vr2 & ")" & vbCrLf & vbCrLf & "Bonjour, une question.", mail)
         Finally
             Executer(Sub() Fenetres.Form6.Close())
+            Assert.True(Attendre(Function() Not Fenetres.Form6.Modal))
         End Try
     End Sub
 
