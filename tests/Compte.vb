@@ -24,8 +24,7 @@ Public Class Compte
 
     Private Sub Fermer()
         Calme()
-        Executer(Sub() Fenetres.Form3.Close())
-        Assert.True(Attendre(Function() Not Fenetres.Form3.Visible))
+        FermerParametres()
     End Sub
 
     Private Sub Remplir(nom As String, passe As String, mail As String, conditions As Boolean)
@@ -62,6 +61,7 @@ Public Class Compte
 
     <Fact>
     Public Sub L_inscription_refuse_les_conditions_non_acceptees_et_un_nom_pris()
+        Dim mail = File.ReadAllText(utilisateurs & "bob/mail.txt")
         OuvrirCompte()
         Executer(Sub() Fenetres.Form3.Button12.PerformClick())
         Remplir("bob", "secret", "bob@exemple.fr", False)
@@ -70,7 +70,7 @@ Public Class Compte
         Remplir("bob", "secret", "bob@exemple.fr", True)
         Executer(Sub() Fenetres.Form3.Button6.PerformClick())
         Assert.True(Attendre(Function() DernierMessage() = "Le nom: bob est déjà utiliser", 30), DernierMessage())
-        Assert.False(Directory.Exists(utilisateurs & "bob/pc"))
+        Assert.Equal(mail, File.ReadAllText(utilisateurs & "bob/mail.txt"))
         ' retour à la connexion
         Executer(Sub() Fenetres.Form3.Button12.PerformClick())
         Remplir("", "", "", False)
@@ -81,40 +81,21 @@ Public Class Compte
     Public Sub Se_connecter_puis_se_deconnecter()
         NouveauCompte("denis")
         Dim pc = utilisateurs & "denis/pc/" & My.Computer.Name
-        OuvrirCompte()
-        Executer(Sub()
-                     Fenetres.Form3.TextBox7.Text = "denis"
-                     Fenetres.Form3.TextBox8.Text = "motdepasse"
-                 End Sub)
-        Lancer(Sub() Fenetres.Form3.Button11.PerformClick())
-        Assert.True(Attendre(Function() DernierMessage() = "Vous êtes bien connecter au compte: denis", 30), DernierMessage())
+        Connecter("denis")
         Assert.Equal("denis", File.ReadAllLines(variable.compteco)(0))
         Assert.Equal("1", File.ReadAllLines(variable.comtpeco2)(0))
         Assert.True(File.Exists(pc & "/info.txt"))
         Assert.Equal(0, New FileInfo(utilisateurs & "denis/co.zip").Length)
         Assert.True(Executer(Function() Fenetres.Form1.DriveToolStripMenuItem.Available))
         ' rouvertes, les options montrent le compte connecté
-        Fermer()
         OuvrirCompte()
         Assert.True(Executer(Function() Fenetres.Form3.Panel2.Visible And Not Fenetres.Form3.Panel1.Visible))
         Assert.Equal("denis", Executer(Function() Fenetres.Form3.Label21.Text))
 
-        Repondre(DialogResult.Yes)
-        Executer(Sub() Fenetres.Form3.Button13.PerformClick())
-        Assert.Equal("Vous être bien déconnecter du compte: denis", DernierMessage())
-        Assert.Equal("0", File.ReadAllLines(variable.compteco)(0))
-        Assert.Equal("0", File.ReadAllLines(variable.comtpeco2)(0))
-        Assert.False(Directory.Exists(pc))
-        Assert.True(Executer(Function() Fenetres.Form3.Panel1.Visible And Fenetres.Form3.TextBox7.Visible))
-        ' la déconnexion redémarre le lecteur dans 30 secondes (Form1.Timer13, End): le test l'en empêche
-        Assert.True(Executer(Function() Fenetres.Form1.Timer13.Enabled))
-        Executer(Sub()
-                     Fenetres.Form1.Timer13.Stop()
-                     Fenetres.Form1.MenuStrip1.Enabled = True
-                     Fenetres.Form1.DriveToolStripMenuItem.Visible = False
-                     Fenetres.Form1.TchatEnLigneToolStripMenuItem.Visible = False
-                 End Sub)
         Fermer()
+        Deconnecter("denis")
+        Assert.Equal("0", File.ReadAllLines(variable.compteco)(0))
+        Assert.False(Directory.Exists(pc))
     End Sub
 
     <Fact>

@@ -304,13 +304,18 @@ Public Class FenetresDeForm1
 
     ''' <summary>
     ''' Lance tests/fin (réparation ou redémarrage) avec les fichiers de données donnés, dans un dossier
-    ''' neuf; rend sa sortie, le dossier des données et les programmes lancés à côté de lui.
+    ''' neuf, et la sauvegarde donnée dans ses sauvegardes; rend sa sortie, le dossier des données et les
+    ''' programmes lancés à côté de lui.
     ''' </summary>
-    Private Shared Function Finir(mode As String, fichiers As Dictionary(Of String, String)) As (Sortie As String, Donnees As String, Programmes As String())
+    Friend Shared Function Finir(mode As String, fichiers As Dictionary(Of String, String), Optional sauvegarde As String = Nothing) As (Sortie As String, Donnees As String, Programmes As String())
         Dim donnees = Path.Combine(dossier, "données " & mode)
         If Directory.Exists(donnees) Then Directory.Delete(donnees, True)
         Dim repertoire = Path.Combine(donnees, "lecteur média")
         Directory.CreateDirectory(repertoire)
+        If sauvegarde IsNot Nothing Then
+            Dim sauvegardes = Directory.CreateDirectory(Path.Combine(donnees, "lecteur média backup", "mes sauvegardes")).FullName
+            File.Copy(sauvegarde, Path.Combine(sauvegardes, Path.GetFileName(sauvegarde)))
+        End If
         For Each fichier In fichiers
             File.WriteAllText(Path.Combine(repertoire, fichier.Key), fichier.Value & vbCrLf)
         Next

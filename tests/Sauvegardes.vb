@@ -26,8 +26,7 @@ Public Class Sauvegardes
 
     Private Sub Fermer()
         Calme()
-        Executer(Sub() Fenetres.Form3.Close())
-        Assert.True(Attendre(Function() Not Fenetres.Form3.Visible))
+        FermerParametres()
     End Sub
 
     ''' <summary>Clique sans attendre (le bouton ouvre une fenêtre modale) puis attend la fenêtre.</summary>
@@ -72,6 +71,23 @@ Public Class Sauvegardes
         Assert.False(Executer(Function() Fenetres.Form3.Button26.Visible Or Fenetres.Form3.Label37.Visible Or Fenetres.Form3.Label40.Visible))
         Fermer()
         File.Delete(nouvelles(0))
+    End Sub
+
+    <Fact>
+    Public Sub Restaurer_une_sauvegarde_relance_le_lecteur()
+        Dim sauvegarde = Path.Combine(Path.GetTempPath(), "lecteur média backup du 1-1-2026 a 9h5.zip")
+        File.Delete(sauvegarde)
+        Using zip = ZipFile.Open(sauvegarde, ZipArchiveMode.Create)
+            Using écrit As New StreamWriter(zip.CreateEntry("théme.txt").Open())
+                écrit.WriteLine("2")
+            End Using
+        End Using
+        Dim fin = FenetresDeForm1.Finir("restauration", New Dictionary(Of String, String) From {{"startpage.txt", "22"}, {"théme.txt", "1"}}, sauvegarde)
+        Assert.Contains("La restauration est terminer", fin.Sortie)
+        Assert.Equal("2", File.ReadAllLines(Path.Combine(fin.Donnees, "théme.txt"))(0))
+        Assert.Equal("0", File.ReadAllLines(Path.Combine(fin.Donnees, "lançer.txt"))(0))
+        Assert.Equal({"rememarage.exe "}, fin.Programmes)
+        File.Delete(sauvegarde)
     End Sub
 
     <Fact>

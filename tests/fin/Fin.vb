@@ -6,7 +6,8 @@ Imports System.Reflection
 ''' OK) et chaque fenêtre dont il clique le bouton. « réparation » (lançer à 1): Form84 s'ouvre au démarrage
 ''' et son bouton lance la réparation, dont le minuteur est accéléré. « redémarrage »: dans Form1 ouverte,
 ''' il écrit si l'élément Test est là, passe les options au thème sombre et les ferme; Form152 s'ouvre et son
-''' bouton redémarre. Avant ce dernier clic, DISPLAY est vidé: le lecteur que rememarage relance s'arrête aussitôt.
+''' bouton redémarre. « restauration »: les options ouvertes, il restaure la première sauvegarde (réponse Oui).
+''' Avant ce dernier clic, DISPLAY est vidé: le lecteur que rememarage relance s'arrête aussitôt.
 ''' </summary>
 Module Fin
     Private Const membres = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
@@ -31,9 +32,9 @@ Module Fin
         AddHandler minuteur.Tick, Sub()
                                       For Each boite In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm").ToList()
                                           Console.WriteLine(boite.GetType().GetField("msgbox_text", membres).GetValue(boite))
-                                          boite.DialogResult = DialogResult.OK
+                                          boite.DialogResult = If(arguments(0) = "restauration", DialogResult.Yes, DialogResult.OK)
                                       Next
-                                      If étape > 2 OrElse (arguments(0) = "réparation" AndAlso étape > 0) Then Exit Sub
+                                      If étape > 2 OrElse (arguments(0) = "réparation" AndAlso étape > 0) OrElse (arguments(0) = "restauration" AndAlso étape > 1) Then Exit Sub
                                       Dim f As Form = Fenetre(If(arguments(0) = "réparation", "Form84", {"Form1", "Form3", "Form152"}(étape)))
                                       If f Is Nothing Then Exit Sub
                                       étape += 1
@@ -43,6 +44,13 @@ Module Fin
                                       ElseIf f.Name = "Form1" Then
                                           Console.WriteLine("Test: " & CType(Membre(f, "TestToolStripMenuItem"), ToolStripItem).Available)
                                           f.BeginInvoke(Sub() CType(Membre(f, "OuvrirLesOptionToolStripMenuItem"), ToolStripItem).PerformClick())
+                                      ElseIf f.Name = "Form3" AndAlso arguments(0) = "restauration" Then
+                                          For Each page In {"Buckup", "TabPage4"}
+                                              Dim onglet = CType(Membre(f, page), TabPage)
+                                              CType(onglet.Parent, TabControl).SelectedTab = onglet
+                                          Next
+                                          CType(Membre(f, "ListBox5"), ListBox).SelectedIndex = 0
+                                          Dernier_clic(f, "Button28")
                                       ElseIf f.Name = "Form3" Then
                                           CType(Membre(f, "ComboBox3"), ComboBox).SelectedItem = "Sombre"
                                           f.BeginInvoke(Sub() f.Close())
