@@ -2,10 +2,18 @@
 ''' Le compte en ligne des options (Form3, onglet Compte): inscription, connexion, déconnexion.
 ''' </summary>
 Public Class Compte
+    Implements IDisposable
     Private ReadOnly utilisateurs As String = Environment.GetEnvironmentVariable("LECTEUR_SERVEUR") & "/arbre/Utilisateur/"
 
     Public Sub New()
         Ecran.Demarrer()
+    End Sub
+
+    ''' <summary>Les comptes créés par ces tests quittent le serveur, où d'autres tests comptent les comptes.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each nom In {"claire", "denis", "fanny", "gaston"}
+            If Directory.Exists(utilisateurs & nom) Then Directory.Delete(utilisateurs & nom, True)
+        Next
     End Sub
 
     ''' <summary>Un compte de plus sur le serveur, copié de bob (mot de passe « motdepasse »), avec son dossier pc.</summary>

@@ -66,7 +66,7 @@ Public Class FenetresDeForm1
         RepondreFichier(cible)
         OuvrirYoutube(" " & cible)
         Lancer(Sub() Fenetres.YouTube_Downloader.Button1.PerformClick())
-        Assert.True(Attendre(Function() DernierMessage() = "Merci entrer une url"))
+        Assert.True(Attendre(Function() DernierMessage() = "Merci entrer une url"), String.Join(" | ", Messages))
 
         Repondre(DialogResult.OK, DialogResult.Yes)
         Executer(Sub() Fenetres.YouTube_Downloader.TextBox1.Text = adresse)
