@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Security.Cryptography
 ''' <summary>
 ''' Étape de connexion après coreco (le compte existe sur le serveur): demande au serveur le pass.txt du
 ''' compte de Form3.TextBox7 et le compare au mot de passe de Form3.TextBox8, crypté comme pass.txt.
@@ -42,14 +41,7 @@ Public Class Form185
     End Sub
 
     Sub verification(pass As String)
-        Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Form3.TextBox8.Text)
-        Dim key As Byte() = System.Text.Encoding.UTF8.GetBytes("CHANGEME")
-        Dim cryptos As New DESCryptoServiceProvider()
-        cryptos.Key = key
-        cryptos.IV = key
-        Dim enc As ICryptoTransform = cryptos.CreateEncryptor()
-        Dim encbytes As Byte() = enc.TransformFinalBlock(bytes, 0, bytes.Length)
-        Dim base64 As String = Convert.ToBase64String(encbytes)
+        Dim base64 As String = Form3.cryptagecompte(Form3.TextBox8.Text)
         If base64 = pass Then
             Form3.passeincor = 0
             Dim mdp As New StreamWriter(compte & "passtemps.txt")

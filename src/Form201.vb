@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.ComponentModel
-Imports System.Security.Cryptography
 ''' <summary>
 ''' Mot de passe du profil ouvert, dosprofils & nomprofils & "\passe.txt", crypté comme pass.txt du
 ''' compte (finiload compare les deux). start = 1: modifier (l'ancien est demandé), sinon créer.
@@ -32,21 +31,10 @@ Public Class Form201
         End If
     End Sub
 
-    Function cryptage(texte As String) As String
-        Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(texte)
-        Dim key As Byte() = System.Text.Encoding.UTF8.GetBytes("CHANGEME")
-        Dim cryptos As New DESCryptoServiceProvider()
-        cryptos.Key = key
-        cryptos.IV = key
-        Dim enc As ICryptoTransform = cryptos.CreateEncryptor()
-        Dim encbytes As Byte() = enc.TransformFinalBlock(bytes, 0, bytes.Length)
-        Return Convert.ToBase64String(encbytes)
-    End Function
-
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If start = 1 Then
             Dim ancien As String() = File.ReadAllLines(dosprofils & nomprofils & "\passe.txt")
-            If cryptage(TextBox1.Text) <> ancien(0) Then
+            If Form3.cryptagecompte(TextBox1.Text) <> ancien(0) Then
                 MsgBox("Mots de passe incorrect", MsgBoxStyle.Critical) : Exit Sub
             End If
         End If
@@ -57,7 +45,7 @@ Public Class Form201
             MsgBox("Les mots de passe ne correspondent pas", vbExclamation) : Exit Sub
         End If
         Dim sw As New StreamWriter(dosprofils & nomprofils & "\passe.txt")
-        sw.WriteLine(cryptage(TextBox2.Text))
+        sw.WriteLine(Form3.cryptagecompte(TextBox2.Text))
         sw.Close()
         Form3.Button38.Text = "Modifier votre mots de passe"
         Form3.Button39.Enabled = True

@@ -143,10 +143,14 @@ Partial Public Class Form3
         End Try
     End Sub
 
-    'Timer48: co.zip vide sur le serveur, aucune demande de déconnexion en attente
     Public Sub co10()
         Dim cozipvide As New StreamWriter(cozip & "co.zip")
         cozipvide.Close()
+        coenvoi()
+    End Sub
+
+    'Timer48: co.zip vide sur le serveur, aucune demande de déconnexion en attente
+    Public Sub coenvoi()
         Try
             My.Computer.Network.UploadFile(cozip & "co.zip", ipserver & "/utilisateur/" & TextBox7.Text & "/co.zip")
             IO.File.Delete(cozip & "co.zip")
@@ -193,13 +197,7 @@ Partial Public Class Form3
 
     Private Sub Timer48_Tick(sender As Object, e As EventArgs) Handles Timer48.Tick
         Timer48.Stop()
-        Try
-            My.Computer.Network.UploadFile(cozip & "co.zip", ipserver & "/utilisateur/" & TextBox7.Text & "/co.zip")
-            IO.File.Delete(cozip & "co.zip")
-            co12()
-        Catch ex As Exception
-            Timer48.Start()
-        End Try
+        coenvoi()
     End Sub
 
     Sub affichercompte()
@@ -252,7 +250,7 @@ Partial Public Class Form3
         LinkLabel2.Show()
     End Sub
 
-    'déconnexion: demandée par le serveur (Timer5 puis deco7) ou par Button13
+    'déconnexion demandée par Button13 (celle du serveur, Timer5 puis deco7, passe par Form1.deco)
     Public Sub deco()
         Timer5.Stop()
         Form1.deco()
@@ -477,7 +475,7 @@ Partial Public Class Form3
         End Try
     End Sub
 
-    'Timer42: driveattfile (les fichiers que les autres utilisateurs envoient, Drive5)
+    'les fichiers du compte, envoyés par ft6 à ft10
     Public Sub ft5()
         Dim sw1 As New StreamWriter(compte & "pass.txt")
         sw1.WriteLine(cryptagecompte(TextBox5.Text))
@@ -494,6 +492,11 @@ Partial Public Class Form3
         sw4.Close()
         Dim sw5 As New StreamWriter(compte & "co.zip")
         sw5.Close()
+        ftattfile()
+    End Sub
+
+    'Timer42: driveattfile (les fichiers que les autres utilisateurs envoient, Drive5)
+    Public Sub ftattfile()
         Try
             Dim request As FtpWebRequest = WebRequest.Create(ipserver & "/" & "Utilisateur" & "/" & TextBox4.Text & "/" & "driveattfile")
             Dim ftpStream As Stream = Nothing
@@ -576,74 +579,32 @@ Partial Public Class Form3
 
     Private Sub Timer42_Tick(sender As Object, e As EventArgs) Handles Timer42.Tick
         Timer42.Stop()
-        Try
-            Dim request As FtpWebRequest = WebRequest.Create(ipserver & "/" & "Utilisateur" & "/" & TextBox4.Text & "/" & "driveattfile")
-            Dim ftpStream As Stream = Nothing
-            request.Credentials = New NetworkCredential("ftpaccount", passftp)
-            request.Method = WebRequestMethods.Ftp.MakeDirectory
-            Dim response = CType(request.GetResponse(), FtpWebResponse)
-            ftpStream = response.GetResponseStream()
-            ftpStream.Close()
-            response.Close()
-            ft6()
-        Catch ex As Exception
-            Timer42.Start()
-        End Try
+        ftattfile()
     End Sub
 
     Private Sub Timer43_Tick(sender As Object, e As EventArgs) Handles Timer43.Tick
         Timer43.Stop()
-        Try
-            My.Computer.Network.UploadFile(compte & "pass.txt", ipserver & "/" & "Utilisateur" & "/" & TextBox4.Text & "/pass.txt")
-            IO.File.Delete(compte & "pass.txt")
-            ft7()
-        Catch ex As Exception
-            Timer43.Start()
-        End Try
+        ft6()
     End Sub
 
     Private Sub Timer44_Tick(sender As Object, e As EventArgs) Handles Timer44.Tick
         Timer44.Stop()
-        Try
-            My.Computer.Network.UploadFile(compte & "mail.txt", ipserver & "/" & "Utilisateur" & "/" & TextBox4.Text & "/mail.txt")
-            IO.File.Delete(compte & "mail.txt")
-            ft8()
-        Catch ex As Exception
-            Timer44.Start()
-        End Try
+        ft7()
     End Sub
 
     Private Sub Timer45_Tick(sender As Object, e As EventArgs) Handles Timer45.Tick
         Timer45.Stop()
-        Try
-            My.Computer.Network.UploadFile(compte & "setting.txt", ipserver & "/" & "Utilisateur" & "/" & TextBox4.Text & "/setting.txt")
-            IO.File.Delete(compte & "setting.txt")
-            ft9()
-        Catch ex As Exception
-            Timer45.Start()
-        End Try
+        ft8()
     End Sub
 
     Private Sub Timer46_Tick(sender As Object, e As EventArgs) Handles Timer46.Tick
         Timer46.Stop()
-        Try
-            My.Computer.Network.UploadFile(compte & "historique.txt", ipserver & "/" & "Utilisateur" & "/" & TextBox4.Text & "/historique.txt")
-            IO.File.Delete(compte & "historique.txt")
-            ft10()
-        Catch ex As Exception
-            Timer46.Start()
-        End Try
+        ft9()
     End Sub
 
     Private Sub Timer47_Tick(sender As Object, e As EventArgs) Handles Timer47.Tick
         Timer47.Stop()
-        Try
-            My.Computer.Network.UploadFile(compte & "co.zip", ipserver & "/" & "Utilisateur" & "/" & TextBox4.Text & "/co.zip")
-            IO.File.Delete(compte & "co.zip")
-            ft11()
-        Catch ex As Exception
-            Timer47.Start()
-        End Try
+        ft10()
     End Sub
 #End Region
 
