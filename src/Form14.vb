@@ -42,8 +42,9 @@ Public Class Form14
             'le compte connecté (compteco vaut 0 sans compte)
             Dim utilisateur As String = nomprofils
             If File.Exists(compteco) Then
-                If File.ReadAllLines(compteco)(0) <> "0" Then
-                    utilisateur = File.ReadAllLines(compteco)(0)
+                Dim compteactuel As String = File.ReadAllLines(compteco)(0)
+                If compteactuel <> "0" Then
+                    utilisateur = compteactuel
                 End If
             End If
             Dim client As New WebClient
