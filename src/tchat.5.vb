@@ -105,8 +105,13 @@ Partial Public Class tchat
 
     'les noms des dossiers de amis/<dossier>/ de l'utilisateur sur le serveur
     Private Function listeamis(dossier As String) As List(Of String)
+        Return listeserveur(ipserver & "/utilisateur/" & utilisateurnom & "/amis/" & dossier & "/")
+    End Function
+
+    'les noms que le serveur liste à cette adresse
+    Private Function listeserveur(adresse As String) As List(Of String)
         Dim noms As New List(Of String)
-        Dim ftpRequest As FtpWebRequest = WebRequest.Create(ipserver & "/utilisateur/" & utilisateurnom & "/amis/" & dossier & "/")
+        Dim ftpRequest As FtpWebRequest = WebRequest.Create(adresse)
         ftpRequest.Credentials = New NetworkCredential("ftpuser", passftp)
         ftpRequest.Method = WebRequestMethods.Ftp.ListDirectory
         Dim streamReader As New StreamReader(ftpRequest.GetResponse().GetResponseStream())
@@ -158,20 +163,7 @@ Partial Public Class tchat
     'le compte existe-t-il sur le serveur
     Sub demandeamis()
         Try
-            Dim existe As Boolean = False
-            Dim ftpRequest As FtpWebRequest = WebRequest.Create(ipserver & "/utilisateur/")
-            ftpRequest.Credentials = New NetworkCredential("ftpuser", passftp)
-            ftpRequest.Method = WebRequestMethods.Ftp.ListDirectory
-            Dim streamReader As New StreamReader(ftpRequest.GetResponse().GetResponseStream())
-            Dim line As String = streamReader.ReadLine()
-            Do Until line Is Nothing
-                If line = nomdemande Then
-                    existe = True
-                End If
-                line = streamReader.ReadLine()
-            Loop
-            streamReader.Close()
-            If existe = True Then
+            If listeserveur(ipserver & "/utilisateur/").Contains(nomdemande) Then
                 demandeamis2()
             Else
                 MsgBox("Le compte: " & nomdemande & " n'existe pas", MsgBoxStyle.Critical)
@@ -188,20 +180,7 @@ Partial Public Class tchat
     'le compte a-t-il déjà ouvert le tchat (son dossier amis existe)
     Sub demandeamis2()
         Try
-            Dim existe As Boolean = False
-            Dim ftpRequest As FtpWebRequest = WebRequest.Create(ipserver & "/utilisateur/" & nomdemande & "/")
-            ftpRequest.Credentials = New NetworkCredential("ftpuser", passftp)
-            ftpRequest.Method = WebRequestMethods.Ftp.ListDirectory
-            Dim streamReader As New StreamReader(ftpRequest.GetResponse().GetResponseStream())
-            Dim line As String = streamReader.ReadLine()
-            Do Until line Is Nothing
-                If line = "amis" Then
-                    existe = True
-                End If
-                line = streamReader.ReadLine()
-            Loop
-            streamReader.Close()
-            If existe = True Then
+            If listeserveur(ipserver & "/utilisateur/" & nomdemande & "/").Contains("amis") Then
                 demandeamis3()
             Else
                 MsgBox(nomdemande & " n'a pas encore ouvert le tchat en ligne, réessayez plus tard", MsgBoxStyle.Information)
