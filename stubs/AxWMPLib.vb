@@ -10,32 +10,18 @@ Imports System.IO
 Namespace AxWMPLib
 
     Public Class _WMPOCXEvents_PlayStateChangeEvent
-        Public newState As Integer
-        Public Sub New(ByVal newState As Integer)
-            Me.newState = newState
-        End Sub
     End Class
 
     Public Class _WMPOCXEvents_MediaErrorEvent
-        Public pMediaObject As Object
-        Public Sub New(ByVal pMediaObject As Object)
-            Me.pMediaObject = pMediaObject
-        End Sub
     End Class
 
     Public Class _WMPOCXEvents_CurrentItemChangeEvent
-        Public pdispMedia As Object
-        Public Sub New(ByVal pdispMedia As Object)
-            Me.pdispMedia = pdispMedia
-        End Sub
     End Class
 
     Public Class _WMPOCXEvents_KeyDownEvent
         Public nKeyCode As Short
-        Public nShiftState As Short
-        Public Sub New(ByVal nKeyCode As Short, ByVal nShiftState As Short)
+        Public Sub New(ByVal nKeyCode As Short)
             Me.nKeyCode = nKeyCode
-            Me.nShiftState = nShiftState
         End Sub
     End Class
 
@@ -89,10 +75,10 @@ Namespace AxWMPLib
                 currentMedia.name = Path.GetFileNameWithoutExtension(nom)
                 currentMedia.duration = 0
                 position = 0
-                RaiseEvent CurrentItemChange(Me, New _WMPOCXEvents_CurrentItemChangeEvent(currentMedia))
+                RaiseEvent CurrentItemChange(Me, New _WMPOCXEvents_CurrentItemChangeEvent)
                 If Not value.Contains("://") Then
                     If Not File.Exists(value) Then
-                        RaiseEvent MediaError(Me, New _WMPOCXEvents_MediaErrorEvent(currentMedia))
+                        RaiseEvent MediaError(Me, New _WMPOCXEvents_MediaErrorEvent)
                         ChangerÉtat(WMPLib.WMPPlayState.wmppsReady, "Prêt")
                         Exit Property
                     End If
@@ -142,7 +128,7 @@ Namespace AxWMPLib
             If état = _playState Then Exit Sub
             _playState = état
             _status = texte
-            RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent(état))
+            RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent)
             RaiseEvent StatusChange(Me, EventArgs.Empty)
         End Sub
 
@@ -162,8 +148,7 @@ Namespace AxWMPLib
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            Dim maj As Integer = If(e.Shift, 1, 0) + If(e.Control, 2, 0) + If(e.Alt, 4, 0)
-            RaiseEvent KeyDownEvent(Me, New _WMPOCXEvents_KeyDownEvent(CShort(e.KeyCode), CShort(maj)))
+            RaiseEvent KeyDownEvent(Me, New _WMPOCXEvents_KeyDownEvent(CShort(e.KeyCode)))
         End Sub
 
         ' Durée d'un fichier WAV (quel que soit son nom) : taille du bloc "data" divisée par les octets par seconde de l'en-tête
@@ -203,13 +188,9 @@ Namespace WMPLib
         wmppsPaused = 2
         wmppsPlaying = 3
         wmppsScanForward = 4
-        wmppsScanReverse = 5
-        wmppsBuffering = 6
-        wmppsWaiting = 7
         wmppsMediaEnded = 8
         wmppsTransitioning = 9
         wmppsReady = 10
-        wmppsReconnecting = 11
     End Enum
 
     Public Class WMPSettings

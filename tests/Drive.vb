@@ -77,7 +77,7 @@ Public Class Drive
 
     ''' <summary>Un double clic sur la liste du drive (ouvre le dossier choisi).</summary>
     Private Shared Sub DoubleCliquer()
-        Executer(Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F().ListBox1, {EventArgs.Empty}))
+        Executer(Sub() Lever(F().ListBox1, "OnDoubleClick", EventArgs.Empty))
     End Sub
 
     <Fact>
@@ -139,8 +139,7 @@ Public Class Drive
                         Assert.True(Attendre(Function() Not Fenetres.Drive4.Visible AndAlso F().ListBox1.Items.Contains("un.mp3")))
                         Assert.Equal("un.mp3", File.ReadAllText(Path.Combine(dirve, "un.mp3")))
 
-                        Dim depot As New DragEventArgs(New DataObject(DataFormats.FileDrop, {deux}), 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
-                        Lancer(Sub() GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F().ListBox1, {depot}))
+                        Lancer(Sub() Lever(F().ListBox1, "OnDragDrop", Depot(deux)))
                         Assert.True(Attendre(Function() DernierMessage() = "Le fichier: deux.mp4 a bien été envoyer sur votre drive"), String.Join(" | ", Messages))
                         Assert.True(Attendre(Function() Not Fenetres.drive6.Visible AndAlso F().ListBox1.Items.Contains("deux.mp4")))
                         Assert.Equal("deux.mp4", File.ReadAllText(Path.Combine(dirve, "deux.mp4")))

@@ -66,10 +66,20 @@ Public Module Ecran
         porteur.BeginInvoke(action)
     End Sub
 
+    ''' <summary>Lève un événement protégé d'un contrôle (clic, glisser-déposer, touche, défilement), sur le fil de l'appel.</summary>
+    Public Sub Lever(controle As Object, methode As String, e As EventArgs)
+        controle.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {e})
+    End Sub
+
     ''' <summary>Un clic sur un contrôle sans PerformClick (liste, image): son événement Click, sur le fil d'interface.</summary>
     Public Sub Cliquer(controle As Control)
-        Executer(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {EventArgs.Empty}))
+        Executer(Sub() Lever(controle, "OnClick", EventArgs.Empty))
     End Sub
+
+    ''' <summary>Le dépôt d'un fichier glissé sur un contrôle.</summary>
+    Public Function Depot(fichier As String) As DragEventArgs
+        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, {fichier}), 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
+    End Function
 
     ''' <summary>Connexion par l'onglet compte des paramètres (mot de passe des comptes de départ: motdepasse).</summary>
     Public Sub Connecter(compte As String)
@@ -110,8 +120,20 @@ Public Module Ecran
 
     ''' <summary>Form3 est modale: sous Mono, son ShowDialog finit un peu après Close; on l'attend avant de la rouvrir.</summary>
     Public Sub FermerParametres()
-        Executer(Sub() Fenetres.Form3.Close())
-        Assert.True(Attendre(Function() Not Fenetres.Form3.Modal))
+        Fermer(Function() Fenetres.Form3)
+    End Sub
+
+    ''' <summary>Cachée et sortie de sa boucle modale: elle peut être rouverte.</summary>
+    Public Function Fermee(fenetre As Form) As Boolean
+        Return Not fenetre.Visible AndAlso Not fenetre.Modal
+    End Function
+
+    ''' <summary>Ferme chaque fenêtre et attend la fin de son ShowDialog.</summary>
+    Public Sub Fermer(ParamArray fenetres As Func(Of Form)())
+        For Each fenetre In fenetres
+            Executer(Sub() fenetre().Close())
+            Assert.True(Attendre(Function() Fermee(fenetre())))
+        Next
     End Sub
 
     Public Function Attendre(condition As Func(Of Boolean), Optional secondes As Integer = 15) As Boolean
@@ -134,8 +156,7 @@ Public Module Ecran
 
     ''' <summary>Le clic sur un lien, sans attendre (il peut ouvrir une fenêtre modale).</summary>
     Public Sub CliquerLien(lien As Func(Of LinkLabel))
-        Lancer(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).
-                   Invoke(lien(), {New LinkLabelLinkClickedEventArgs(lien().Links(0))}))
+        Lancer(Sub() Lever(lien(), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(lien().Links(0))))
     End Sub
 
     ''' <summary>Les prochaines boîtes de message recevront ces réponses, dans l'ordre.</summary>

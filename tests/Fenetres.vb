@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports WMPLib
 
 ''' <summary>
@@ -36,12 +35,6 @@ Public Class FenetresDeForm1
         RepondreFichier(chemin)
         Lancer(Sub() F.OuvrirUnFicherToolStripMenuItem.PerformClick())
         Assert.True(Attendre(Function() F.AxWindowsMediaPlayer1.URL = chemin AndAlso F.AxWindowsMediaPlayer1.playState = WMPPlayState.wmppsPlaying))
-    End Sub
-
-    ''' <summary>Ferme une fenêtre modale et attend la fin de son ShowDialog.</summary>
-    Private Shared Sub Fermer(fenetre As Func(Of Form))
-        Executer(Sub() fenetre().Close())
-        Assert.True(Attendre(Function() Not fenetre().Modal AndAlso Not fenetre().Visible))
     End Sub
 
     ''' <summary>Une « vidéo » servie par le serveur web local.</summary>
@@ -283,7 +276,7 @@ Public Class FenetresDeForm1
 
     <Fact>
     Public Sub F12_ouvre_les_raccourcis()
-        Lancer(Sub() GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F, {New KeyEventArgs(Keys.F12)}))
+        Lancer(Sub() Lever(F, "OnKeyDown", New KeyEventArgs(Keys.F12)))
         Assert.True(Attendre(Function() Fenetres.raccourci.Visible))
         Fermer(Function() Fenetres.raccourci)
     End Sub

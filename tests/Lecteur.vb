@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports WMPLib
 
 ''' <summary>
@@ -36,15 +35,6 @@ Public Class Lecteur
         File.WriteAllText(chemin, "")
         File.Delete(variable.marqueur & Path.GetFileNameWithoutExtension(nom) & ".txt")
         Return chemin
-    End Function
-
-    ''' <summary>Lève un événement protégé du contrôle (clic, glisser-déposer, touche, défilement).</summary>
-    Private Shared Sub Lever(controle As Control, methode As String, e As EventArgs)
-        controle.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {e})
-    End Sub
-
-    Private Shared Function Depot(fichier As String) As DragEventArgs
-        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, {fichier}), 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
     End Function
 
     Private Shared Function Etat() As WMPPlayState
@@ -190,9 +180,9 @@ Public Class Lecteur
         Executer(Sub() F.PlayToolStripMenuItem1.PerformClick())
         Assert.Equal(WMPPlayState.wmppsPlaying, Etat())
         Assert.True(Executer(Function() F.PictureBox4.Visible AndAlso Not F.PictureBox7.Visible AndAlso Not F.PlayToolStripMenuItem1.Enabled))
-        Executer(Sub() Lever(F.PictureBox4, "OnClick", EventArgs.Empty))
+        Cliquer(Executer(Function() F.PictureBox4))
         Assert.Equal(WMPPlayState.wmppsPaused, Etat())
-        Executer(Sub() Lever(F.PictureBox7, "OnClick", EventArgs.Empty))
+        Cliquer(Executer(Function() F.PictureBox7))
         Assert.Equal(WMPPlayState.wmppsPlaying, Etat())
         Executer(Sub() F.AvanceRapiteToolStripMenuItem.PerformClick())
         Assert.Equal(WMPPlayState.wmppsScanForward, Etat())
@@ -220,7 +210,7 @@ Public Class Lecteur
         Executer(Sub() F.ToolStripMenuItem51.PerformClick())
         Executer(Sub() F.VolumeMuteToolStripMenuItem.PerformClick())
         Assert.True(Executer(Function() F.AxWindowsMediaPlayer1.settings.mute AndAlso F.PictureBox8.Visible))
-        Executer(Sub() Lever(F.PictureBox8, "OnClick", EventArgs.Empty))
+        Cliquer(Executer(Function() F.PictureBox8))
         Assert.False(Executer(Function() F.AxWindowsMediaPlayer1.settings.mute OrElse F.PictureBox8.Visible))
         Assert.Equal("volume: 1%", Executer(Function() F.Label1.Text))
         Executer(Sub() F.ToolStripMenuItem51.PerformClick())
@@ -259,7 +249,7 @@ Public Class Lecteur
     <Fact>
     Public Sub Le_plein_ecran_pour_une_video_seulement()
         Executer(Sub() Lever(F.PictureBox1, "OnDragDrop", Depot(Media("Film plein.mp4"))))
-        Executer(Sub() Lever(F.PictureBox6, "OnClick", EventArgs.Empty))
+        Cliquer(Executer(Function() F.PictureBox6))
         Assert.True(Executer(Function() F.AxWindowsMediaPlayer1.fullScreen AndAlso F.Timer1.Enabled))
         ' Échap quitte le plein écran, et Timer1 s'arrête alors
         Executer(Sub() Lever(F, "OnKeyDown", New KeyEventArgs(Keys.Escape)))

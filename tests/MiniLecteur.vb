@@ -156,7 +156,7 @@ Public Class MiniLecteur
             Executer(Sub() Fenetres.Form8.VolumeMuteToolStripMenuItem.PerformClick())
             Assert.True(Executer(Function() Fenetres.Form8.AxWindowsMediaPlayer1.settings.mute AndAlso Fenetres.Form8.PictureBox5.Visible))
             ' un clic sur l'icône muet rend le son, à 1 %
-            Executer(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Fenetres.Form8.PictureBox5, {EventArgs.Empty}))
+            Cliquer(Executer(Function() Fenetres.Form8.PictureBox5))
             Assert.False(Executer(Function() Fenetres.Form8.AxWindowsMediaPlayer1.settings.mute OrElse Fenetres.Form8.PictureBox5.Visible))
             Assert.Equal("volume: 1%", Executer(Function() Fenetres.Form8.Label1.Text))
         Finally

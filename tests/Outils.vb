@@ -260,7 +260,7 @@ Public Class Outils
 
             ' Non à l'icône de la mise à jour: l'installateur est téléchargé et attend la fermeture du lecteur
             OublierMessages()
-            Lancer(Sub() GetType(NotifyIcon).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Fenetres.Form1.NotifyIcon3, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
+            Lancer(Sub() Lever(Fenetres.Form1.NotifyIcon3, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
             Assert.True(Attendre(Function() DernierMessage() = "la mis a jour sera installer lors de la fermeture du lecteur"))
             Executer(Sub() Fenetres.Form1.Timer11.Start())
             Assert.True(Attendre(Function() File.Exists(installateur) AndAlso Not Fenetres.Form162.Visible, 30))

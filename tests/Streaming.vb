@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Films et séries en streaming (Form1 > Streaming): catalogues et choix de page, films téléchargés et
 ''' marqueurs, saisons téléchargées, séries hors connexion et action de fin de téléchargement.
@@ -20,18 +18,6 @@ Public Class Streaming
     Private Sub OuvrirSeries()
         Lancer(Sub() Fenetres.Form1.SériesStreamingToolStripMenuItem.PerformClick())
         Assert.True(Attendre(Function() Fenetres.séries.Visible AndAlso Fenetres.séries.ListBox1.Items.Count > 0, 30), String.Join(" | ", Messages))
-    End Sub
-
-    ''' <summary>Cachée et sortie de sa boucle modale: elle peut être rouverte.</summary>
-    Private Function Fermee(fenetre As Form) As Boolean
-        Return Not fenetre.Visible AndAlso Not fenetre.Modal
-    End Function
-
-    Private Sub Fermer(ParamArray fenetres As Func(Of Form)())
-        For Each fenetre In fenetres
-            Executer(Sub() fenetre().Close())
-            Assert.True(Attendre(Function() Fermee(fenetre())))
-        Next
     End Sub
 
     ''' <summary>Ouvre Form17 sur le premier film de la page affichée.</summary>
@@ -56,14 +42,9 @@ Public Class Streaming
         Assert.True(Attendre(Function() Fermee(fenetre())))
     End Sub
 
-    ''' <summary>Déclenche un événement de l'utilisateur (OnClick, OnKeyDown...) sur un contrôle.</summary>
-    Private Sub Declencher(controle As Func(Of Control), methode As String, e As EventArgs)
-        Executer(Sub() GetType(Control).GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle(), {e}))
-    End Sub
-
     Private Sub Rechercher(texte As String)
         Executer(Sub() Fenetres.Form16.ComboBox1.Text = texte)
-        Declencher(Function() Fenetres.Form16.ComboBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Executer(Sub() Lever(Fenetres.Form16.ComboBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter)))
     End Sub
 
     ''' <summary>Attend la fin d'un téléchargement de saison: formséries libère sa Form190.</summary>
@@ -304,7 +285,7 @@ Public Class Streaming
             Assert.True(Executer(Function() Fenetres.formséries.PictureBox3.Visible))
             Assert.Equal("Épisode 2", Executer(Function() Fenetres.formséries.ComboBox2.Text))
             Executer(Sub() Fenetres.formséries.ComboBox2.SelectedIndex = 2)
-            Declencher(Function() Fenetres.formséries.PictureBox3, "OnClick", EventArgs.Empty)
+            Cliquer(Executer(Function() Fenetres.formséries.PictureBox3))
             Assert.True(Attendre(Function() Fermee(Fenetres.formséries) AndAlso Fermee(Fenetres.séries)))
             Assert.Equal(saison & "Serie A Saison 1 Épisode 3.m4v", Executer(Function() Lecteur().URL))
         Finally

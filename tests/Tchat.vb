@@ -184,12 +184,12 @@ Public Class Tchat
         Dim discussion = Serveur($"message/{code}/message.txt")
         Executer(Sub() t.ListBox1.SelectedItem = "bob")
         Assert.True(Attendre(Function() t.Label5.Text = code AndAlso t.TextBox2.Enabled))
-        Lancer(Sub() t.PictureBox1.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t.PictureBox1, {EventArgs.Empty}))
+        Lancer(Sub() Lever(t.PictureBox1, "OnClick", EventArgs.Empty))
         Assert.True(Attendre(Function() DernierMessage() = "Vous ne pouvez pas rien envoyer"))
 
         Executer(Sub()
                      t.TextBox2.Text = "bonjour bob"
-                     t.PictureBox1.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t.PictureBox1, {EventArgs.Empty})
+                     Lever(t.PictureBox1, "OnClick", EventArgs.Empty)
                  End Sub)
         Assert.Equal(vbCrLf & "alice: bonjour bob", File.ReadAllText(discussion))
         Assert.Equal("", Executer(Function() t.TextBox2.Text))
@@ -199,7 +199,7 @@ Public Class Tchat
         ' alice répond avec Entrée
         Executer(Sub()
                      t.TextBox2.Text = "ça va ?"
-                     t.TextBox2.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t.TextBox2, {New KeyEventArgs(Keys.Enter)})
+                     Lever(t.TextBox2, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                  End Sub)
         Assert.Equal(vbCrLf & "alice: bonjour bob" & vbCrLf & "bob: salut alice" & vbCrLf & "alice: ça va ?", File.ReadAllText(discussion))
         ' Effacer les messages vide la discussion sur le serveur
