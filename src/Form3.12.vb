@@ -250,7 +250,7 @@ Partial Public Class Form3
         LinkLabel2.Show()
     End Sub
 
-    'déconnexion demandée par Button13 (celle du serveur, Timer5 puis deco7, passe par Form1.deco)
+    'déconnexion demandée par Button13, ou par le serveur (Timer5 puis deco7)
     Public Sub deco()
         Timer5.Stop()
         Form1.deco()

@@ -76,7 +76,7 @@ Partial Public Class Form3
     ''' </summary>
     Public Sub deco7()
 
-        Call Form1.deco()
+        Call deco()
 
     End Sub
     Private Sub ComboBox15_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox15.SelectedValueChanged

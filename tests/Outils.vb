@@ -172,6 +172,8 @@ Public Class Outils
                         Lancer(Sub() f.Button1.PerformClick())
                         Assert.True(Attendre(Function() DernierMessage() = "L'utilisateur: bob a bien été supprimer", 30), String.Join(" | ", Messages))
                         Assert.False(Directory.Exists(Path.Combine(arbre, "Utilisateur/bob")))
+                        ' la liste se relit une fois le message fermé
+                        Attendre(Function() f.ListBox1.Items.Count = 1)
                         Assert.Equal({"alice"}, Executer(Function() f.ListBox1.Items.Cast(Of String).ToArray()))
                         Assert.Equal("Gestion des utilisateurs: 1 utilisateur(s)", Executer(Function() f.Text))
                     End Sub)
