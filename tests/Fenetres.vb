@@ -56,6 +56,8 @@ Public Class FenetresDeForm1
         Dim cible = Path.Combine(dossier, "youtube")
         If Directory.Exists(cible) Then Directory.Delete(cible, True)
         Directory.CreateDirectory(cible)
+        ' la fenêtre reprend le lien du presse-papiers (le test du QR code du drive en laisse un)
+        Executer(Sub() Clipboard.Clear())
         RepondreFichier(cible)
         OuvrirYoutube(" " & cible)
         Lancer(Sub() Fenetres.YouTube_Downloader.Button1.PerformClick())
