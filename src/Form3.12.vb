@@ -506,9 +506,26 @@ Partial Public Class Form3
             ftpStream = response.GetResponseStream()
             ftpStream.Close()
             response.Close()
-            ft6()
+            ftplaylist()
         Catch ex As Exception
             Timer42.Start()
+        End Try
+    End Sub
+
+    'Timer49: playlist (les playlists que l'utilisateur met en ligne, Form191)
+    Public Sub ftplaylist()
+        Try
+            Dim request As FtpWebRequest = WebRequest.Create(ipserver & "/" & "Utilisateur" & "/" & TextBox4.Text & "/" & "playlist")
+            Dim ftpStream As Stream = Nothing
+            request.Credentials = New NetworkCredential("ftpaccount", passftp)
+            request.Method = WebRequestMethods.Ftp.MakeDirectory
+            Dim response = CType(request.GetResponse(), FtpWebResponse)
+            ftpStream = response.GetResponseStream()
+            ftpStream.Close()
+            response.Close()
+            ft6()
+        Catch ex As Exception
+            Timer49.Start()
         End Try
     End Sub
 
@@ -580,6 +597,11 @@ Partial Public Class Form3
     Private Sub Timer42_Tick(sender As Object, e As EventArgs) Handles Timer42.Tick
         Timer42.Stop()
         ftattfile()
+    End Sub
+
+    Private Sub Timer49_Tick(sender As Object, e As EventArgs) Handles Timer49.Tick
+        Timer49.Stop()
+        ftplaylist()
     End Sub
 
     Private Sub Timer43_Tick(sender As Object, e As EventArgs) Handles Timer43.Tick

@@ -55,7 +55,7 @@ Public Class Compte
         Remplir("claire", "motdepasse", "claire@exemple.fr", True)
         Executer(Sub() Fenetres.Form3.Button6.PerformClick())
         Assert.True(Attendre(Function() DernierMessage().StartsWith("Votre compte: claire a bien été créer"), 30), DernierMessage())
-        For Each chemin In {"pc/index.php", "Dirve/index.php", "Dictée", "driveattfile", "pass.txt", "mail.txt", "historique.txt", "co.zip"}
+        For Each chemin In {"pc/index.php", "Dirve/index.php", "Dictée", "driveattfile", "playlist", "pass.txt", "mail.txt", "historique.txt", "co.zip"}
             Assert.True(File.Exists(utilisateurs & "claire/" & chemin) Or Directory.Exists(utilisateurs & "claire/" & chemin), chemin)
         Next
         Assert.Equal({"0", "2"}, File.ReadAllLines(utilisateurs & "claire/setting.txt"))

@@ -96,6 +96,25 @@ Public Module Ecran
         FermerParametres()
     End Sub
 
+    ''' <summary>Inscription par l'onglet compte des paramètres (Créer un compte), mot de passe motdepasse.</summary>
+    Public Sub Inscrire(compte As String)
+        OublierMessages()
+        Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
+        Assert.True(Attendre(Function() Fenetres.Form3.Visible))
+        Executer(Sub()
+                     Dim f = Fenetres.Form3
+                     f.ChromeTabcontrol1.SelectedTab = f.TabPage2
+                     f.Button12.PerformClick()
+                     f.TextBox4.Text = compte
+                     f.TextBox5.Text = "motdepasse"
+                     f.TextBox6.Text = compte & "@exemple.fr"
+                     f.CheckBox24.Checked = True
+                 End Sub)
+        Lancer(Sub() Fenetres.Form3.Button6.PerformClick())
+        Assert.True(Attendre(Function() Messages.Contains("Votre compte: " & compte & " a bien été créer" & vbNewLine & "Vous pouvez maintenant vous connecter"), 30), String.Join(" | ", Messages))
+        FermerParametres()
+    End Sub
+
     ''' <summary>
     ''' Form3.Button13. La déconnexion relance le lecteur après 30 s (Form1.Timer13, puis End): le test l'en
     ''' empêche et remet le menu comme au redémarrage.

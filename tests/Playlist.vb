@@ -32,7 +32,9 @@ Public Class Playlist
                  End Sub)
         ' sous Mono, ShowDialog finit un peu après Close: le test suivant pourra rouvrir la fenêtre
         Assert.True(Attendre(Function() Not Application.OpenForms.Cast(Of Form).Any(Function(x) x.Modal)))
-        If connecté Then Deconnecter("alice")
+        If connecté IsNot Nothing Then Deconnecter(connecté)
+        ' le compte inscrit par la mise en ligne quitte le serveur, où d'autres tests comptent les comptes
+        If Directory.Exists(arbre & "Utilisateur/hugo") Then Directory.Delete(arbre & "Utilisateur/hugo", True)
         Executer(Sub() Fenetres.Form12.QuitterLaPlaylistToolStripMenuItem.PerformClick())
         ' les playlists locales et celles du store (catégories et dossiers des comptes)
         Dim dossiers = Directory.GetDirectories(variable.dosplaylist).ToList()
@@ -291,12 +293,12 @@ Public Class Playlist
                              End Function))
     End Sub
 
-    ' connecté à alice (administratrice) par les paramètres, comme l'utilisateur; Dispose déconnecte
-    Private connecté As Boolean
+    ' le compte connecté par les paramètres, comme l'utilisateur (alice est administratrice); Dispose déconnecte
+    Private connecté As String
 
     Private Sub ConnecterAlice()
         Connecter("alice")
-        connecté = True
+        connecté = "alice"
     End Sub
 
     <Fact>
@@ -369,7 +371,9 @@ Public Class Playlist
     <Fact>
     Public Sub Mettre_en_ligne_une_playlist()
         CreerPlaylist("route", "une", "deux")
-        ConnecterAlice()
+        Inscrire("hugo")
+        Connecter("hugo")
+        connecté = "hugo"
         OuvrirLeStore()
         Lancer(Sub() Fenetres.playliststore.Button1.PerformClick())
         Assert.True(Attendre(Function() Fenetres.Form192.Visible))
@@ -380,7 +384,7 @@ Public Class Playlist
         Assert.True(Attendre(Function() DernierMessage() = "La playlist: route a bien été mis en ligne", 30))
         Assert.True(Attendre(Function() Not Fenetres.Form191.Visible AndAlso Not Fenetres.Form192.Visible))
         Dim dossier = arbre & "playlist/autre/route/"
-        Assert.Equal("alice", File.ReadAllLines(dossier & "info.txt")(0))
+        Assert.Equal("hugo", File.ReadAllLines(dossier & "info.txt")(0))
         Assert.Equal({"deux.mp3", "une.mp3"}, File.ReadAllLines(dossier & "musique.txt").OrderBy(Function(n) n))
         Assert.True(File.Exists(dossier & "info2.txt"))
         Using archive = ZipFile.OpenRead(dossier & "route.zip")
