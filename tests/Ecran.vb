@@ -76,6 +76,15 @@ Public Module Ecran
         Executer(Sub() Lever(controle, "OnClick", EventArgs.Empty))
     End Sub
 
+    ''' <summary>Un son muet de tant d'octets (8000 par seconde), que le lecteur remplaçant lit jusqu'au bout.</summary>
+    Public Sub EcrireSon(chemin As String, octets As Integer)
+        Using w As New BinaryWriter(File.Create(chemin))
+            w.Write("RIFF".ToCharArray()) : w.Write(36 + octets) : w.Write("WAVEfmt ".ToCharArray()) : w.Write(16)
+            w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8))
+            w.Write("data".ToCharArray()) : w.Write(octets) : w.Write(New Byte(octets - 1) {})
+        End Using
+    End Sub
+
     ''' <summary>Le dépôt d'un fichier glissé sur un contrôle.</summary>
     Public Function Depot(fichier As String) As DragEventArgs
         Return New DragEventArgs(New DataObject(DataFormats.FileDrop, {fichier}), 0, 0, 0, DragDropEffects.All, DragDropEffects.None)

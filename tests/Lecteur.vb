@@ -104,13 +104,9 @@ Public Class Lecteur
         Executer(Sub() Fenetres.Form34.Button1.PerformClick())
         Assert.True(Attendre(Function() DernierMessage() = "Vous devez entrer une adresse"))
 
-        ' un son d'une demi-seconde (8000 octets par seconde), que le lecteur remplaçant lit jusqu'au bout
+        ' un son d'une demi-seconde
         Dim wav = Media("Son court.wav")
-        Using w As New BinaryWriter(File.Create(wav))
-            w.Write("RIFF".ToCharArray()) : w.Write(36 + 4000) : w.Write("WAVEfmt ".ToCharArray()) : w.Write(16)
-            w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8))
-            w.Write("data".ToCharArray()) : w.Write(4000) : w.Write(New Byte(3999) {})
-        End Using
+        EcrireSon(wav, 4000)
         Executer(Sub()
                      Fenetres.Form34.TextBox1.Text = wav
                      Fenetres.Form34.Button1.PerformClick()

@@ -57,10 +57,7 @@ Public Class Streaming
     End Function
 
     Private Sub ArreterLecture()
-        Executer(Sub()
-                     Fenetres.Form1.Timer24.Stop()
-                     Lecteur().Ctlcontrols.stop()
-                 End Sub)
+        Executer(Sub() Lecteur().Ctlcontrols.stop())
     End Sub
 
     <Fact>
@@ -264,6 +261,8 @@ Public Class Streaming
         For i = 1 To 3
             File.WriteAllText(saison & "Serie A Saison 1 Épisode " & i & ".m4v", "")
         Next
+        ' l'épisode 2 dure deux secondes et se lit jusqu'au bout
+        EcrireSon(saison & "Serie A Saison 1 Épisode 2.m4v", 16000)
         ' ce que Timer24 de Form1 écrit pendant la lecture de l'épisode 2
         File.WriteAllLines(variable.dossérie & "/Serie A/Saison.txt", {"1"})
         File.WriteAllLines(variable.dossérie & "/Serie A/épisode.txt", {"2", "00:10", "10", "00:30"})
@@ -279,10 +278,14 @@ Public Class Streaming
             Assert.True(Attendre(Function() Fermee(Fenetres.Form181) AndAlso Fermee(Fenetres.séries)))
             Assert.Equal(saison & "Serie A Saison 1 Épisode 2.m4v", Executer(Function() Lecteur().URL))
             Assert.Equal("lecteur média: Serie A : Saison 1 : Épisode 2", Executer(Function() Fenetres.Form1.Text))
+            ' l'épisode fini, la série en reste à l'épisode 2
+            Assert.True(Attendre(Function() Fenetres.Form1.Text = "lecteur média"))
+            Assert.False(Attendre(Function() File.ReadAllLines(variable.dossérie & "/Serie A/épisode.txt")(0) <> "2", 2))
             ' la même saison depuis le catalogue: déjà téléchargée, elle se regarde sans téléchargement
             OuvrirSeries()
             OuvrirSerie("Serie A")
-            Assert.True(Executer(Function() Fenetres.formséries.PictureBox3.Visible))
+            ' le bouton de lecture tient dans la fenêtre, que sa taille maximale borne
+            Assert.True(Executer(Function() Fenetres.formséries.PictureBox3.Visible AndAlso Fenetres.formséries.PictureBox3.Right + Fenetres.formséries.Width - Fenetres.formséries.ClientSize.Width <= Fenetres.formséries.MaximumSize.Width))
             Assert.Equal("Épisode 2", Executer(Function() Fenetres.formséries.ComboBox2.Text))
             Executer(Sub() Fenetres.formséries.ComboBox2.SelectedIndex = 2)
             Cliquer(Executer(Function() Fenetres.formséries.PictureBox3))
