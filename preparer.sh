@@ -5,7 +5,7 @@ set -u
 cd "$(dirname "$0")"
 sudo=""; [ "$(id -u)" = 0 ] || sudo=sudo
 paquets=""
-for p in mono-complete xvfb xauth espeak-ng python3-pyftpdlib python3-aiosmtpd iputils-ping openssl ca-certificates-mono ffmpeg; do
+for p in mono-complete xvfb xauth espeak-ng python3-pyftpdlib python3-aiosmtpd iputils-ping openssl ca-certificates-mono ffmpeg fonts-urw-base35; do
   dpkg -s $p > /dev/null 2>&1 || paquets="$paquets $p"
 done
 if [ -n "$paquets" ]; then

@@ -35,6 +35,9 @@ Public Module Ecran
             fil.SetApartmentState(ApartmentState.STA)
             fil.IsBackground = True
             fil.Start()
+            ' À la fin du lanceur (résultats écrits), Mono interrompt ce fil et l'attend; un test échoué peut le laisser
+            ' dans une fenêtre modale dont un minuteur attend le réseau sans fin: le processus se termine sans l'attendre.
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Diagnostics.Process.GetCurrentProcess().Kill()
             prêt.WaitOne()
         End SyncLock
         ' L'écran de bienvenue (Form77) a déjà été vu: « Ne plus afficher » (startpage à 22).
