@@ -35,16 +35,6 @@ Public Class Compte
         FermerParametres()
     End Sub
 
-    Private Sub Remplir(nom As String, passe As String, mail As String, conditions As Boolean)
-        Executer(Sub()
-                     Dim f = Fenetres.Form3
-                     f.TextBox4.Text = nom
-                     f.TextBox5.Text = passe
-                     f.TextBox6.Text = mail
-                     f.CheckBox24.Checked = conditions
-                 End Sub)
-    End Sub
-
     <Fact>
     Public Sub Creer_un_compte_l_enregistre_sur_le_serveur()
         OuvrirCompte()

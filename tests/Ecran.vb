@@ -114,17 +114,24 @@ Public Module Ecran
         Lancer(Sub() Fenetres.Form1.OuvrirLesOptionToolStripMenuItem.PerformClick())
         Assert.True(Attendre(Function() Fenetres.Form3.Visible))
         Executer(Sub()
-                     Dim f = Fenetres.Form3
-                     f.ChromeTabcontrol1.SelectedTab = f.TabPage2
-                     f.Button12.PerformClick()
-                     f.TextBox4.Text = compte
-                     f.TextBox5.Text = "motdepasse"
-                     f.TextBox6.Text = compte & "@exemple.fr"
-                     f.CheckBox24.Checked = True
+                     Fenetres.Form3.ChromeTabcontrol1.SelectedTab = Fenetres.Form3.TabPage2
+                     Fenetres.Form3.Button12.PerformClick()
                  End Sub)
+        Remplir(compte, "motdepasse", compte & "@exemple.fr", True)
         Lancer(Sub() Fenetres.Form3.Button6.PerformClick())
         Assert.True(Attendre(Function() Messages.Contains("Votre compte: " & compte & " a bien été créer" & vbNewLine & "Vous pouvez maintenant vous connecter"), 30), String.Join(" | ", Messages))
         FermerParametres()
+    End Sub
+
+    ''' <summary>Le formulaire d'inscription de l'onglet compte: nom, mot de passe, adresse et case des conditions.</summary>
+    Public Sub Remplir(nom As String, passe As String, mail As String, conditions As Boolean)
+        Executer(Sub()
+                     Dim f = Fenetres.Form3
+                     f.TextBox4.Text = nom
+                     f.TextBox5.Text = passe
+                     f.TextBox6.Text = mail
+                     f.CheckBox24.Checked = conditions
+                 End Sub)
     End Sub
 
     ''' <summary>
