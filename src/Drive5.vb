@@ -45,10 +45,18 @@ Public Class Drive5
     End Sub
 
     Private Sub téléchargerfr_DownloadFileCompleted(sender As Object, e As ComponentModel.AsyncCompletedEventArgs) Handles téléchargerfr.DownloadFileCompleted
+        If e.Error IsNot Nothing Then
+            téléchargement = 0
+            Form1.Timer6.Start()
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical)
+            Return
+        End If
         Dim Info = New System.IO.FileInfo((variable.compte) & Drive.ListBox1.SelectedItem)
-        Dim taille As Integer = CInt(Info.Length)
+        Dim taille As Long = Info.Length
         If taille = 0 Then
             IO.File.Delete((variable.compte) & Drive.ListBox1.SelectedItem)
+            téléchargement = 0
+            Form1.Timer6.Start()
         Else
             ProgressBar1.Value = 0
             Label1.Text = "0%"
@@ -91,6 +99,12 @@ Public Class Drive5
     End Sub
 
     Private Sub téléchargerfr2_UploadFileCompleted(sender As Object, e As UploadFileCompletedEventArgs) Handles téléchargerfr2.UploadFileCompleted
+        If e.Error IsNot Nothing Then
+            téléchargement = 0
+            Form1.Timer6.Start()
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical)
+            Return
+        End If
         IO.File.Delete(variable.compte + "(" & Drive.tcon & ")" & " " & Drive.ListBox1.SelectedItem)
         My.Computer.Network.DownloadFile(variable.ipserver & "/Utilisateur/" & Drive2.ComboBox1.SelectedItem & "/mail.txt", variable.compte + "mailtemps.txt")
 
@@ -128,7 +142,14 @@ Public Class Drive5
         smtp.Port = "587"
         smtp.Credentials = New System.Net.NetworkCredential("noreply@partage.example", "SMTP_PASSWORD")
         smtp.EnableSsl = True
-        smtp.Send(Email)
+        Try
+            smtp.Send(Email)
+        Catch ex As Exception
+            téléchargement = 0
+            Form1.Timer6.Start()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Return
+        End Try
         téléchargement = 0
 
         For Each foundFile As String In IO.Directory.GetFiles(variable.cozip)
@@ -155,7 +176,9 @@ Public Class Drive5
                 téléchargerfr.DownloadFileTaskAsync(New Uri(variable.ipsite & "/" & "Utilisateur" & "/" & Drive.tcon & "/" & "Dirve" & "/" & Drive.ListBox1.SelectedItem), (variable.compte) & Drive.ListBox1.SelectedItem)
                 téléchargement = 1
             Catch ex As Exception
-                Timer1.Start()
+                téléchargement = 0
+                Form1.Timer6.Start()
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         Else
             Try
@@ -164,7 +187,9 @@ Public Class Drive5
                 téléchargerfr.DownloadFileTaskAsync(New Uri(variable.ipsite & "/" & "Utilisateur" & "/" & Drive.tcon & "/" & "Dirve" & "/" & Drive.TextBox1.Text & "/" & Drive.ListBox1.SelectedItem), (variable.compte) & Drive.ListBox1.SelectedItem)
                 téléchargement = 1
             Catch ex As Exception
-                Timer1.Start()
+                téléchargement = 0
+                Form1.Timer6.Start()
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
 
         End If
@@ -176,7 +201,9 @@ Public Class Drive5
             téléchargerfr2 = New WebClient
             téléchargerfr2.UploadFileTaskAsync(variable.ipserver & "/Utilisateur/" & Drive2.ComboBox1.SelectedItem & "/driveattfile/(" & Drive.tcon & ")" & " " & Drive.ListBox1.SelectedItem, variable.compte + "(" & Drive.tcon & ")" & " " & Drive.ListBox1.SelectedItem)
         Catch ex As Exception
-            Timer2.Start()
+            téléchargement = 0
+            Form1.Timer6.Start()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
