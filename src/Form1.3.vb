@@ -18,9 +18,9 @@ Partial Public Class Form1
             Dim fichier As New FileInfo(My.Application.CommandLineArgs(0))
             If fichier.Exists Then
                 TextBox3.Text = Path.GetFullPath(fichier.ToString)
-                ' EndsWith here is case-sensitive, so "song.MP3" falls through to the incompatible
-                ' warning; only ".AVI" and ".MP4" are accepted in upper case.
-                If TextBox3.Text.EndsWith(".mp3") Then
+                ' EndsWith here ignores case, so "song.MP3" is accepted like "song.mp3" and only
+                ' unlisted extensions fall through to the incompatible warning.
+                If TextBox3.Text.EndsWith(".mp3", StringComparison.OrdinalIgnoreCase) Then
                     AxWindowsMediaPlayer1.URL = TextBox3.Text
                     PictureBox2.Show()
                     PictureBox1.Hide()
@@ -38,7 +38,7 @@ Partial Public Class Form1
                     TextBox1.Text = AxWindowsMediaPlayer1.URL
                     Me.Text = variable.lecteurnom + ": " + AxWindowsMediaPlayer1.currentMedia.name
                     start()
-                ElseIf TextBox3.Text.EndsWith(".mp4") Or TextBox3.Text.EndsWith(".mkv") Or TextBox3.Text.EndsWith(".avi") Or TextBox3.Text.EndsWith(".mov") Or TextBox3.Text.EndsWith(".wmv") Or TextBox3.Text.EndsWith(".ts") Or TextBox3.Text.EndsWith(".m4v") Or TextBox3.Text.EndsWith(".AVI") Or TextBox3.Text.EndsWith(".MP4") Then
+                ElseIf TextBox3.Text.EndsWith(".mp4", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".mkv", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".avi", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".mov", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".wmv", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".ts", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".m4v", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".AVI") Or TextBox3.Text.EndsWith(".MP4") Then
                     PictureBox3.Anchor = AnchorStyles.None
                     OpenFileDialog2.FileName = TextBox3.Text
                     AxWindowsMediaPlayer1.Ctlcontrols.stop()
