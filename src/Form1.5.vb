@@ -73,7 +73,7 @@ Partial Public Class Form1
             AxWindowsMediaPlayer1.settings.volume = volumep
             Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
             PictureBox8.Hide()
-        ElseIf e.Shift = True And e.KeyData = Keys.F3 Then
+        ElseIf e.Shift = True And e.KeyCode = Keys.F3 Then
             volumep = AxWindowsMediaPlayer1.settings.volume.ToString
             volumep += 1
             AxWindowsMediaPlayer1.settings.volume = volumep
