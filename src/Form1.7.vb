@@ -33,6 +33,7 @@ Partial Public Class Form1
             reqftp.Method = WebRequestMethods.Ftp.DeleteFile
             reqftp.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim ftpresp As FtpWebResponse = CType(reqftp.GetResponse, FtpWebResponse)
+            ftpresp.Close()
         Catch ex As Exception
         End Try
         Try
@@ -41,6 +42,7 @@ Partial Public Class Form1
             reqftp.Method = WebRequestMethods.Ftp.DeleteFile
             reqftp.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim ftpresp As FtpWebResponse = CType(reqftp.GetResponse, FtpWebResponse)
+            ftpresp.Close()
         Catch ex As Exception
         End Try
         Try
@@ -58,9 +60,10 @@ Partial Public Class Form1
             reqftp.Method = WebRequestMethods.Ftp.RemoveDirectory
             reqftp.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim ftpresp As FtpWebResponse = CType(reqftp.GetResponse, FtpWebResponse)
-            deco3()
+            ftpresp.Close()
         Catch ex As Exception
         End Try
+        deco3()
     End Sub
 
     Public Sub deco3()
@@ -384,6 +387,8 @@ Partial Public Class Form1
         Try
             If My.Computer.Network.Ping("www.google.com") Then
                 servertemps1()
+            Else
+                Timer18.Start()
             End If
         Catch ex As Exception
             Timer18.Start()
@@ -443,8 +448,8 @@ Partial Public Class Form1
                 NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
                 servertemps = 1
                 servertemps2 = 0
-                Timer18.Start()
             End If
+            Timer18.Start()
         End Try
 
     End Sub
