@@ -64,6 +64,7 @@ Partial Public Class Form1
         Else
 
         End If
+        System.IO.Compression.ZipFile.CreateFromDirectory(repertoireavis, mesbacup + "\lecteur média backup du " + Today.Day.ToString + "-" + Today.Month.ToString + "-" + Today.Year.ToString + " a " + TimeOfDay.Hour.ToString + "h" + TimeOfDay.Minute.ToString + ".zip")
         Dim myWriter As StreamWriter = New StreamWriter(lastedbackup)
         myWriter.WriteLine(1)
         myWriter.WriteLine(Today.Day)
@@ -72,10 +73,17 @@ Partial Public Class Form1
         myWriter.WriteLine(TimeOfDay.Hour)
         myWriter.WriteLine(TimeOfDay.Minute)
         myWriter.Close()
-        System.IO.Compression.ZipFile.CreateFromDirectory(repertoireavis, mesbacup + "\lecteur média backup du " + Today.Day.ToString + "-" + Today.Month.ToString + "-" + Today.Year.ToString + " a " + TimeOfDay.Hour.ToString + "h" + TimeOfDay.Minute.ToString + ".zip")
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        BCstart = 0
+        If e.Error IsNot Nothing Then
+            NotifyIcon1.BalloonTipTitle = "Sauvegarde"
+            NotifyIcon1.BalloonTipText = "Échec de la Sauvegarde"
+            NotifyIcon1.ShowBalloonTip(1)
+            Timer19.Start()
+            Exit Sub
+        End If
         Dim lines As String() = System.IO.File.ReadAllLines(fichierconfigbackup)
         If lines(4) = 2 And tree = 0 Then
             BCstart = 0
@@ -200,8 +208,7 @@ Partial Public Class Form1
             VideoTitle = AxWindowsMediaPlayer1.currentMedia.name
             Text = lecteurnom + ": " + VideoTitle
         Catch ex As Exception
-            VideoTitle = AxWindowsMediaPlayer1.currentMedia.name
-            Text = lecteurnom + ": " + VideoTitle
+            Text = lecteurnom
         End Try
 
     End Sub
