@@ -259,7 +259,7 @@ Partial Public Class Form1
     Private Sub MisAJoursToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MisAJoursToolStripMenuItem.Click
         Try
             ' Ping throws when there is no usable network, which the outer Catch reports as being
-            ' offline. If the ping just returns False, no message is shown at all.
+            ' offline. If the ping just returns False, the same message is shown.
             If My.Computer.Network.Ping("www.google.com") Then
 
                 Try
@@ -272,6 +272,8 @@ Partial Public Class Form1
                 Catch ex As Exception
                     MsgBox("Le serveur de Lecteur média est indisponible !!!", MsgBoxStyle.Critical)
                 End Try
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
@@ -510,6 +512,8 @@ Partial Public Class Form1
                         Exit Sub
                     End If
                 End Try
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
@@ -546,6 +550,8 @@ Partial Public Class Form1
                 Catch ex As Exception
                     MsgBox("Le serveur de Lecteur média est indisponible", MsgBoxStyle.Critical)
                 End Try
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information, "Hors connexion")
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information, "Hors connexion")

@@ -25,7 +25,7 @@ Partial Public Class Form1
             Try
                 ' Ping throws when the host can't be reached at network level. That exception
                 ' lands in the outer Catch and is reported as no internet. A plain False result
-                ' skips the rest of the branch and shows no message.
+                ' shows the same message.
                 If My.Computer.Network.Ping("www.google.com") Then
                     Try
                         Dim WR As New Net.WebClient
@@ -40,6 +40,8 @@ Partial Public Class Form1
                         ' unavailable.
                         MsgBox("Le serveur de Lecteur média est indisponible", MsgBoxStyle.Critical)
                     End Try
+                Else
+                    MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
                 End If
             Catch ex As Exception
                 MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
@@ -386,7 +388,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Only the ping is checked here, not the service's status file. A False result does nothing.
+    ''' Only the ping is checked here, not the service's status file. A False result shows the offline message.
     ''' </summary>
     Private Sub LançerEbookToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LançerEbookToolStripMenuItem.Click
         Try
@@ -395,6 +397,8 @@ Partial Public Class Form1
                 ' The player form is hidden rather than closed, so it stays alive while the e-book
                 ' window is shown.
                 Me.Hide()
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)

@@ -16,6 +16,8 @@ Partial Public Class Form1
         Try
             If My.Computer.Network.Ping("www.google.com") Then
                 YouTube_Downloader.ShowDialog()
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)

@@ -127,6 +127,8 @@ Partial Public Class Form1
 
                 séries.ShowDialog()
 
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("Le serveur de lecteur média est indisponible", MsgBoxStyle.Critical)
@@ -238,6 +240,8 @@ Partial Public Class Form1
                     MsgBox("Le serveur de lecteur média est indisponible", MsgBoxStyle.Exclamation)
                     Exit Sub
                 End Try
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)

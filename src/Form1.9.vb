@@ -21,7 +21,7 @@ Partial Public Class Form1
             ' version file.
             If canalmis = 0 Then
                 MsgBox("Le lecteur est à jour version: " & vr, MsgBoxStyle.Information)
-                If My.Computer.Info.OSVersion.Contains("7") Then
+                If My.Computer.Info.OSVersion.StartsWith("6.1.") Then
                     MsgBox("Tu es encore sur Windows 7 en 2023 !!!", MsgBoxStyle.Information)
                 End If
             Else
@@ -29,7 +29,7 @@ Partial Public Class Form1
                 Dim datadev As String = checkupdatedev.DownloadString("http://media-server.example/app/verdev.txt")
                 If vrdev = datadev Then
                     MsgBox("Le lecteur est à jour version: " & vr2, MsgBoxStyle.Information)
-                    If My.Computer.Info.OSVersion.Contains("7") Then
+                    If My.Computer.Info.OSVersion.StartsWith("6.1.") Then
                         MsgBox("Tu es encore sur Windows 7 en 2023 !!!", MsgBoxStyle.Information)
                     End If
                 Else
@@ -83,7 +83,9 @@ Partial Public Class Form1
             ' image path.
             Dim imglines() As String = IO.File.ReadAllLines(imgmusique)
             If imglines(0) = 1 Then
+                Dim ancienneimage As System.Drawing.Image = PictureBox2.Image
                 PictureBox2.Image = System.Drawing.Image.FromFile(imglines(2))
+                If ancienneimage IsNot Nothing Then ancienneimage.Dispose()
             Else
 
             End If
@@ -166,6 +168,8 @@ Partial Public Class Form1
                     MsgBox("Le serveur de Lecteur média est indisponible !!!", MsgBoxStyle.Critical)
                 End Try
 
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
@@ -190,6 +194,8 @@ Partial Public Class Form1
                     MsgBox("Le serveur de Lecteur média est indisponible !!!", MsgBoxStyle.Critical)
                 End Try
 
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
@@ -214,6 +220,8 @@ Partial Public Class Form1
                 Catch ex As Exception
                     MsgBox("Le serveur de Lecteur média est indisponible !!!", MsgBoxStyle.Critical)
                 End Try
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)

@@ -246,6 +246,8 @@ Partial Public Class Form3
         Try
             If My.Computer.Network.Ping("www.Google.com") Then
                 testeradio()
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information, "Hors connexion")
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information, "Hors connexion")

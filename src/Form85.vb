@@ -20,9 +20,11 @@ Public Class Form85
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Try
-            ' Only an exception shows the offline message; a ping that returns False does nothing.
+            ' An exception and a ping that returns False both show the offline message.
             If My.Computer.Network.Ping("www.Google.com") Then
                 internet()
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information, "Hors connexion")
             End If
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information, "Hors connexion")
