@@ -374,7 +374,6 @@ Public Class Form11
                 lang4()
 
             End If
-            lang4()
         Else
             ' The default settings1 has four lines, 0, 1, 1 and 0; the probes below extend it to
             ' seven lines.
@@ -550,7 +549,6 @@ Public Class Form11
             set3()
         End If
 
-        set3()
     End Sub
     ''' <summary>
     ''' The default settings3 holds 0, 1, 1 and 0.
