@@ -124,6 +124,7 @@ Partial Public Class Form12
 
     Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
         ' Clicking the mute picture sets the volume to 1, not to its level before muting.
+        AxWindowsMediaPlayer1.settings.mute = False
         AxWindowsMediaPlayer1.settings.volume = 1
         Label1.Text = "volume: " & AxWindowsMediaPlayer1.settings.volume & "%"
         PictureBox6.Hide()
@@ -205,7 +206,12 @@ Partial Public Class Form12
         If o.ShowDialog = DialogResult.OK Then
             ListBox1.Items.Clear()
             TextBox1.Text = o.SelectedPath
-            mp3s = Directory.GetFiles(o.SelectedPath, "*.mp3")
+            Try
+                mp3s = Directory.GetFiles(o.SelectedPath, "*.mp3")
+            Catch
+                a.Close()
+                Throw
+            End Try
             For Each elem As String In mp3s
                 Dim v As New FileInfo(elem)
                 ListBox1.Items.Add(v.Name)
@@ -232,10 +238,12 @@ Partial Public Class Form12
                 StopToolStripMenuItem.Enabled = True
                 ListBox1.SetSelected(0, True)
             Next
-            Form1.NotifyIcon1.BalloonTipTitle = "lecteur média"
-            Form1.NotifyIcon1.BalloonTipText = "vous écouter: " & AxWindowsMediaPlayer1.currentMedia.name
-            Form1.NotifyIcon1.ShowBalloonTip(1)
-            Timer1.Start()
+            If ListBox1.Items.Count > 0 Then
+                Form1.NotifyIcon1.BalloonTipTitle = "lecteur média"
+                Form1.NotifyIcon1.BalloonTipText = "vous écouter: " & AxWindowsMediaPlayer1.currentMedia.name
+                Form1.NotifyIcon1.ShowBalloonTip(1)
+                Timer1.Start()
+            End If
             ' With no MP3 in the folder, the loop body never ran: nothing was loaded and the
             ' writer is still open. It is closed here before the user is told.
             If ListBox1.Items.Count = 0 Then
@@ -624,10 +632,16 @@ Partial Public Class Form12
             ' checked, so a rejected archive leaves nothing behind.
             Directory.CreateDirectory(dosplaylist & "\temp\")
             Dim f As String = OpenFileDialog1.FileName
-            ZipFile.ExtractToDirectory(f, dosplaylist & "\temp\")
-            Dim b() As String
-            b = File.ReadAllLines(dosplaylist & "\temp\nom.txt")
-            nom = b(0).ToString
+            Try
+                ZipFile.ExtractToDirectory(f, dosplaylist & "\temp\")
+                Dim b() As String
+                b = File.ReadAllLines(dosplaylist & "\temp\nom.txt")
+                nom = b(0).ToString
+            Catch ex As Exception
+                Directory.Delete(dosplaylist & "\temp\", True)
+                MsgBox("L’Importation de la playlist est corrompus", MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
             Directory.Delete(dosplaylist & "\temp\", True)
             If Not nomplaylistvalide(nom) Then
                 MsgBox("L’Importation de la playlist: " & nom & " est corrompus", MsgBoxStyle.Critical)
