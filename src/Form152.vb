@@ -53,15 +53,18 @@ Public Class Form152
             eeeeeeee.WriteLine(0)
             eeeeeeee.Close()
             Form1.NotifyIcon1.Visible = False
-            Dim fh() As String = System.IO.File.ReadAllLines(variable.dosparamètres & "\widgets\lançer.txt")
-            If fh(0) = 1 Then
-                killProcess("widgets.exe")
-                Dim hhh007 As New StreamWriter(variable.dosparamètres & "\widgets\lançer.txt")
-                hhh007.WriteLine(0)
-                hhh007.Close()
-                Call Process.Start(Application.StartupPath & "\widget restart")
-            Else
-            End If
+            Try
+                Dim fh() As String = System.IO.File.ReadAllLines(variable.dosparamètres & "\widgets\lançer.txt")
+                If fh(0) = 1 Then
+                    killProcess("widgets.exe")
+                    Dim hhh007 As New StreamWriter(variable.dosparamètres & "\widgets\lançer.txt")
+                    hhh007.WriteLine(0)
+                    hhh007.Close()
+                    Call Process.Start(Application.StartupPath & "\widget restart")
+                Else
+                End If
+            Catch ex As Exception
+            End Try
             Call Process.Start(Application.StartupPath & "\rememarage")
             End
         End If
