@@ -6,6 +6,9 @@ Public Class Form178
     ''' </summary>
     Dim dl As Integer = 1
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' Parts are not zero-padded, so 9:07 gives "9h7". A second run in the same minute finds
+        ' the archive already there and throws.
+        ZipFile.CreateFromDirectory(variable.repertoireavis, variable.mesbacup & "\lecteur média backup du " & Today.Day & "-" & Today.Month & "-" & Today.Year & " a " & TimeOfDay.Hour & "h" & TimeOfDay.Minute & ".zip")
         ' The completion handler reads these lines back in this order: flag 1, day, month, year,
         ' hour, minute.
         Dim lastedbackup As New StreamWriter(variable.lastedbackup)
@@ -16,9 +19,6 @@ Public Class Form178
         lastedbackup.WriteLine(TimeOfDay.Hour)
         lastedbackup.WriteLine(TimeOfDay.Minute)
         lastedbackup.Close()
-        ' Parts are not zero-padded, so 9:07 gives "9h7". A second run in the same minute finds
-        ' the archive already there and throws.
-        ZipFile.CreateFromDirectory(variable.repertoireavis, variable.mesbacup & "\lecteur média backup du " & Today.Day & "-" & Today.Month & "-" & Today.Year & " a " & TimeOfDay.Hour & "h" & TimeOfDay.Minute & ".zip")
     End Sub
 
     Private Sub Form178_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -36,6 +36,11 @@ Public Class Form178
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' Cleared before Me.Close, or Closing would cancel the close.
         dl = 0
+        If e.Error IsNot Nothing Then
+            MsgBox("La sauvegarde a échoué : " & e.Error.Message, vbCritical)
+            Me.Close()
+            Return
+        End If
         MsgBox("La sauvegarde c'est effectuer avec sucées", vbInformation)
         Form3.ListBox5.Items.Clear()
         Dim countries() As String = Directory.GetFiles(variable.mesbacup)

@@ -9,6 +9,9 @@ Public Class Form179
     ''' Runs on the worker thread, so it touches only files, never controls.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' The name is precise to the minute, so a rerun within that minute hits an existing
+        ' archive and throws.
+        ZipFile.CreateFromDirectory(variable.repertoireavis, variable.mesbacup & "\lecteur média backup du " & Today.Day & "-" & Today.Month & "-" & Today.Year & " a " & TimeOfDay.Hour & "h" & TimeOfDay.Minute & ".zip")
         ' Lines must match the reader below: flag, day, month, year, hour, minute.
         Dim lastedbackup As New StreamWriter(variable.lastedbackup)
         lastedbackup.WriteLine(1)
@@ -18,9 +21,6 @@ Public Class Form179
         lastedbackup.WriteLine(TimeOfDay.Hour)
         lastedbackup.WriteLine(TimeOfDay.Minute)
         lastedbackup.Close()
-        ' The name is precise to the minute, so a rerun within that minute hits an existing
-        ' archive and throws.
-        ZipFile.CreateFromDirectory(variable.repertoireavis, variable.mesbacup & "\lecteur média backup du " & Today.Day & "-" & Today.Month & "-" & Today.Year & " a " & TimeOfDay.Hour & "h" & TimeOfDay.Minute & ".zip")
     End Sub
 
     Private Sub Form179_Load(sender As Object, e As EventArgs) Handles Me.Load
