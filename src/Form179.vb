@@ -39,6 +39,11 @@ Public Class Form179
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         dl = 0
+        If e.Error IsNot Nothing Then
+            MsgBox("La sauvegarde a échoué : " & e.Error.Message, vbCritical)
+            Me.Close()
+            Exit Sub
+        End If
         MsgBox("La sauvegarde en cours c'est effectuer avec sucées", vbInformation)
         Form3.ListBox5.Items.Clear()
         ' Lists every file in the backup folder, not only archives.
