@@ -6,6 +6,8 @@ Public Class Form182
     ''' </summary>
     Dim dl As Integer = 1
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' Numbers are not zero-padded, so 14 h 7 min gives "a 14h7" in the zip name.
+        IO.Compression.ZipFile.CreateFromDirectory(repertoireavis, mesbacup & "\lecteur média backup" & " du " & Today.Day & "-" & Today.Month & "-" & Today.Year & " a " & TimeOfDay.Hour & "h" & TimeOfDay.Minute & ".zip")
         ' Line order is a fixed layout read back at completion: the flag 1, then day, month, year,
         ' hour, minute.
         Dim [cdate] As New StreamWriter(lastedbackup)
@@ -16,8 +18,6 @@ Public Class Form182
         [cdate].WriteLine(TimeOfDay.Hour)
         [cdate].WriteLine(TimeOfDay.Minute)
         [cdate].Close()
-        ' Numbers are not zero-padded, so 14 h 7 min gives "a 14h7" in the zip name.
-        IO.Compression.ZipFile.CreateFromDirectory(repertoireavis, mesbacup & "\lecteur média backup" & " du " & Today.Day & "-" & Today.Month & "-" & Today.Year & " a " & TimeOfDay.Hour & "h" & TimeOfDay.Minute & ".zip")
     End Sub
     Private Sub Form182_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim themetoload As String() = File.ReadAllLines(théme)
@@ -32,6 +32,11 @@ Public Class Form182
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' Clear the flag before Me.Close below, otherwise the Closing handler cancels this close.
         dl = 0
+        If e.Error IsNot Nothing Then
+            MsgBox("La sauvegarde a échoué : " & e.Error.Message, MsgBoxStyle.Critical)
+            Me.Close()
+            Return
+        End If
         MsgBox("La sauvegarde c'est effectuer avec sucées", MsgBoxStyle.Information)
         Form3.ListBox5.Items.Clear()
         For Each s As String In Directory.GetFiles(mesbacup)

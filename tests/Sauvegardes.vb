@@ -121,6 +121,18 @@ Public Class Sauvegardes
         Assert.Equal("La sauvegarde: " & nouvelle & " a bien été supprimer", DernierMessage())
         Assert.False(File.Exists(variable.mesbacup & "/" & nouvelle))
         Assert.DoesNotContain(nouvelle, Executer(Function() Fenetres.Form3.ListBox5.Items.Cast(Of String).ToArray()))
+
+        ' l'archive de cette minute existe déjà: la sauvegarde échoue et le dit
+        Dim occupees = {Now, Now.AddMinutes(1)}.Select(Function(t) variable.mesbacup & "/lecteur média backup du " & t.Day & "-" & t.Month & "-" & t.Year & " a " & t.Hour & "h" & t.Minute & ".zip").ToArray()
+        For Each occupee In occupees
+            File.WriteAllText(occupee, "")
+        Next
+        Ouvrir(Function() Fenetres.Form3.Button27, Function() Fenetres.Form182)
+        Assert.True(Attendre(Function() Not Fenetres.Form182.Visible, 60), Ecrans())
+        Assert.StartsWith("La sauvegarde a échoué", DernierMessage())
+        For Each occupee In occupees
+            File.Delete(occupee)
+        Next
         Fermer()
     End Sub
     <Fact>
