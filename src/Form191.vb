@@ -89,18 +89,17 @@ Public Class Form191
             Dim request4 As FtpWebRequest = WebRequest.Create(variable.ipserver & "/playlist/" & ComboBox1.SelectedItem & "/")
             request4.Credentials = New NetworkCredential("brirono", variable.passftp)
             request4.Method = WebRequestMethods.Ftp.ListDirectory
-            Dim reader5 As StreamReader
-            reader5 = New StreamReader(request4.GetResponse().GetResponseStream())
-            Dim ligne As String = reader5.ReadLine()
-            While ligne IsNot Nothing
-                ' Remote names that would land outside cozip are skipped. Only the ones kept are
-                ' mirrored as empty local folders for the name check below.
-                If EstDansDossier(variable.cozip, ligne) Then
-                    IO.Directory.CreateDirectory(variable.cozip + ligne)
-                End If
-                ligne = reader5.ReadLine()
-            End While
-            reader5.Close()
+            Using reader5 As New StreamReader(request4.GetResponse().GetResponseStream())
+                Dim ligne As String = reader5.ReadLine()
+                While ligne IsNot Nothing
+                    ' Remote names that would land outside cozip are skipped. Only the ones kept are
+                    ' mirrored as empty local folders for the name check below.
+                    If EstDansDossier(variable.cozip, ligne) Then
+                        IO.Directory.CreateDirectory(variable.cozip + ligne)
+                    End If
+                    ligne = reader5.ReadLine()
+                End While
+            End Using
             ' The name is taken when the remote listing held a folder of that name. The mirror is
             ' cleared either way, and only a free name leads on to upplaylist.
             If IO.Directory.Exists(variable.cozip + Label4.Text) Then
@@ -146,16 +145,15 @@ Public Class Form191
             Dim request4 As FtpWebRequest = WebRequest.Create(variable.ipserver & "/playlist/" & ComboBox1.SelectedItem & "/")
             request4.Credentials = New NetworkCredential("brirono", variable.passftp)
             request4.Method = WebRequestMethods.Ftp.ListDirectory
-            Dim reader5 As StreamReader
-            reader5 = New StreamReader(request4.GetResponse().GetResponseStream())
-            Dim ligne As String = reader5.ReadLine()
-            While ligne IsNot Nothing
-                If EstDansDossier(variable.cozip, ligne) Then
-                    IO.Directory.CreateDirectory(variable.cozip + ligne)
-                End If
-                ligne = reader5.ReadLine()
-            End While
-            reader5.Close()
+            Using reader5 As New StreamReader(request4.GetResponse().GetResponseStream())
+                Dim ligne As String = reader5.ReadLine()
+                While ligne IsNot Nothing
+                    If EstDansDossier(variable.cozip, ligne) Then
+                        IO.Directory.CreateDirectory(variable.cozip + ligne)
+                    End If
+                    ligne = reader5.ReadLine()
+                End While
+            End Using
             If IO.Directory.Exists(variable.cozip + Label4.Text) Then
                 For Each fil As String In Directory.GetDirectories(variable.cozip) ' pour ne pas avoir de soucis on supprime la playliste que nous voulons upload
                     Dim di As FileInfo = New FileInfo(fil)
@@ -212,10 +210,11 @@ Public Class Form191
         Dim owner() As String = System.IO.File.ReadAllLines(variable.compteco)
 
 
-        sw2 = New StreamWriter(variable.dosplaylist + "\info.txt")
         ' Only the first line of the account file is used. An empty file throws here, and the
         ' caller's Catch restarts Timer1.
-        sw2.WriteLine((owner(0)))
+        Dim proprio As String = owner(0)
+        sw2 = New StreamWriter(variable.dosplaylist + "\info.txt")
+        sw2.WriteLine((proprio))
         sw2.Close()
 
         ' fin
@@ -334,6 +333,8 @@ Public Class Form191
             WRResponse1.Close()
 
             upplaylist2()
+        Catch ex As WebException When TypeOf ex.Response Is FtpWebResponse AndAlso DirectCast(ex.Response, FtpWebResponse).StatusCode = FtpStatusCode.ActionNotTakenFileUnavailable
+            MsgBox("Le dossier de la playlist: " + Label4.Text + " n'a pas pu être créé sur le serveur.", MsgBoxStyle.Critical)
         Catch ex As Exception
             Timer3.Start()
             ' erreur si servrur pas allumer '
