@@ -181,8 +181,8 @@ Partial Public Class Form21
         ' Value is the playback position in whole seconds. Maximum is the media duration plus one,
         ' so a 90.4 s track gives 91.
         If AxWindowsMediaPlayer1.playState = WMPLib.WMPPlayState.wmppsPlaying Or AxWindowsMediaPlayer1.playState = WMPLib.WMPPlayState.wmppsPaused Then
-            GunaMetroTrackBar1.Value = AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
             GunaMetroTrackBar1.Maximum = AxWindowsMediaPlayer1.currentMedia.duration + 1
+            GunaMetroTrackBar1.Value = AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
         Else
             GunaMetroTrackBar1.Value = 0
         End If
