@@ -83,12 +83,16 @@ Public Class Form24
         TextBox1.Clear()
     End Sub
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        Dim connecte As Boolean = False
         Try
-            If My.Computer.Network.Ping("www.google.com") Then
+            connecte = My.Computer.Network.Ping("www.google.com")
+            If connecte Then
                 mail()
             Else
                 MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
             End If
+        Catch ex As Exception When connecte
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information)
         End Try
@@ -112,19 +116,21 @@ Public Class Form24
         Dim dec2 As ICryptoTransform = cryptos2.CreateDecryptor() 'Decrypt those bytes
         Dim bytesdecrypted2 As Byte() = dec2.TransformFinalBlock(encbytes2, 0, encbytes2.Length)
         Dim decryptedData2 As String = System.Text.Encoding.UTF8.GetString(bytesdecrypted2)
-        Dim client As New Net.WebClient
-        Dim pass As String = client.DownloadString("http://files.player.example/app/passmail.txt")
+        Dim pass As String
+        Using client As New Net.WebClient
+            pass = client.DownloadString("http://files.player.example/app/passmail.txt")
+        End Using
         Dim mailBody As String = "Vous avez oublier le mots de passe du control parental de: " & nomprofils & vbCrLf & vbCrLf & "Le mots de passe est: " & decryptedData2
-        Dim Msg As New MailMessage
-        Dim SmtpMail As New SmtpClient("mail48.lwspanel.com")
-        Msg.From = New MailAddress("noreply@player.example")
-        Msg.To.Add(decryptedData)   ' Et la adresse du destinataire
-        Msg.Subject = "Mots de passe oublier" 'Le sujet du mail 
-        Msg.Body = mailBody    'Le corps du message 
-        SmtpMail.Port = "587"
-        SmtpMail.Credentials = New Net.NetworkCredential("noreply@player.example", pass)
-        SmtpMail.EnableSsl = True
-        SmtpMail.Send(Msg)    'L'envoi du mail 
+        Using Msg As New MailMessage, SmtpMail As New SmtpClient("mail48.lwspanel.com")
+            Msg.From = New MailAddress("noreply@player.example")
+            Msg.To.Add(decryptedData)   ' Et la adresse du destinataire
+            Msg.Subject = "Mots de passe oublier" 'Le sujet du mail 
+            Msg.Body = mailBody    'Le corps du message 
+            SmtpMail.Port = "587"
+            SmtpMail.Credentials = New Net.NetworkCredential("noreply@player.example", pass)
+            SmtpMail.EnableSsl = True
+            SmtpMail.Send(Msg)    'L'envoi du mail 
+        End Using
         MsgBox("Votre mot de passe a été envoyé sur votre l'adresse mail", MsgBoxStyle.Information)
     End Sub
 End Class
