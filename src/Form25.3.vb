@@ -54,6 +54,7 @@ Partial Public Class Form25
                     rq.Method = WebRequestMethods.Ftp.DeleteFile
                     rq.Credentials = New NetworkCredential("ftpuser", passftp)
                     Dim rp As FtpWebResponse = DirectCast(rq.GetResponse, FtpWebResponse)
+                    rp.Close()
 
                     listb2ab -= 1
 
@@ -67,12 +68,14 @@ Partial Public Class Form25
                 ditr.Method = System.Net.WebRequestMethods.Ftp.RemoveDirectory
                 ditr.Credentials = New System.Net.NetworkCredential("ftpuser", passftp)
                 Dim ditrr As FtpWebResponse = DirectCast(ditr.GetResponse, FtpWebResponse)
+                ditrr.Close()
 
 
                 Dim frd As FtpWebRequest = DirectCast(Net.WebRequest.Create(ipserver & "/utilisateur/" & readpublier(0) & "/musique/" & ListBox1.SelectedItem & " - " & "Autre" & "/url.txt"), Net.FtpWebRequest)
                 frd.Method = Net.WebRequestMethods.Ftp.DeleteFile
                 frd.Credentials = New System.Net.NetworkCredential("ftpuser", passftp)
                 Dim fr As FtpWebResponse = DirectCast(frd.GetResponse, FtpWebResponse)
+                fr.Close()
 
 
                 Dim ftpRequestd As Net.FtpWebRequest = Net.WebRequest.Create(ipserver & "/Musique/find/" & ListBox1.SelectedItem & ".txt")
@@ -81,6 +84,7 @@ Partial Public Class Form25
 
 
                 Dim ftmp As FtpWebResponse = ftpRequestd.GetResponse
+                ftmp.Close()
 
 
                 Dim ftpRequest As Net.FtpWebRequest = Net.WebRequest.Create(ipserver & "/utilisateur/" & readpublier(0) & "/musique/" & ListBox1.SelectedItem & " - " & "Autre" & "/")
@@ -88,6 +92,7 @@ Partial Public Class Form25
                 ftpRequest.Credentials = New NetworkCredential("ftpuser", passftp)
 
                 Dim response As Net.FtpWebResponse = ftpRequest.GetResponse
+                response.Close()
 
                 ListBox9.Items.Clear()
 
