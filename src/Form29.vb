@@ -54,7 +54,7 @@ Public Class Form29
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         Dim sw As New StreamWriter(variable.historique)
-        sw.WriteLine(0)
+        sw.Write(String.Empty)
         sw.Close()
 
         ListBox1.Items.Clear()

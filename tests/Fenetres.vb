@@ -212,7 +212,7 @@ Public Class FenetresDeForm1
         Assert.Equal(File.ReadAllLines(variable.historique), Executer(Function() Fenetres.Form29.ListBox1.Items.Cast(Of String).ToArray()))
         Executer(Sub() Fenetres.Form29.Button1.PerformClick())
         Assert.True(Attendre(Function() Not Fenetres.Form29.Modal))
-        Assert.Equal({"0"}, File.ReadAllLines(variable.historique))
+        Assert.Empty(File.ReadAllLines(variable.historique))
         Assert.Equal(0, Executer(Function() F.ListBox1.Items.Count))
     End Sub
 
