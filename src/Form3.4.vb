@@ -226,25 +226,25 @@ Partial Public Class Form3
             Dim result8 As Double = (restantspace / total) * 100
 
 
-            CircularProgressBar1.Value = CInt(Math.Round(result))
+            CircularProgressBar1.Value = Math.Max(CircularProgressBar1.Minimum, Math.Min(CircularProgressBar1.Maximum, CInt(Math.Round(result))))
             CircularProgressBar1.Text = CircularProgressBar1.Value & "%"
 
-            CircularProgressBar3.Value = CInt(Math.Round(result2))
+            CircularProgressBar3.Value = Math.Max(CircularProgressBar3.Minimum, Math.Min(CircularProgressBar3.Maximum, CInt(Math.Round(result2))))
             CircularProgressBar3.Text = CircularProgressBar3.Value & "%"
 
-            CircularProgressBar4.Value = CInt(Math.Round(result4))
+            CircularProgressBar4.Value = Math.Max(CircularProgressBar4.Minimum, Math.Min(CircularProgressBar4.Maximum, CInt(Math.Round(result4))))
             CircularProgressBar4.Text = CircularProgressBar4.Value & "%"
 
-            CircularProgressBar5.Value = CInt(Math.Round(result5))
+            CircularProgressBar5.Value = Math.Max(CircularProgressBar5.Minimum, Math.Min(CircularProgressBar5.Maximum, CInt(Math.Round(result5))))
             CircularProgressBar5.Text = CircularProgressBar5.Value & "%"
 
-            CircularProgressBar6.Value = CInt(Math.Round(result7))
+            CircularProgressBar6.Value = Math.Max(CircularProgressBar6.Minimum, Math.Min(CircularProgressBar6.Maximum, CInt(Math.Round(result7))))
             CircularProgressBar6.Text = CircularProgressBar6.Value & "%"
 
-            CircularProgressBar7.Value = CInt(Math.Round(result6))
+            CircularProgressBar7.Value = Math.Max(CircularProgressBar7.Minimum, Math.Min(CircularProgressBar7.Maximum, CInt(Math.Round(result6))))
             CircularProgressBar7.Text = CircularProgressBar7.Value & "%"
 
-            CircularProgressBar8.Value = CInt(Math.Round(result8))
+            CircularProgressBar8.Value = Math.Max(CircularProgressBar8.Minimum, Math.Min(CircularProgressBar8.Maximum, CInt(Math.Round(result8))))
             CircularProgressBar8.Text = CircularProgressBar8.Value & "%"
 
             Dim avisinform = func_RoundTaille(fichierpanneauinfo)
@@ -881,11 +881,13 @@ Partial Public Class Form3
             ' resolution is available, and that leads to the Catch, which also removes TabPage20.
             If My.Computer.Network.Ping("www.google.com") Then
 
-                Dim client As New WebClient()
+                Dim serveur As String
+                Using client As New WebClient()
 
-                ' DownloadString runs synchronously on the UI thread. The form does not finish
-                ' loading until the reply arrives or the request fails.
-                Dim serveur = client.DownloadString("http://status.example/app/server%20temps.txt")
+                    ' DownloadString runs synchronously on the UI thread. The form does not finish
+                    ' loading until the reply arrives or the request fails.
+                    serveur = client.DownloadString("http://status.example/app/server%20temps.txt")
+                End Using
                 ' The reply is compared as a number, so "1" marks the server as unavailable. A
                 ' reply that cannot be converted to a number throws, and the Catch then reports it
                 ' as no internet connection.
