@@ -94,12 +94,16 @@ Partial Public Class Form3
                     ' loop.
                     ComboBox15.SelectedItem = OpenFileDialog2.SafeFileName
                     ' Image.FromFile keeps the chosen file open for as long as the image is alive.
+                    Dim ancienneimage As System.Drawing.Image = PictureBox6.Image
                     PictureBox6.Image = System.Drawing.Image.FromFile(OpenFileDialog2.FileName)
+                    If ancienneimage IsNot Nothing Then ancienneimage.Dispose()
                     PictureBox6.Show()
                 Else
                     ComboBox15.Items.Add(OpenFileDialog2.SafeFileName)
                     ComboBox15.SelectedItem = OpenFileDialog2.SafeFileName
+                    Dim ancienneimage As System.Drawing.Image = PictureBox6.Image
                     PictureBox6.Image = System.Drawing.Image.FromFile(OpenFileDialog2.FileName)
+                    If ancienneimage IsNot Nothing Then ancienneimage.Dispose()
                     PictureBox6.Show()
                 End If
             End If
