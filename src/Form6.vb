@@ -30,8 +30,8 @@ Public Class Form6
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            ' An exception from the ping falls to the empty Catch, and the click then does
-            ' nothing.
+            ' An exception from the ping falls to the Catch, which shows the offline
+            ' message.
             If My.Computer.Network.Ping("www.Google.com") Then
                 Form14.ShowDialog()
 
@@ -40,7 +40,7 @@ Public Class Form6
                 MsgBox("Vous n’êtes actuellement pas connecté à Internet", vbInformation, "Hors connexion")
             End If
         Catch ex As Exception
-
+            MsgBox("Vous n’êtes actuellement pas connecté à Internet", vbInformation, "Hors connexion")
         End Try
     End Sub
 
