@@ -14,7 +14,12 @@ Public Class Form72
 
         If form72misdev = 0 And vrportable = 0 Then
 
-            My.Computer.Network.DownloadFile("http://update.player-site.example/app/newversion.txt", misajours & "versiontemps.txt")
+            Try
+                My.Computer.Network.DownloadFile("http://update.player-site.example/app/newversion.txt", misajours & "versiontemps.txt")
+            Catch ex As Exception
+                MsgBox("Impossible de vérifier la mise à jour, vérifiez votre connexion", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End Try
             misa = 1
             Button1.Enabled = False
             Button2.Enabled = False
@@ -38,7 +43,12 @@ Public Class Form72
             téléchargerfr = New WebClient()
             téléchargerfr.DownloadFileTaskAsync(New Uri("http://update.player-site.example/app/version portable.zip"), misajours & "mis a jours.zip")
         Else
-            My.Computer.Network.DownloadFile("http://update.player-site.example/app/newversion.txt", misajours & "versiontemps.txt")
+            Try
+                My.Computer.Network.DownloadFile("http://update.player-site.example/app/newversion.txt", misajours & "versiontemps.txt")
+            Catch ex As Exception
+                MsgBox("Impossible de vérifier la mise à jour, vérifiez votre connexion", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End Try
             misa = 1
             Button1.Enabled = False
             Button2.Enabled = False
@@ -94,6 +104,24 @@ Public Class Form72
 
     Private Sub téléchargerfr_DownloadFileCompleted(ByVal sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles téléchargerfr.DownloadFileCompleted
 
+            If e.Error IsNot Nothing OrElse e.Cancelled Then
+                misa = 0
+                Button1.Enabled = True
+                Button2.Enabled = True
+                MsgBox("Le téléchargement de la mise à jour a échoué", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+
+            Try
+                My.Computer.Network.DownloadFile("http://update.player-site.example/app/lecteur média update.exe", misajours & "lecteur média update.exe")
+            Catch ex As Exception
+                misa = 0
+                Button1.Enabled = True
+                Button2.Enabled = True
+                MsgBox("Le téléchargement de la mise à jour a échoué", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End Try
+
             Dim newMyFile1 As New System.IO.StreamWriter(dosparamètres & "\widgets\mis a jours.txt")
             newMyFile1.WriteLine(0)
             newMyFile1.Close()
@@ -108,8 +136,6 @@ Public Class Form72
             newMyFile5.Close()
 
             Form1.NotifyIcon1.Visible = False
-
-            My.Computer.Network.DownloadFile("http://update.player-site.example/app/lecteur média update.exe", misajours & "lecteur média update.exe")
 
             Dim telecharger() As String
             telecharger = System.IO.File.ReadAllLines(dosparamètres & "\widgets\lançer.txt")
