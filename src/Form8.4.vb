@@ -188,15 +188,21 @@ Partial Public Class Form8
     End Sub
 
     Sub fr1()
+        Dim connecte As Boolean = False
         Try
-            ' When the host gives no reply, Ping returns False and nothing happens; when there is
-            ' no network, Ping throws and the message below is shown.
-            If My.Computer.Network.Ping("www.Google.com") Then
+            ' Ping returns False when the host gives no reply and throws when there is no network;
+            ' both show the offline message.
+            connecte = My.Computer.Network.Ping("www.Google.com")
+            If connecte Then
                 AjoutterAuFavorisToolStripMenuItem.Enabled = False
                 radiofr()
                 Timer2.Stop()
                 GunaMetroTrackBar1.Value = 1
+            Else
+                MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information, "Hors connexion")
             End If
+        Catch ex As Exception When connecte
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         Catch ex As Exception
             MsgBox("Vous n’êtes actuellement pas connecté à Internet", MsgBoxStyle.Information, "Hors connexion")
         End Try
@@ -223,6 +229,8 @@ Partial Public Class Form8
             Timer2.Start()
             PictureBox3.Show()
             PictureBox2.Hide()
+            PlayToolStripMenuItem.Enabled = True
+            PauseToolStripMenuItem.Enabled = False
             Text = "Mini lecteur"
         End If
     End Sub
