@@ -258,10 +258,18 @@ Partial Public Class Form8
             Dim fichier = radio & ComboBox1.SelectedItem & "\flux.txt"
             ' A missing flux.txt throws here, before the history entry is added. An empty file
             ' gives an empty array, so the index below throws instead.
-            Dim fichier_texte = System.IO.File.ReadAllLines(fichier)
-            ' Only the first line is used as the stream address, and any further lines are
-            ' ignored.
-            AxWindowsMediaPlayer1.URL = fichier_texte(0)
+            Try
+                Dim fichier_texte = System.IO.File.ReadAllLines(fichier)
+                ' Only the first line is used as the stream address, and any further lines are
+                ' ignored.
+                AxWindowsMediaPlayer1.URL = fichier_texte(0)
+            Catch
+                For Each item In Form1.ListBox1.Items
+                    sw.WriteLine(item)
+                Next
+                sw.Close()
+                Throw
+            End Try
 
             Form1.ListBox1.Items.Add(ComboBox1.SelectedItem & " : " & Today() & " : " & TimeOfDay)
             For Each item In Form1.ListBox1.Items
