@@ -314,9 +314,17 @@ Partial Public Class Form8
         ' whose first line is the stream URL; a missing file or an empty one throws here.
         Dim radio As String = variable.radio & ComboBox1.SelectedItem & "\flux.txt"
         Dim ligne As String()
-        ligne = File.ReadAllLines(radio)
-        ' Only the first line of flux.txt is used; any further lines are ignored.
-        AxWindowsMediaPlayer1.URL = ligne(0)
+        Try
+            ligne = File.ReadAllLines(radio)
+            ' Only the first line of flux.txt is used; any further lines are ignored.
+            AxWindowsMediaPlayer1.URL = ligne(0)
+        Catch
+            For Each item5 As Object In Form1.ListBox1.Items
+                sw.WriteLine(item5)
+            Next
+            sw.Close()
+            Throw
+        End Try
         Form1.ListBox1.Items.Add(ComboBox1.SelectedItem & " : " & Today & " : " & TimeOfDay)
 
         Dim element As Object
