@@ -298,8 +298,8 @@ Partial Public Class Form3
             MsgBox("Merci enter une URL ou un flux", MsgBoxStyle.Exclamation)
         ElseIf Directory.Exists(nomradio) Then
             MsgBox("La radio: " & TextBox1.Text & " est déjà créer", MsgBoxStyle.Exclamation)
-        ElseIf TextBox1.Text.Contains("/") = True Or TextBox1.Text.Contains("\") = True Or TextBox1.Text.Contains(":") = True Or TextBox1.Text.Contains("*") = True Or TextBox1.Text.Contains("?") = True Or TextBox1.Text.Contains(Chr(34)) = True Or TextBox1.Text.Contains("<") = True Or TextBox1.Text.Contains(">") = True Then
-            MsgBox("Les caractères /\ : * <> " & Chr(34) & Chr(34) & " et ? sont interdit", MsgBoxStyle.Exclamation)
+        ElseIf TextBox1.Text.Contains("/") = True Or TextBox1.Text.Contains("\") = True Or TextBox1.Text.Contains(":") = True Or TextBox1.Text.Contains("*") = True Or TextBox1.Text.Contains("?") = True Or TextBox1.Text.Contains(Chr(34)) = True Or TextBox1.Text.Contains("<") = True Or TextBox1.Text.Contains(">") = True Or TextBox1.Text.Contains("|") = True Then
+            MsgBox("Les caractères /\ : * <> | " & Chr(34) & Chr(34) & " et ? sont interdit", MsgBoxStyle.Exclamation)
         Else
             Directory.CreateDirectory(nomradio)
             Dim sw As New StreamWriter(nomradio & "\flux.txt")

@@ -14,8 +14,8 @@ Public Class Form89
         If Directory.Exists(nfavoriname) Then
             MsgBox("Le favori: " & TextBox1.Text & " est déjà créer", MsgBoxStyle.Exclamation)
         Else
-            If TextBox1.Text.Contains("/") = True Or TextBox1.Text.Contains("\") = True Or TextBox1.Text.Contains(":") = True Or TextBox1.Text.Contains("*") = True Or TextBox1.Text.Contains("?") = True Or TextBox1.Text.Contains(Chr(34)) = True Or TextBox1.Text.Contains("<") = True Or TextBox1.Text.Contains(">") = True Then
-                MsgBox("Les caractères /\ : * <> " & Chr(34) & Chr(34) & " et ? sont interdit", MsgBoxStyle.Exclamation)
+            If TextBox1.Text.Contains("/") = True Or TextBox1.Text.Contains("\") = True Or TextBox1.Text.Contains(":") = True Or TextBox1.Text.Contains("*") = True Or TextBox1.Text.Contains("?") = True Or TextBox1.Text.Contains(Chr(34)) = True Or TextBox1.Text.Contains("<") = True Or TextBox1.Text.Contains(">") = True Or TextBox1.Text.Contains("|") = True Then
+                MsgBox("Les caractères /\ : * <> | " & Chr(34) & Chr(34) & " et ? sont interdit", MsgBoxStyle.Exclamation)
                 TextBox1.Clear()
                 ' A rejected name is replaced by the current media name.
                 TextBox1.Text = Form1.AxWindowsMediaPlayer1.currentMedia.name

@@ -33,8 +33,8 @@ Public Class Form90
         If Directory.Exists(fullPath) Then
             MsgBox("Le favori: " & TextBox1.Text & " est déjà créer", MsgBoxStyle.Exclamation)
         Else
-            If TextBox1.Text.Contains("/") = True Or TextBox1.Text.Contains("\") = True Or TextBox1.Text.Contains(":") = True Or TextBox1.Text.Contains("*") = True Or TextBox1.Text.Contains("?") = True Or TextBox1.Text.Contains("""") = True Or TextBox1.Text.Contains("<") = True Or TextBox1.Text.Contains(">") = True Then
-                MsgBox("Les caractères " & "/\" & " : " & "*" & " <> " & """""" & " et ? sont interdit", MsgBoxStyle.Exclamation)
+            If TextBox1.Text.Contains("/") = True Or TextBox1.Text.Contains("\") = True Or TextBox1.Text.Contains(":") = True Or TextBox1.Text.Contains("*") = True Or TextBox1.Text.Contains("?") = True Or TextBox1.Text.Contains("""") = True Or TextBox1.Text.Contains("<") = True Or TextBox1.Text.Contains(">") = True Or TextBox1.Text.Contains("|") = True Then
+                MsgBox("Les caractères " & "/\" & " : " & "*" & " <> | " & """""" & " et ? sont interdit", MsgBoxStyle.Exclamation)
                 TextBox1.Clear()
                 ' A rejected name is replaced by the current media title again.
                 TextBox1.Text = Form8.AxWindowsMediaPlayer1.currentMedia.name

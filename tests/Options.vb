@@ -194,7 +194,7 @@ Public Class Options
         Dim f3 = Ouvrir(onglet:="TabPage20")
         Directory.CreateDirectory(variable.radio & "Existante")
         Try
-            For Each cas In {New String() {"", "Merci d'entrer un nom"}, New String() {"a/b", "Les caractères /\ : * <> """" et ? sont interdit"},
+            For Each cas In {New String() {"", "Merci d'entrer un nom"}, New String() {"a/b", "Les caractères /\ : * <> | """" et ? sont interdit"},
                              New String() {"Existante", "La radio: Existante est déjà créer"}}
                 Executer(Sub()
                              f3.TextBox1.Text = cas(0)
