@@ -355,7 +355,7 @@ Partial Public Class Form1
             MisAJoursToolStripMenuItem.BackColor = Color.FromArgb(colorbackA, colorbackR, colorbackG, colorbackB)
             MainMenuStrip.BackColor = Color.FromArgb(colorbackA, colorbackR, colorbackG, colorbackB)
             ComboBox1.BackColor = Color.FromArgb(colorbackA, colorbackR, colorbackG, colorbackB)
-            MainMenuStrip.ForeColor = Color.FromArgb(colorbackA, colorbackR, colorbackG, colorbackB)
+            MainMenuStrip.ForeColor = Color.FromArgb(themeforecoloA, themeforecoloR, themeforecoloG, themeforecoloB)
 
             ComboBox1.ForeColor = Color.FromArgb(themeforecoloA, themeforecoloR, themeforecoloG, themeforecoloB)
             QuitterLeLecteurToolStripMenuItem.BackColor = Color.FromArgb(colorbackA, colorbackR, colorbackG, colorbackB)
