@@ -56,6 +56,11 @@ Public Class Form202
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         File.Delete(dosprofils & nomprofils & "\nom.txt")
         dl = 0
+        If e.Error IsNot Nothing Then
+            MsgBox("L’exportation du profil: " & nomprofils & " a échoué" & vbNewLine & e.Error.Message, MsgBoxStyle.Exclamation)
+            Me.Close()
+            Return
+        End If
         MsgBox("Exportation du profil: " & nomprofils & " est terminer", MsgBoxStyle.Information)
         Me.Close()
     End Sub
@@ -104,6 +109,15 @@ Public Class Form202
     End Sub
 
     Private Sub BackgroundWorker2_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
+        If e.Error IsNot Nothing OrElse Not File.Exists(dosprofils & "\temp\nom.txt") Then
+            dl = 0
+            If Directory.Exists(dosprofils & "\temp\") Then
+                Directory.Delete(dosprofils & "\temp\", True)
+            End If
+            MsgBox("Le profil est corrompu", MsgBoxStyle.Exclamation)
+            Me.Close()
+            Return
+        End If
         Dim nom As String() = File.ReadAllLines(dosprofils & "\temp\nom.txt")
         If Directory.Exists(dosprofils & nom(0)) Then
             dl = 0
@@ -127,6 +141,7 @@ Public Class Form202
                     Throw New InvalidDataException()
                 End If
                 Directory.CreateDirectory(dosprofils & nom(0))
+                Me.nom = nom(0)
                 Me.Text = "Importation du profil: " & nom(0)
                 BackgroundWorker3.RunWorkerAsync()
             Catch ex As Exception
@@ -157,6 +172,15 @@ Public Class Form202
             Directory.Delete(dossier, True)
         Next
         Directory.Delete(dosprofils & "\temp\")
+        If e.Error IsNot Nothing Then
+            dl = 0
+            If Directory.Exists(dosprofils & nom) Then
+                Directory.Delete(dosprofils & nom, True)
+            End If
+            MsgBox("L'importation du profil: " & nom & " a échoué" & vbNewLine & e.Error.Message, MsgBoxStyle.Exclamation)
+            Me.Close()
+            Return
+        End If
         ' nom.txt was extracted along with the profile, so it is removed here just as it is after
         ' an export.
         File.Delete(dosprofils & nom & "\nom.txt")

@@ -315,6 +315,15 @@ Public Class Sauvegardes
         Ouvrir(Function() Fenetres.Form3.Button41, Function() Fenetres.Form202)
         Assert.True(Attendre(Function() Not Fenetres.Form202.Visible, 30), Ecrans())
         Assert.Equal("Le profil: Denise existe déjà", DernierMessage())
+        ' une archive sans nom.txt n'est pas un profil: refusée, et la fenêtre se ferme
+        Dim autre = Directory.CreateDirectory(dossier & "/Autre").FullName
+        File.WriteAllText(autre & "/default.txt", "0")
+        ZipFile.CreateFromDirectory(autre, dossier & "/Autre.zip")
+        RepondreFichier(dossier & "/Autre.zip")
+        Ouvrir(Function() Fenetres.Form3.Button41, Function() Fenetres.Form202)
+        Assert.True(Attendre(Function() Not Fenetres.Form202.Visible, 30), Ecrans())
+        Assert.Equal("Le profil est corrompu", DernierMessage())
+        Assert.False(Directory.Exists(variable.dosprofils & "temp"))
         SupprimerProfil("Denise")
         Fermer()
         Directory.Delete(dossier, True)
