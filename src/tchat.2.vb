@@ -51,6 +51,7 @@ Partial Public Class tchat
             requestFTPServer.Method = "RMD"
             requestFTPServer.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim response As FtpWebResponse = requestFTPServer.GetResponse()
+            response.Close()
             addmessage9()
         Catch ex As Exception
             Timer19.Start()
