@@ -12,7 +12,12 @@ Partial Public Class tchat
             reguestsupc2.Method = "RMD"
             reguestsupc2.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim reponse56 As FtpWebResponse = CType(reguestsupc2.GetResponse(), FtpWebResponse)
+            reponse56.Close()
 
+            delamis10()
+        Catch ex As WebException When TypeOf ex.Response Is FtpWebResponse AndAlso CType(ex.Response, FtpWebResponse).StatusCode = FtpStatusCode.ActionNotTakenFileUnavailable
+            ex.Response.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             delamis10()
         Catch ex As Exception
             Timer39.Start()
@@ -24,6 +29,7 @@ Partial Public Class tchat
             reguestsupc4.Method = "DELE"
             reguestsupc4.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim reponse58 As FtpWebResponse = CType(reguestsupc4.GetResponse(), FtpWebResponse)
+            reponse58.Close()
             delamis11()
         Catch ex As Exception
             Timer40.Start()
@@ -37,6 +43,10 @@ Partial Public Class tchat
             reguestsupc4.Method = "DELE"
             reguestsupc4.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim reponse58 As FtpWebResponse = CType(reguestsupc4.GetResponse(), FtpWebResponse)
+            reponse58.Close()
+            delamis11()
+        Catch ex As WebException When TypeOf ex.Response Is FtpWebResponse AndAlso CType(ex.Response, FtpWebResponse).StatusCode = FtpStatusCode.ActionNotTakenFileUnavailable
+            ex.Response.Close()
             delamis11()
         Catch ex As Exception
             Timer40.Start()
@@ -48,6 +58,7 @@ Partial Public Class tchat
             reguestsupc2.Method = "RMD"
             reguestsupc2.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim reponse56 As FtpWebResponse = CType(reguestsupc2.GetResponse(), FtpWebResponse)
+            reponse56.Close()
 
             delamis12()
         Catch ex As Exception
@@ -62,7 +73,11 @@ Partial Public Class tchat
             reguestsupc2.Method = "RMD"
             reguestsupc2.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim reponse56 As FtpWebResponse = CType(reguestsupc2.GetResponse(), FtpWebResponse)
+            reponse56.Close()
 
+            delamis12()
+        Catch ex As WebException When TypeOf ex.Response Is FtpWebResponse AndAlso CType(ex.Response, FtpWebResponse).StatusCode = FtpStatusCode.ActionNotTakenFileUnavailable
+            ex.Response.Close()
             delamis12()
         Catch ex As Exception
             Timer41.Start()
@@ -70,17 +85,17 @@ Partial Public Class tchat
     End Sub
     Public Sub delamis12()
         Try
-            Dim mymail As New System.Net.Mail.MailMessage
-            Dim mailsmtp As New System.Net.Mail.SmtpClient("mail48.lwspanel.com")
-            Dim monmessage As String = "nouvelle conversaton a supprimer: " & delcoderecup
-            mymail.From = New System.Net.Mail.MailAddress("noreply@chat-app.example") ' envoyeur 
-            mymail.To.Add("contact@chat-app.example")                              ' destinataire
-            mymail.Subject = "conversaton a supprimer"                            ' objet du mEssage
-            mymail.Body = monmessage                                              ' Corps du message
-            mailsmtp.Port = "587"
-            mailsmtp.Credentials = New System.Net.NetworkCredential("noreply@chat-app.example", "YOUR_SMTP_PASSWORD")
-            mailsmtp.EnableSsl = True
-            mailsmtp.Send(mymail)
+            Using mymail As New System.Net.Mail.MailMessage, mailsmtp As New System.Net.Mail.SmtpClient("mail48.lwspanel.com")
+                Dim monmessage As String = "nouvelle conversaton a supprimer: " & delcoderecup
+                mymail.From = New System.Net.Mail.MailAddress("noreply@chat-app.example") ' envoyeur 
+                mymail.To.Add("contact@chat-app.example")                              ' destinataire
+                mymail.Subject = "conversaton a supprimer"                            ' objet du mEssage
+                mymail.Body = monmessage                                              ' Corps du message
+                mailsmtp.Port = "587"
+                mailsmtp.Credentials = New System.Net.NetworkCredential("noreply@chat-app.example", "YOUR_SMTP_PASSWORD")
+                mailsmtp.EnableSsl = True
+                mailsmtp.Send(mymail)
+            End Using
             delamis13()
         Catch ex As Exception
             Timer42.Start()
@@ -96,17 +111,17 @@ Partial Public Class tchat
     Private Sub Timer42_Tick(sender As Object, e As EventArgs) Handles Timer42.Tick
         Timer42.Stop()
         Try
-            Dim mymail As New System.Net.Mail.MailMessage
-            Dim mailsmtp As New System.Net.Mail.SmtpClient("mail48.lwspanel.com")
-            Dim monmessage As String = "nouvelle conversaton a supprimer: " & delcoderecup
-            mymail.From = New System.Net.Mail.MailAddress("noreply@chat-app.example") ' envoyeur 
-            mymail.To.Add("contact@chat-app.example")                              ' destinataire
-            mymail.Subject = "conversaton a supprimer"                             ' objet du mEssage
-            mymail.Body = monmessage                                               ' Corps du message
-            mailsmtp.Port = "587"
-            mailsmtp.Credentials = New System.Net.NetworkCredential("noreply@chat-app.example", "YOUR_SMTP_PASSWORD")
-            mailsmtp.EnableSsl = True
-            mailsmtp.Send(mymail)
+            Using mymail As New System.Net.Mail.MailMessage, mailsmtp As New System.Net.Mail.SmtpClient("mail48.lwspanel.com")
+                Dim monmessage As String = "nouvelle conversaton a supprimer: " & delcoderecup
+                mymail.From = New System.Net.Mail.MailAddress("noreply@chat-app.example") ' envoyeur 
+                mymail.To.Add("contact@chat-app.example")                              ' destinataire
+                mymail.Subject = "conversaton a supprimer"                             ' objet du mEssage
+                mymail.Body = monmessage                                               ' Corps du message
+                mailsmtp.Port = "587"
+                mailsmtp.Credentials = New System.Net.NetworkCredential("noreply@chat-app.example", "YOUR_SMTP_PASSWORD")
+                mailsmtp.EnableSsl = True
+                mailsmtp.Send(mymail)
+            End Using
             delamis13()
         Catch ex As Exception
             Timer42.Start()
