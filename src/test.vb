@@ -5,6 +5,9 @@ Public Class test
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        WebView21.Source = New Uri(TextBox1.Text, UriKind.Absolute)
+        Dim target As Uri = Nothing
+        If Uri.TryCreate(TextBox1.Text, UriKind.Absolute, target) Then
+            WebView21.Source = target
+        End If
     End Sub
 End Class
