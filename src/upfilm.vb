@@ -23,7 +23,7 @@ Public Class upfilm
         sr.Close()
 
         If ListBox1.Items.Count = 0 Then
-            ListBox1.SetSelected(ListBox1.Items.Count - 1, True)
+            If ListBox1.Items.Count > 0 Then ListBox1.SetSelected(ListBox1.Items.Count - 1, True)
         Else
             ListBox1.SelectedItem = ("page" & ListBox1.Items.Count)
         End If
