@@ -272,35 +272,35 @@ Public Class Form11
         ' historique starts with one empty line.
         If File.Exists(historique) Then
         Else
-            Dim zeee As New StreamWriter(historique)
-            zeee.WriteLine()
-            zeee.Close()
+            Dim fichierhistorique As New StreamWriter(historique)
+            fichierhistorique.WriteLine()
+            fichierhistorique.Close()
         End If
         If File.Exists(mailcontroleparantal) Then
         Else
-            Dim zeeSFSDFSDe As New StreamWriter(mailcontroleparantal)
-            zeeSFSDFSDe.WriteLine(0)
-            zeeSFSDFSDe.Close()
+            Dim fichiermailparental As New StreamWriter(mailcontroleparantal)
+            fichiermailparental.WriteLine(0)
+            fichiermailparental.Close()
         End If
         If File.Exists(passcontroleparantal) Then
         Else
-            Dim zeefgf As New StreamWriter(passcontroleparantal)
-            zeefgf.WriteLine(0)
-            zeefgf.Close()
+            Dim fichierpasseparental As New StreamWriter(passcontroleparantal)
+            fichierpasseparental.WriteLine(0)
+            fichierpasseparental.Close()
         End If
         ' The new file holds seven lines, all 0.
         If File.Exists(optioncontrleparantal) Then
         Else
-            Dim zefhfeee As New StreamWriter(optioncontrleparantal)
-            zefhfeee.WriteLine(0)
-            zefhfeee.WriteLine(0)
-            zefhfeee.WriteLine(0)
-            zefhfeee.WriteLine(0)
-            zefhfeee.WriteLine(0)
-            zefhfeee.WriteLine(0)
-            zefhfeee.WriteLine(0)
+            Dim fichieroptionparental As New StreamWriter(optioncontrleparantal)
+            fichieroptionparental.WriteLine(0)
+            fichieroptionparental.WriteLine(0)
+            fichieroptionparental.WriteLine(0)
+            fichieroptionparental.WriteLine(0)
+            fichieroptionparental.WriteLine(0)
+            fichieroptionparental.WriteLine(0)
+            fichieroptionparental.WriteLine(0)
 
-            zefhfeee.Close()
+            fichieroptionparental.Close()
         End If
 
         If File.Exists(settings5) Then
@@ -312,25 +312,25 @@ Public Class Form11
 
         If File.Exists(settings4) Then
         Else
-            Dim zeeé As New StreamWriter(settings4)
-            zeeé.WriteLine(1)
-            zeeé.Close()
+            Dim fichiersettings4 As New StreamWriter(settings4)
+            fichiersettings4.WriteLine(1)
+            fichiersettings4.Close()
         End If
 
 
         If File.Exists(startpage) Then
         Else
-            Dim ZEdfsEe As New StreamWriter(startpage)
-            ZEdfsEe.WriteLine(0)
+            Dim fichierstartpage As New StreamWriter(startpage)
+            fichierstartpage.WriteLine(0)
 
-            ZEdfsEe.Close()
+            fichierstartpage.Close()
         End If
 
         If File.Exists(setting) Then
         Else
-            Dim zeskf As New StreamWriter(setting)
-            zeskf.WriteLine(0)
-            zeskf.Close()
+            Dim fichiersetting As New StreamWriter(setting)
+            fichiersetting.WriteLine(0)
+            fichiersetting.Close()
         End If
 
         If File.Exists(filmhc) Then
@@ -377,12 +377,12 @@ Public Class Form11
         Else
             ' The default settings1 has four lines, 0, 1, 1 and 0; the probes below extend it to
             ' seven lines.
-            Dim zeee As New StreamWriter(settings1)
-            zeee.WriteLine(zero)
-            zeee.WriteLine(un)
-            zeee.WriteLine("1")
-            zeee.WriteLine(vingt)
-            zeee.Close()
+            Dim fichiersettings1 As New StreamWriter(settings1)
+            fichiersettings1.WriteLine(zero)
+            fichiersettings1.WriteLine(un)
+            fichiersettings1.WriteLine("1")
+            fichiersettings1.WriteLine(vingt)
+            fichiersettings1.Close()
 
 
             lang4()
@@ -467,29 +467,29 @@ Public Class Form11
 
         If File.Exists(compteco) Then
         Else
-            Dim zefg As New StreamWriter(compteco)
-            zefg.WriteLine(0)
-            zefg.Close()
+            Dim fichiercompteco As New StreamWriter(compteco)
+            fichiercompteco.WriteLine(0)
+            fichiercompteco.Close()
         End If
 
         If File.Exists(comtpeco2) Then
         Else
-            Dim kzeff As New StreamWriter(comtpeco2)
-            kzeff.WriteLine(0)
-            kzeff.Close()
+            Dim fichiercompteco2 As New StreamWriter(comtpeco2)
+            fichiercompteco2.WriteLine(0)
+            fichiercompteco2.Close()
         End If
         If File.Exists(localhost) Then
         Else
-            Dim klzeff As New StreamWriter(localhost)
-            klzeff.WriteLine(0)
-            klzeff.Close()
+            Dim fichierlocalhost As New StreamWriter(localhost)
+            fichierlocalhost.WriteLine(0)
+            fichierlocalhost.Close()
         End If
 
         If File.Exists(utilitairetemps) Then
         Else
-            Dim klzeff As New StreamWriter(utilitairetemps)
-            klzeff.WriteLine(0)
-            klzeff.Close()
+            Dim fichierutilitaire As New StreamWriter(utilitairetemps)
+            fichierutilitaire.WriteLine(0)
+            fichierutilitaire.Close()
         End If
         If Directory.Exists(dictéenligne) Then
         Else

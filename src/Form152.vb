@@ -9,16 +9,16 @@ Public Class Form152
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If util = 1 Then
-            Dim eeeeeeee As New StreamWriter(variable.lançer)
-            eeeeeeee.WriteLine(0)
-            eeeeeeee.Close()
+            Dim fichierlançer As New StreamWriter(variable.lançer)
+            fichierlançer.WriteLine(0)
+            fichierlançer.Close()
             Form1.NotifyIcon1.Visible = False
             Call Process.Start(Application.StartupPath & "\utilitaires")
             End
         Else
-            Dim eeeeeeee As New StreamWriter(variable.lançer)
-            eeeeeeee.WriteLine(0)
-            eeeeeeee.Close()
+            Dim fichierlançer As New StreamWriter(variable.lançer)
+            fichierlançer.WriteLine(0)
+            fichierlançer.Close()
             Form1.NotifyIcon1.Visible = False
             Try
                 ' An empty file or a non-numeric first line throws; the catch means the player
@@ -28,9 +28,9 @@ Public Class Form152
                     ' The running widgets are stopped before their flag is reset to 0, and "widget
                     ' restart" is what brings them back.
                     killProcess("widgets.exe")
-                    Dim hhh007 As New StreamWriter(variable.dosparamètres & "\widgets\lançer.txt")
-                    hhh007.WriteLine(0)
-                    hhh007.Close()
+                    Dim fichierwidgets As New StreamWriter(variable.dosparamètres & "\widgets\lançer.txt")
+                    fichierwidgets.WriteLine(0)
+                    fichierwidgets.Close()
                     Call Process.Start(Application.StartupPath & "\widget restart")
                 Else
                 End If
@@ -44,22 +44,22 @@ Public Class Form152
 
     Private Sub Form152_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
         If util = 1 Then
-            Dim eeeeeeee As New StreamWriter(variable.lançer)
-            eeeeeeee.WriteLine(0)
-            eeeeeeee.Close()
+            Dim fichierlançer As New StreamWriter(variable.lançer)
+            fichierlançer.WriteLine(0)
+            fichierlançer.Close()
             Form1.NotifyIcon1.Visible = False
         Else
-            Dim eeeeeeee As New StreamWriter(variable.lançer)
-            eeeeeeee.WriteLine(0)
-            eeeeeeee.Close()
+            Dim fichierlançer As New StreamWriter(variable.lançer)
+            fichierlançer.WriteLine(0)
+            fichierlançer.Close()
             Form1.NotifyIcon1.Visible = False
             Try
                 Dim fh() As String = System.IO.File.ReadAllLines(variable.dosparamètres & "\widgets\lançer.txt")
                 If fh(0) = 1 Then
                     killProcess("widgets.exe")
-                    Dim hhh007 As New StreamWriter(variable.dosparamètres & "\widgets\lançer.txt")
-                    hhh007.WriteLine(0)
-                    hhh007.Close()
+                    Dim fichierwidgets As New StreamWriter(variable.dosparamètres & "\widgets\lançer.txt")
+                    fichierwidgets.WriteLine(0)
+                    fichierwidgets.Close()
                     Call Process.Start(Application.StartupPath & "\widget restart")
                 Else
                 End If
