@@ -5,9 +5,9 @@ Public Class test
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim target As Uri = Nothing
-        If Uri.TryCreate(TextBox1.Text, UriKind.Absolute, target) Then
-            WebView21.Source = target
+        Dim adresse As Uri = Nothing
+        If Uri.TryCreate(TextBox1.Text, UriKind.Absolute, adresse) Then
+            WebView21.Source = adresse
         End If
     End Sub
 End Class
