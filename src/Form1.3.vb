@@ -38,7 +38,7 @@ Partial Public Class Form1
                     TextBox1.Text = AxWindowsMediaPlayer1.URL
                     Me.Text = variable.lecteurnom + ": " + AxWindowsMediaPlayer1.currentMedia.name
                     start()
-                ElseIf TextBox3.Text.EndsWith(".mp4", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".mkv", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".avi", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".mov", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".wmv", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".ts", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".m4v", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".AVI") Or TextBox3.Text.EndsWith(".MP4") Then
+                ElseIf TextBox3.Text.EndsWith(".mp4", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".mkv", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".avi", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".mov", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".wmv", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".ts", StringComparison.OrdinalIgnoreCase) Or TextBox3.Text.EndsWith(".m4v", StringComparison.OrdinalIgnoreCase) Then
                     PictureBox3.Anchor = AnchorStyles.None
                     OpenFileDialog2.FileName = TextBox3.Text
                     AxWindowsMediaPlayer1.Ctlcontrols.stop()
