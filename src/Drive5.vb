@@ -46,9 +46,7 @@ Public Class Drive5
 
     Private Sub téléchargerfr_DownloadFileCompleted(sender As Object, e As ComponentModel.AsyncCompletedEventArgs) Handles téléchargerfr.DownloadFileCompleted
         If e.Error IsNot Nothing Then
-            téléchargement = 0
-            Form1.Timer6.Start()
-            MsgBox(e.Error.Message, MsgBoxStyle.Critical)
+            partageéchoué(e.Error.Message)
             Return
         End If
         Dim Info = New System.IO.FileInfo((variable.compte) & Drive.ListBox1.SelectedItem)
@@ -100,9 +98,7 @@ Public Class Drive5
 
     Private Sub téléchargerfr2_UploadFileCompleted(sender As Object, e As UploadFileCompletedEventArgs) Handles téléchargerfr2.UploadFileCompleted
         If e.Error IsNot Nothing Then
-            téléchargement = 0
-            Form1.Timer6.Start()
-            MsgBox(e.Error.Message, MsgBoxStyle.Critical)
+            partageéchoué(e.Error.Message)
             Return
         End If
         IO.File.Delete(variable.compte + "(" & Drive.tcon & ")" & " " & Drive.ListBox1.SelectedItem)
@@ -145,9 +141,7 @@ Public Class Drive5
         Try
             smtp.Send(Email)
         Catch ex As Exception
-            téléchargement = 0
-            Form1.Timer6.Start()
-            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            partageéchoué(ex.Message)
             Return
         End Try
         téléchargement = 0
@@ -176,9 +170,7 @@ Public Class Drive5
                 téléchargerfr.DownloadFileTaskAsync(New Uri(variable.ipsite & "/" & "Utilisateur" & "/" & Drive.tcon & "/" & "Dirve" & "/" & Drive.ListBox1.SelectedItem), (variable.compte) & Drive.ListBox1.SelectedItem)
                 téléchargement = 1
             Catch ex As Exception
-                téléchargement = 0
-                Form1.Timer6.Start()
-                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                partageéchoué(ex.Message)
             End Try
         Else
             Try
@@ -187,9 +179,7 @@ Public Class Drive5
                 téléchargerfr.DownloadFileTaskAsync(New Uri(variable.ipsite & "/" & "Utilisateur" & "/" & Drive.tcon & "/" & "Dirve" & "/" & Drive.TextBox1.Text & "/" & Drive.ListBox1.SelectedItem), (variable.compte) & Drive.ListBox1.SelectedItem)
                 téléchargement = 1
             Catch ex As Exception
-                téléchargement = 0
-                Form1.Timer6.Start()
-                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                partageéchoué(ex.Message)
             End Try
 
         End If
@@ -201,10 +191,14 @@ Public Class Drive5
             téléchargerfr2 = New WebClient
             téléchargerfr2.UploadFileTaskAsync(variable.ipserver & "/Utilisateur/" & Drive2.ComboBox1.SelectedItem & "/driveattfile/(" & Drive.tcon & ")" & " " & Drive.ListBox1.SelectedItem, variable.compte + "(" & Drive.tcon & ")" & " " & Drive.ListBox1.SelectedItem)
         Catch ex As Exception
-            téléchargement = 0
-            Form1.Timer6.Start()
-            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            partageéchoué(ex.Message)
         End Try
+    End Sub
+
+    Private Sub partageéchoué(message As String)
+        téléchargement = 0
+        Form1.Timer6.Start()
+        MsgBox(message, MsgBoxStyle.Critical)
     End Sub
 
     Private Sub Drive5_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing

@@ -86,13 +86,11 @@ Partial Public Class Form1
         End If
         Dim lines As String() = System.IO.File.ReadAllLines(fichierconfigbackup)
         If lines(4) = 2 And tree = 0 Then
-            BCstart = 0
             NotifyIcon1.BalloonTipTitle = "Sauvegarde"
             NotifyIcon1.BalloonTipText = "Sauvegarde terminer"
             NotifyIcon1.ShowBalloonTip(1)
             tree = 1
         ElseIf lines(4) = 3 And tree = 2 Then
-            BCstart = 0
             NotifyIcon1.BalloonTipTitle = "Sauvegarde"
             NotifyIcon1.BalloonTipText = "Sauvegarde terminer"
             NotifyIcon1.ShowBalloonTip(1)

@@ -16,6 +16,10 @@ Partial Public Class Form3
     ''' hold at least as many lines as are indexed, otherwise Load throws, because only the network
     ''' section is wrapped in Try.
     ''' </summary>
+    Private Function pourcentage(barre As CircularProgressBar.CircularProgressBar, valeur As Double) As Integer
+        Return Math.Max(barre.Minimum, Math.Min(barre.Maximum, CInt(Math.Round(valeur))))
+    End Function
+
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim autosto As String() = IO.File.ReadAllLines(dosparamètres & "/autostop.txt")
         ' The first line is compared as a number, so "3" and "03" both match 3. Non-numeric text
@@ -226,25 +230,25 @@ Partial Public Class Form3
             Dim result8 As Double = (restantspace / total) * 100
 
 
-            CircularProgressBar1.Value = Math.Max(CircularProgressBar1.Minimum, Math.Min(CircularProgressBar1.Maximum, CInt(Math.Round(result))))
+            CircularProgressBar1.Value = pourcentage(CircularProgressBar1, result)
             CircularProgressBar1.Text = CircularProgressBar1.Value & "%"
 
-            CircularProgressBar3.Value = Math.Max(CircularProgressBar3.Minimum, Math.Min(CircularProgressBar3.Maximum, CInt(Math.Round(result2))))
+            CircularProgressBar3.Value = pourcentage(CircularProgressBar3, result2)
             CircularProgressBar3.Text = CircularProgressBar3.Value & "%"
 
-            CircularProgressBar4.Value = Math.Max(CircularProgressBar4.Minimum, Math.Min(CircularProgressBar4.Maximum, CInt(Math.Round(result4))))
+            CircularProgressBar4.Value = pourcentage(CircularProgressBar4, result4)
             CircularProgressBar4.Text = CircularProgressBar4.Value & "%"
 
-            CircularProgressBar5.Value = Math.Max(CircularProgressBar5.Minimum, Math.Min(CircularProgressBar5.Maximum, CInt(Math.Round(result5))))
+            CircularProgressBar5.Value = pourcentage(CircularProgressBar5, result5)
             CircularProgressBar5.Text = CircularProgressBar5.Value & "%"
 
-            CircularProgressBar6.Value = Math.Max(CircularProgressBar6.Minimum, Math.Min(CircularProgressBar6.Maximum, CInt(Math.Round(result7))))
+            CircularProgressBar6.Value = pourcentage(CircularProgressBar6, result7)
             CircularProgressBar6.Text = CircularProgressBar6.Value & "%"
 
-            CircularProgressBar7.Value = Math.Max(CircularProgressBar7.Minimum, Math.Min(CircularProgressBar7.Maximum, CInt(Math.Round(result6))))
+            CircularProgressBar7.Value = pourcentage(CircularProgressBar7, result6)
             CircularProgressBar7.Text = CircularProgressBar7.Value & "%"
 
-            CircularProgressBar8.Value = Math.Max(CircularProgressBar8.Minimum, Math.Min(CircularProgressBar8.Maximum, CInt(Math.Round(result8))))
+            CircularProgressBar8.Value = pourcentage(CircularProgressBar8, result8)
             CircularProgressBar8.Text = CircularProgressBar8.Value & "%"
 
             Dim avisinform = func_RoundTaille(fichierpanneauinfo)

@@ -104,15 +104,8 @@ Public Class Form72
 
     Private Sub téléchargerfr_DownloadFileCompleted(ByVal sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles téléchargerfr.DownloadFileCompleted
 
-            If e.Error IsNot Nothing OrElse e.Cancelled Then
-                misa = 0
-                Button1.Enabled = True
-                Button2.Enabled = True
-                MsgBox("Le téléchargement de la mise à jour a échoué", MsgBoxStyle.Exclamation)
-                Exit Sub
-            End If
-
             Try
+                If e.Error IsNot Nothing Then Throw e.Error
                 My.Computer.Network.DownloadFile("http://update.player-site.example/app/lecteur média update.exe", misajours & "lecteur média update.exe")
             Catch ex As Exception
                 misa = 0

@@ -105,7 +105,6 @@ Public Class Form202
     Private Sub BackgroundWorker3_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker3.DoWork
         Dim nom As String() = File.ReadAllLines(dosprofils & "\temp\nom.txt")
         ZipFile.ExtractToDirectory(OpenFileDialog1.FileName, dosprofils & nom(0))
-        Me.nom = nom(0)
     End Sub
 
     Private Sub BackgroundWorker2_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
