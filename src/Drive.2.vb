@@ -84,22 +84,25 @@ Partial Public Class Drive
             ListBox1.SelectedIndex = 0
         End If
 
-        Dim request1 As FtpWebRequest = WebRequest.Create(ipserver & "/Utilisateur/" & tcon & "/driveattfile/")
-        request1.Credentials = New NetworkCredential("compteftp", passftp)
-        request1.Method = WebRequestMethods.Ftp.ListDirectory
-        Dim response1 As FtpWebResponse = request1.GetResponse
+        Try
+            Dim request1 As FtpWebRequest = WebRequest.Create(ipserver & "/Utilisateur/" & tcon & "/driveattfile/")
+            request1.Credentials = New NetworkCredential("compteftp", passftp)
+            request1.Method = WebRequestMethods.Ftp.ListDirectory
+            Dim response1 As FtpWebResponse = request1.GetResponse
 
-        Dim reader1 = New StreamReader(response1.GetResponseStream)
-        Dim fileName1 = reader1.ReadLine
+            Using reader1 = New StreamReader(response1.GetResponseStream)
+                Dim fileName1 = reader1.ReadLine
 
-        Do While fileName1 IsNot Nothing
-            ListBox4.Items.Add(fileName1.Replace(".txt", ".plm"))
-            fileName1 = reader1.ReadLine()
-        Loop
+                Do While fileName1 IsNot Nothing
+                    ListBox4.Items.Add(fileName1.Replace(".txt", ".plm"))
+                    fileName1 = reader1.ReadLine()
+                Loop
+            End Using
+        Catch ex As Exception
+            'sans dossier des fichiers en attente sur le serveur, leur liste reste vide
+        End Try
 
         TabPage3.Text = "Fichier en attente (" & ListBox4.Items.Count & ")"
-
-        reader1.Close()
     End Sub
     Private Sub EnvoyerUnFichierToolStripMenuItem_Click(sender As Object, e As EventArgs)
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then
@@ -151,9 +154,9 @@ Partial Public Class Drive
 
                     Try
 
-                        Dim request As FtpWebRequest = WebRequest.Create(ipserver & "/" & "Utilisateur" & "/" & tcon & "/" & "Dirve" & "/" & ListBox1.SelectedItem)
+                        Dim request As FtpWebRequest = WebRequest.Create(ipserver & "/" & "Utilisateur" & "/" & tcon & "/" & "Dirve" & TextBox1.Text & "/" & ListBox1.SelectedItem)
                         Me.Text = Me.Text & "/" & ListBox1.SelectedItem
-                        TextBox1.Text = "/" & ListBox1.SelectedItem
+                        TextBox1.Text = TextBox1.Text & "/" & ListBox1.SelectedItem
                         request.Credentials = New NetworkCredential("compteftp", passftp)
                         request.Method = WebRequestMethods.Ftp.ListDirectory
                         Dim response As FtpWebResponse = request.GetResponse

@@ -17,7 +17,7 @@ Partial Public Class Drive
             If test5 = vbYes Then
                 If ListBox1.SelectedItem.ToString.EndsWith(".plm") Then
                     Dim Request As FtpWebRequest
-                    Request = DirectCast(FtpWebRequest.Create(ipserver & "/Utilisateur/" & tcon & "/Dirve/" & ListBox1.SelectedItem.ToString.Replace(".plm", ".txt")), FtpWebRequest)
+                    Request = DirectCast(FtpWebRequest.Create(ipserver & "/Utilisateur/" & tcon & "/Dirve" & TextBox1.Text & "/" & ListBox1.SelectedItem.ToString.Replace(".plm", ".txt")), FtpWebRequest)
                     Request.Method = WebRequestMethods.Ftp.DeleteFile
                     Request.Credentials = New NetworkCredential("yoannsafe", passftp)
 
@@ -126,9 +126,9 @@ Partial Public Class Drive
                 Exit Sub
             Else
                 Try
-                    Dim ftpRequest As FtpWebRequest = WebRequest.Create(ipserver & "/" & "Utilisateur" & "/" & tcon & "/" & "Dirve" & "/" & ListBox1.SelectedItem)
+                    Dim ftpRequest As FtpWebRequest = WebRequest.Create(ipserver & "/" & "Utilisateur" & "/" & tcon & "/" & "Dirve" & TextBox1.Text & "/" & ListBox1.SelectedItem)
                     Text = Text & "/" & ListBox1.SelectedItem
-                    TextBox1.Text = "/" & ListBox1.SelectedItem
+                    TextBox1.Text = TextBox1.Text & "/" & ListBox1.SelectedItem
                     ftpRequest.Credentials = New NetworkCredential("yoannsafe", passftp)
                     ftpRequest.Method = WebRequestMethods.Ftp.ListDirectory
                     Dim reader As StreamReader = New StreamReader(ftpRequest.GetResponse().GetResponseStream())

@@ -136,7 +136,7 @@ Public Class Drive5
         Email.Subject = "Partage de fichier Lecteur média de: " & Drive.tcon
         Email.Body = message
         smtp.Port = "587"
-        smtp.Credentials = New System.Net.NetworkCredential("noreply@partage.example", "SMTP_PASSWORD")
+        smtp.Credentials = New System.Net.NetworkCredential("noreply@partage.example", My.Settings.passpartage)
         smtp.EnableSsl = True
         Try
             smtp.Send(Email)

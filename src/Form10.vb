@@ -12,6 +12,7 @@ Public Class Form10
             messageok = 0
 
         End If
+        Me.Close()
     End Sub
 
     Private Sub Form10_Load(sender As Object, e As EventArgs) Handles MyBase.Load

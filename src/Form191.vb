@@ -122,9 +122,12 @@ Public Class Form191
  
 
             End If
+        Catch ex As WebException When TypeOf ex.Response Is FtpWebResponse AndAlso DirectCast(ex.Response, FtpWebResponse).StatusCode = FtpStatusCode.ActionNotTakenFileUnavailable
+            ' The category folder is missing on the server: retrying would not change that.
+            MsgBox("La catégorie: " & ComboBox1.SelectedItem & " n'existe pas sur le serveur.", MsgBoxStyle.Critical)
         Catch ex As Exception
-            ' Any failure, whether the server is unreachable or a later step throws, clears the
-            ' mirror and hands the whole check to Timer1. Timer1 retries with no limit.
+            ' Any other failure, whether the server is unreachable or a later step throws, clears
+            ' the mirror and hands the whole check to Timer1. Timer1 retries with no limit.
             For Each fil As String In Directory.GetDirectories(variable.cozip) ' pour ne pas avoir de soucis on supprime la playliste que nous voulons upload
                 Dim di As FileInfo = New FileInfo(fil)
                 Directory.Delete(variable.cozip + di.Name)
@@ -172,6 +175,8 @@ Public Class Form191
 
 
             End If
+        Catch ex As WebException When TypeOf ex.Response Is FtpWebResponse AndAlso DirectCast(ex.Response, FtpWebResponse).StatusCode = FtpStatusCode.ActionNotTakenFileUnavailable
+            MsgBox("La catégorie: " & ComboBox1.SelectedItem & " n'existe pas sur le serveur.", MsgBoxStyle.Critical)
         Catch ex As Exception
             For Each fil As String In Directory.GetDirectories(variable.cozip) ' pour ne pas avoir de soucis on supprime la playliste que nous voulons upload
                 Dim di As FileInfo = New FileInfo(fil)

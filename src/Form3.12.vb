@@ -67,6 +67,7 @@ Partial Public Class Form3
                     monrequetfille.Method = WebRequestMethods.Ftp.DeleteFile
                     monrequetfille.Credentials = New NetworkCredential("ftpaccount", passftp)
                     Dim response2 = CType(monrequetfille.GetResponse(), FtpWebResponse)
+                    response2.Close()
                     line = sr.ReadLine
                 Loop
                 sr.Close()

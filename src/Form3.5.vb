@@ -89,7 +89,7 @@ Partial Public Class Form3
         ' The context menu and Button1 stay disabled after deleting, even when the list is empty.
         ListBox1.ContextMenuStrip.Enabled = False
         Button1.Enabled = False
-        If ListBox1.Items.Count = 0 Then
+        If ListBox1.Items.Count = 0 Or ListBox1.SelectedItem Is Nothing Then
             MsgBox("Aucun Favori a été trouvez", MsgBoxStyle.Exclamation)
         Else
 
@@ -324,7 +324,7 @@ Partial Public Class Form3
     Private Sub SupprimerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SupprimerToolStripMenuItem.Click
         ListBox1.ContextMenuStrip.Enabled = False
         Button1.Enabled = False
-        If ListBox1.Items.Count = 0 Then
+        If ListBox1.Items.Count = 0 Or ListBox1.SelectedItem Is Nothing Then
             MsgBox("Aucun Favori a été trouvez", MsgBoxStyle.Exclamation)
         Else
 

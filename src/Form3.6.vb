@@ -483,8 +483,8 @@ Partial Public Class Form3
 
         '____________________________________________________________
         'afficher notification
-        Dim notifications As String() = File.ReadAllLines(notification)
         If File.Exists(notification) Then
+            Dim notifications As String() = File.ReadAllLines(notification)
             If notifications(0) = 1 Then
                 GunaGoogleSwitch5.Checked = True
             Else

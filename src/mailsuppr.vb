@@ -70,7 +70,7 @@ Public Class mailsuppr
         Email.Subject = "Suppression de votre fichier Lecteur média: " & nomfile
         Email.Body = message
         smtp.Port = "587"
-        smtp.Credentials = New System.Net.NetworkCredential("noreply@partage.example", "SMTP_PASSWORD")
+        smtp.Credentials = New System.Net.NetworkCredential("noreply@partage.example", My.Settings.passpartage)
         smtp.EnableSsl = True
         smtp.Send(Email)
 

@@ -33,11 +33,11 @@ Public Class ouvrirplaylist
     End Sub
 
     Private Sub ComboBox1_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedValueChanged
-        ' This hidden list only counts the files in the folder, and files of any type count, not
-        ' just MP3s.
+        ' This hidden list only counts the MP3s in the folder, the only files that ouvrirfr and
+        ' ouvrirnfr load.
         ListBox1.Items.Clear()
         Dim fichiers() As String
-        fichiers = Directory.GetFiles(dosplaylist & ComboBox1.SelectedItem)
+        fichiers = Directory.GetFiles(dosplaylist & ComboBox1.SelectedItem, "*.mp3")
         For Each fichier In fichiers
             Dim fichierIn As New FileInfo(fichier)
             ListBox1.Items.Add(fichierIn.Name)

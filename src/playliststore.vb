@@ -354,7 +354,7 @@ Public Class playliststore
             mymail.Subject = "Playlist signalez"                                  ' objet du mEssage
             mymail.Body = monmessage                                              ' Corps du message
             mailsmtp.Port = "587"
-            mailsmtp.Credentials = New System.Net.NetworkCredential("noreply@player.example", "YOUR_SMTP_PASSWORD")
+            mailsmtp.Credentials = New System.Net.NetworkCredential("noreply@player.example", My.Settings.passlecteur)
             mailsmtp.EnableSsl = True
             mailsmtp.Send(mymail)
             MsgBox("La playlist: " & nomsignalez & " a bien été signalez", MsgBoxStyle.Information)

@@ -3,6 +3,7 @@ Partial Public Class tchat
     Inherits System.Windows.Forms.Form
 
     Dim delcoderecup As String
+    Dim delami As String
 
     Friend WithEvents Timer31 As Timer
     Friend WithEvents Timer32 As Timer
@@ -105,7 +106,9 @@ Partial Public Class tchat
         End Try
     End Sub
     Sub delamis()
-        Dim rep = MsgBox("Voulez-vous vraiment supprimer " & ListBox2.SelectedItem & " de vos amis", MsgBoxStyle.YesNo)
+        'les étapes suivantes (et leurs nouveaux essais) suppriment cet ami, même si le choix de la liste change
+        delami = ListBox2.SelectedItem
+        Dim rep = MsgBox("Voulez-vous vraiment supprimer " & delami & " de vos amis", MsgBoxStyle.YesNo)
         If rep = MsgBoxResult.Yes Then
             delamis2()
         Else
@@ -139,7 +142,7 @@ Partial Public Class tchat
     Sub delamis3()
         'nous supprime le message de l'utilisateur
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & ListBox2.SelectedItem & "/" & ListBox2.SelectedItem & ".txt"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & delami & "/" & delami & ".txt"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.DeleteFile
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)
@@ -151,7 +154,7 @@ Partial Public Class tchat
     Private Sub Timer33_Tick(sender As Object, e As EventArgs) Handles Timer33.Tick
         Timer33.Stop()
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & ListBox2.SelectedItem & "/" & ListBox2.SelectedItem & ".txt"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & delami & "/" & delami & ".txt"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.DeleteFile
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)
@@ -187,7 +190,7 @@ Partial Public Class tchat
     Sub delamis5()
 
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & ListBox2.SelectedItem & "/"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & delami & "/"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.RemoveDirectory
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)
@@ -199,7 +202,7 @@ Partial Public Class tchat
     Private Sub Timer35_Tick(sender As Object, e As EventArgs) Handles Timer35.Tick
         Timer35.Stop()
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & ListBox2.SelectedItem & "/"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "message/" & delcoderecup & "/" & delami & "/"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.RemoveDirectory
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)
@@ -258,7 +261,7 @@ Partial Public Class tchat
         'nous délette l'amis de l'utilisateur au cas ou l'autre utilisateur aurait choisie le code du lui même
         'donc on efface le doublont
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "utilisateur/" & ListBox2.SelectedItem & "/amis/mes amis/" & utilisateurnom & "/code.txt"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "utilisateur/" & delami & "/amis/mes amis/" & utilisateurnom & "/code.txt"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.DeleteFile
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)
@@ -270,7 +273,7 @@ Partial Public Class tchat
     Private Sub Timer38_Tick(sender As Object, e As EventArgs) Handles Timer38.Tick
         Timer38.Stop()
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "utilisateur/" & ListBox2.SelectedItem & "/amis/mes amis/" & utilisateurnom & "/code.txt"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "utilisateur/" & delami & "/amis/mes amis/" & utilisateurnom & "/code.txt"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.DeleteFile
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)
@@ -283,7 +286,7 @@ Partial Public Class tchat
         'nous délette l'amis de l'utilisateur au cas ou l'autre utilisateur aurait choisie le code du lui même
         'donc on efface le doublont
         Try
-            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "utilisateur/" & ListBox2.SelectedItem & "/amis/mes amis/" & utilisateurnom & "/"), Net.FtpWebRequest)
+            Dim requestDel = CType(Net.WebRequest.Create(ipserver & "utilisateur/" & delami & "/amis/mes amis/" & utilisateurnom & "/"), Net.FtpWebRequest)
             requestDel.Method = Net.WebRequestMethods.Ftp.RemoveDirectory
             requestDel.Credentials = New System.Net.NetworkCredential("compteftp", passftp)
             Dim responseDelt = CType(requestDel.GetResponse, Net.FtpWebResponse)

@@ -8,7 +8,7 @@ Partial Public Class tchat
     Private Sub Timer39_Tick(sender As Object, e As EventArgs) Handles Timer39.Tick
         Timer39.Stop()
         Try
-            Dim reguestsupc2 As FtpWebRequest = WebRequest.Create(ipserver & "utilisateur/" & ListBox2.SelectedItem & "/amis/mes amis/" & utilisateurnom & "/")
+            Dim reguestsupc2 As FtpWebRequest = WebRequest.Create(ipserver & "utilisateur/" & delami & "/amis/mes amis/" & utilisateurnom & "/")
             reguestsupc2.Method = "RMD"
             reguestsupc2.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim reponse56 As FtpWebResponse = CType(reguestsupc2.GetResponse(), FtpWebResponse)
@@ -25,7 +25,7 @@ Partial Public Class tchat
     End Sub
     Public Sub delamis10()
         Try
-            Dim reguestsupc4 As FtpWebRequest = WebRequest.Create(ipserver & "utilisateur/" & utilisateurnom & "/amis/mes amis/" & ListBox2.SelectedItem & "/code.txt")
+            Dim reguestsupc4 As FtpWebRequest = WebRequest.Create(ipserver & "utilisateur/" & utilisateurnom & "/amis/mes amis/" & delami & "/code.txt")
             reguestsupc4.Method = "DELE"
             reguestsupc4.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim reponse58 As FtpWebResponse = CType(reguestsupc4.GetResponse(), FtpWebResponse)
@@ -39,7 +39,7 @@ Partial Public Class tchat
     Private Sub Timer40_Tick(sender As Object, e As EventArgs) Handles Timer40.Tick
         Timer40.Stop()
         Try
-            Dim reguestsupc4 As FtpWebRequest = WebRequest.Create(ipserver & "utilisateur/" & utilisateurnom & "/amis/mes amis/" & ListBox2.SelectedItem & "/code.txt")
+            Dim reguestsupc4 As FtpWebRequest = WebRequest.Create(ipserver & "utilisateur/" & utilisateurnom & "/amis/mes amis/" & delami & "/code.txt")
             reguestsupc4.Method = "DELE"
             reguestsupc4.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim reponse58 As FtpWebResponse = CType(reguestsupc4.GetResponse(), FtpWebResponse)
@@ -54,7 +54,7 @@ Partial Public Class tchat
     End Sub
     Public Sub delamis11()
         Try
-            Dim reguestsupc2 As FtpWebRequest = WebRequest.Create(ipserver & "utilisateur/" & utilisateurnom & "/amis/mes amis/" & ListBox2.SelectedItem & "/")
+            Dim reguestsupc2 As FtpWebRequest = WebRequest.Create(ipserver & "utilisateur/" & utilisateurnom & "/amis/mes amis/" & delami & "/")
             reguestsupc2.Method = "RMD"
             reguestsupc2.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim reponse56 As FtpWebResponse = CType(reguestsupc2.GetResponse(), FtpWebResponse)
@@ -69,7 +69,7 @@ Partial Public Class tchat
     Private Sub Timer41_Tick(sender As Object, e As EventArgs) Handles Timer41.Tick
         Timer41.Stop()
         Try
-            Dim reguestsupc2 As FtpWebRequest = WebRequest.Create(ipserver & "utilisateur/" & utilisateurnom & "/amis/mes amis/" & ListBox2.SelectedItem & "/")
+            Dim reguestsupc2 As FtpWebRequest = WebRequest.Create(ipserver & "utilisateur/" & utilisateurnom & "/amis/mes amis/" & delami & "/")
             reguestsupc2.Method = "RMD"
             reguestsupc2.Credentials = New NetworkCredential("ftpuser", passftp)
             Dim reponse56 As FtpWebResponse = CType(reguestsupc2.GetResponse(), FtpWebResponse)
@@ -92,7 +92,7 @@ Partial Public Class tchat
                 mymail.Subject = "conversaton a supprimer"                            ' objet du mEssage
                 mymail.Body = monmessage                                              ' Corps du message
                 mailsmtp.Port = "587"
-                mailsmtp.Credentials = New System.Net.NetworkCredential("noreply@chat-app.example", "YOUR_SMTP_PASSWORD")
+                mailsmtp.Credentials = New System.Net.NetworkCredential("noreply@chat-app.example", My.Settings.passtchat)
                 mailsmtp.EnableSsl = True
                 mailsmtp.Send(mymail)
             End Using
@@ -103,7 +103,7 @@ Partial Public Class tchat
     End Sub
     Public Sub delamis13()
         delcoderecup = ""
-        MsgBox("L’utilisateur: " & ListBox2.SelectedItem & " n'est plus votre ami", MsgBoxStyle.Information)
+        MsgBox("L’utilisateur: " & delami & " n'est plus votre ami", MsgBoxStyle.Information)
         MsgBox("Vos message von être supprimer", MsgBoxStyle.Information)
         ftp()
     End Sub
@@ -118,7 +118,7 @@ Partial Public Class tchat
                 mymail.Subject = "conversaton a supprimer"                             ' objet du mEssage
                 mymail.Body = monmessage                                               ' Corps du message
                 mailsmtp.Port = "587"
-                mailsmtp.Credentials = New System.Net.NetworkCredential("noreply@chat-app.example", "YOUR_SMTP_PASSWORD")
+                mailsmtp.Credentials = New System.Net.NetworkCredential("noreply@chat-app.example", My.Settings.passtchat)
                 mailsmtp.EnableSsl = True
                 mailsmtp.Send(mymail)
             End Using

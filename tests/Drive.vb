@@ -122,6 +122,17 @@ Public Class Drive
         Finally
             If Directory.Exists(dirve & ".cache") Then Directory.Move(dirve & ".cache", dirve)
         End Try
+        ' sans le dossier des fichiers en attente, le drive s'ouvre sur ses fichiers
+        Dim attente = Path.Combine(utilisateurs, "alice/driveattfile")
+        Directory.Move(attente, attente & ".cache")
+        Try
+            DansLeDrive(Sub()
+                            Assert.Equal({"film.mp4"}, Liste())
+                            Assert.Equal("Fichier en attente (0)", Executer(Function() F().TabPage3.Text))
+                        End Sub)
+        Finally
+            Directory.Move(attente & ".cache", attente)
+        End Try
     End Sub
 
     ' Le fichier choisi passe par Drive4, le fichier glissé sur la liste par drive6.
@@ -188,6 +199,15 @@ Public Class Drive
                         Assert.Empty(Liste())
                         Cliquer(Executer(Function() F().PictureBox1))
                         Assert.Equal({"film.mp4", "Photos"}, Liste().OrderBy(Function(x) x).ToArray())
+
+                        ' un dossier dans un dossier s'ouvre depuis le dossier ouvert
+                        Deposer("Photos/Vacances/plage.mp4")
+                        Executer(Sub() F().ListBox1.SelectedItem = "Photos")
+                        DoubleCliquer()
+                        Executer(Sub() F().ListBox1.SelectedItem = "Vacances")
+                        DoubleCliquer()
+                        Assert.Equal({"plage.mp4"}, Liste())
+                        Assert.Equal("Drive: alice /Photos/Vacances", Executer(Function() F().Text))
                     End Sub)
     End Sub
 
@@ -338,6 +358,19 @@ Public Class Drive
                         Choisir(Function() F().SupprimerLeFichierSelectionnerToolStripMenuItem1, "Le fichier: notes.plm a bien été supprimer")
                         Assert.False(File.Exists(Path.Combine(dirve, "notes.txt")))
                         Assert.True(Attendre(Function() F().ListBox1.Items.Count = 0))
+
+                        ' le .plm d'un dossier est celui du dossier, pas celui de même nom à la racine
+                        Deposer("notes.txt")
+                        Deposer("Photos/notes.txt")
+                        Executer(Sub() F().ActualiserToolStripMenuItem.PerformClick())
+                        Executer(Sub() F().ListBox1.SelectedItem = "Photos")
+                        DoubleCliquer()
+                        Executer(Sub() F().ListBox1.SelectedItem = "notes.plm")
+                        Repondre(DialogResult.Yes)
+                        OublierMessages()
+                        Choisir(Function() F().SupprimerLeFichierSelectionnerToolStripMenuItem1, "Le fichier: notes.plm a bien été supprimer")
+                        Assert.False(File.Exists(Path.Combine(dirve, "Photos/notes.txt")))
+                        Assert.True(File.Exists(Path.Combine(dirve, "notes.txt")))
                     End Sub)
     End Sub
 

@@ -68,7 +68,14 @@ Public Class Options
         File.WriteAllLines(variable.dosparamètres & "/autostop.txt", {"4"})
         File.WriteAllLines(Executer(Function() Fenetres.Form1.settingseries), {"2", "0"})
         File.WriteAllLines(variable.historique, {"clip : 01/02/2024 : 14:05:00"})
+        ' sans fichier des notifications, l'interrupteur reste coupé; le minuteur du lecteur de playlist, qui lit
+        ' aussi ce fichier, attend qu'il revienne
+        Dim minuteur = Executer(Function() Fenetres.Form12.Timer1.Enabled)
+        Executer(Sub() Fenetres.Form12.Timer1.Stop())
+        File.Delete(variable.notification)
         Dim f3 = Ouvrir()
+        File.WriteAllText(variable.notification, gardés(variable.notification))
+        Executer(Sub() Fenetres.Form12.Timer1.Enabled = minuteur)
         Executer(Sub()
                      Assert.True(f3.CheckBox1.Checked)
                      Assert.Equal("80", f3.ComboBox1.Text)
@@ -86,6 +93,7 @@ Public Class Options
                      Assert.Equal("Verrouiller la session", f3.ComboBox17.SelectedItem)
                      Assert.False(f3.GunaGoogleSwitch17.Checked)
                      Assert.Equal({"clip : 01/02/2024 : 14:05:00"}, f3.ListBox2.Items.Cast(Of String))
+                     Assert.False(f3.GunaGoogleSwitch5.Checked)
                  End Sub)
     End Sub
 
@@ -241,7 +249,7 @@ Public Class Options
 
     <Fact>
     Public Sub Un_favori_se_supprime_et_tout_supprimer_vide_la_liste()
-        For Each nom In {"Un", "Deux"}
+        For Each nom In {"Un", "Deux", "Trois"}
             Directory.CreateDirectory(variable.Favoris1 & nom)
             File.WriteAllLines(variable.Favoris1 & nom & "/flux.txt", {"/tmp/" & nom & ".mp3"})
         Next
@@ -254,11 +262,20 @@ Public Class Options
             Lancer(Sub() f3.Button5.PerformClick())
             Assert.True(Attendre(Function() DernierMessage() = "Le Favori: Un a bien été supprimer"))
             Assert.False(Directory.Exists(variable.Favoris1 & "Un"))
-            Assert.Equal({"Deux"}, Executer(Function() f3.ListBox1.Items.Cast(Of String).ToList()))
+            Assert.Equal({"Deux", "Trois"}, Executer(Function() f3.ListBox1.Items.Cast(Of String).OrderBy(Function(n) n).ToList()))
+            ' « Tout supprimer » du clic droit ôte le favori choisi de la liste: il n'en reste aucun de choisi
+            Executer(Sub()
+                         f3.ListBox1.SelectedItem = "Deux"
+                         f3.ToutSupprimerToolStripMenuItem.PerformClick()
+                     End Sub)
+            Lancer(Sub() f3.Button5.PerformClick())
+            Assert.True(Attendre(Function() DernierMessage() = "Aucun Favori a été trouvez"))
+            Assert.True(Directory.Exists(variable.Favoris1 & "Trois"))
             Executer(Sub() f3.Button3.PerformClick())
             Assert.Empty(Executer(Function() f3.ListBox1.Items.Cast(Of String).ToList()))
         Finally
             Directory.Delete(variable.Favoris1 & "Deux", True)
+            Directory.Delete(variable.Favoris1 & "Trois", True)
             File.Delete(variable.Favoris2)
         End Try
     End Sub

@@ -91,8 +91,13 @@ Public Class Playlist
     <Fact>
     Public Sub Ouvrir_une_playlist_ecrit_l_historique()
         CreerPlaylist("soirée", "une", "deux")
+        ' un dossier sans mp3 n'est pas une playlist à lire
+        CreerPlaylist("sans musique")
+        File.WriteAllText(variable.dosplaylist & "sans musique/nom.txt", "sans musique")
         Lancer(Sub() Fenetres.Form12.OuvrirUnePlaylistToolStripMenuItem.PerformClick())
         Assert.True(Attendre(Function() Fenetres.ouvrirplaylist.Visible))
+        Lancer(Sub() Fenetres.ouvrirplaylist.ComboBox1.SelectedItem = "sans musique")
+        Assert.True(Attendre(Function() DernierMessage() = "Aucune musique trouvez dans: sans musique"))
         Executer(Sub() Fenetres.ouvrirplaylist.ComboBox1.SelectedItem = "soirée")
         Assert.True(Attendre(Function() Not Fenetres.ouvrirplaylist.Visible))
         Assert.Equal(2, Executer(Function() Fenetres.Form12.ListBox1.Items.Count))
@@ -380,6 +385,14 @@ Public Class Playlist
         Lancer(Sub() Fenetres.Form192.ComboBox1.SelectedItem = "route")
         Assert.True(Attendre(Function() Fenetres.Form191.Visible))
         Assert.Equal("autre", Executer(Function() Fenetres.Form191.ComboBox1.SelectedItem))
+        ' sans la catégorie sur le serveur, la mise en ligne le dit au lieu de réessayer sans fin
+        Directory.Move(arbre & "playlist/autre", arbre & "playlist/autre.cache")
+        Try
+            Lancer(Sub() Fenetres.Form191.Button1.PerformClick())
+            Assert.True(Attendre(Function() DernierMessage() = "La catégorie: autre n'existe pas sur le serveur.", 30), String.Join(" | ", Messages))
+        Finally
+            Directory.Move(arbre & "playlist/autre.cache", arbre & "playlist/autre")
+        End Try
         Lancer(Sub() Fenetres.Form191.Button1.PerformClick())
         Assert.True(Attendre(Function() DernierMessage() = "La playlist: route a bien été mis en ligne", 30))
         Assert.True(Attendre(Function() Not Fenetres.Form191.Visible AndAlso Not Fenetres.Form192.Visible))

@@ -243,8 +243,14 @@ Public Class Tchat
         Assert.True(Attendre(Function() DernierMessage() = "Action annuler"))
         Assert.True(Directory.Exists(Serveur($"message/{code}")))
 
+        ' la discussion ne s'efface pas tout de suite (Timer32 réessaie) et le choix de la liste est retiré entre-temps:
+        ' la suppression va au bout pour bob
+        File.Delete(Serveur($"message/{code}/message.txt"))
         Repondre(DialogResult.Yes)
         Lancer(Sub() t.ToolStripMenuItem1.PerformClick())
+        Assert.True(Attendre(Function() t.Timer32.Enabled))
+        Executer(Sub() t.ListBox2.ClearSelected())
+        File.WriteAllText(Serveur($"message/{code}/message.txt"), "")
         Assert.True(Attendre(Function() DernierMessage() = "Vos message von être supprimer", 30), String.Join(" | ", Messages))
         Assert.Contains("L’utilisateur: bob n'est plus votre ami", Messages)
         Assert.False(Directory.Exists(Serveur($"message/{code}")))

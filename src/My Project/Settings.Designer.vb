@@ -79,6 +79,33 @@ Namespace My
                 Return CType(Me("passftp"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("SMTP_PASSWORD")>  _
+        Public ReadOnly Property passpartage() As String
+            Get
+                Return CType(Me("passpartage"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_SMTP_PASSWORD")>  _
+        Public ReadOnly Property passtchat() As String
+            Get
+                Return CType(Me("passtchat"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_SMTP_PASSWORD")>  _
+        Public ReadOnly Property passlecteur() As String
+            Get
+                Return CType(Me("passlecteur"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
