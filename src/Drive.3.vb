@@ -15,6 +15,7 @@ Partial Public Class Drive
         Else
             test5 = MsgBox("Voulez-vous vraiment supprimer le fichier: " & ListBox1.SelectedItem & " ?", vbYesNo)
             If test5 = vbYes Then
+                Try
                 If ListBox1.SelectedItem.ToString.EndsWith(".plm") Then
                     Dim Request As FtpWebRequest
                     Request = DirectCast(FtpWebRequest.Create(ipserver & "/Utilisateur/" & tcon & "/Dirve" & TextBox1.Text & "/" & ListBox1.SelectedItem.ToString.Replace(".plm", ".txt")), FtpWebRequest)
@@ -46,6 +47,9 @@ Partial Public Class Drive
                         ftp()
                     End If
                 End If
+                Catch ex As Exception
+                    MsgBox("Une erreur est survenue merci de ressayer plus tard", MsgBoxStyle.Exclamation)
+                End Try
             Else
                 MsgBox("Le fichier: " & ListBox1.SelectedItem & " n'a pas été supprimer", vbInformation)
                 ListBox1.Items.Clear()

@@ -338,7 +338,7 @@ Public Class playliststore
     End Sub
 
     ''' <summary>
-    ''' Prévient l'administrateur par mail; Timer10 réessaie.
+    ''' Prévient l'administrateur par mail; si le serveur de courrier refuse l'envoi, le message le dit, sinon Timer10 réessaie.
     ''' </summary>
     Sub signalez2()
         Try
@@ -358,6 +358,8 @@ Public Class playliststore
             mailsmtp.EnableSsl = True
             mailsmtp.Send(mymail)
             MsgBox("La playlist: " & nomsignalez & " a bien été signalez", MsgBoxStyle.Information)
+        Catch ex As Mail.SmtpException
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         Catch ex As Exception
             Timer10.Start()
         End Try

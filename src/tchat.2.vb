@@ -236,11 +236,12 @@ Partial Public Class tchat
             MsgBox("Vous ne pouvez pas rien envoyer", MsgBoxStyle.Exclamation)
         Else
             TextBox3.Clear()
-            TextBox3.AppendText(TextBox1.Text + vbNewLine)
+            TextBox3.AppendText(vbNewLine)
             TextBox3.AppendText(utilisateurnom + ": " + TextBox2.Text)
             System.IO.File.WriteAllText(cozip + "message.txt", TextBox3.Text)
             Try
-                My.Computer.Network.UploadFile(cozip + "message.txt", ipserver & "message/" & coderecup & "/message.txt")
+                Dim envoi As New WebClient
+                envoi.UploadFile(ipserver & "message/" & coderecup & "/message.txt", WebRequestMethods.Ftp.AppendFile, cozip + "message.txt")
                 File.Delete(cozip + "message.txt")
                 TextBox3.Clear()
                 TextBox2.Clear()
@@ -254,7 +255,8 @@ Partial Public Class tchat
     Private Sub Timer29_Tick(sender As Object, e As EventArgs) Handles Timer29.Tick
         Timer29.Stop()
         Try
-            My.Computer.Network.UploadFile(cozip + "message.txt", ipserver & "message/" & coderecup & "/message.txt")
+            Dim envoi As New WebClient
+            envoi.UploadFile(ipserver & "message/" & coderecup & "/message.txt", WebRequestMethods.Ftp.AppendFile, cozip + "message.txt")
             File.Delete(cozip + "message.txt")
             TextBox3.Clear()
             TextBox2.Clear()

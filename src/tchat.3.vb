@@ -23,12 +23,13 @@ Partial Public Class tchat
             Else
 
                 TextBox3.Clear()
-                TextBox3.AppendText(TextBox1.Text + vbCrLf)
+                TextBox3.AppendText(vbCrLf)
                 TextBox3.AppendText(utilisateurnom + ": " + TextBox2.Text)
                 File.WriteAllText(cozip + "message.txt", TextBox3.Text)
                 Try
                     'envoie message
-                    My.Computer.Network.UploadFile(cozip + "message.txt", ipserver & "message/" & coderecup & "/message.txt")
+                    Dim envoi As New Net.WebClient
+                    envoi.UploadFile(ipserver & "message/" & coderecup & "/message.txt", Net.WebRequestMethods.Ftp.AppendFile, cozip + "message.txt")
                     File.Delete(cozip + "message.txt")
                     TextBox3.Clear()
                     TextBox2.Clear()

@@ -123,6 +123,9 @@ Partial Public Class tchat
                 mailsmtp.Send(mymail)
             End Using
             delamis13()
+        Catch ex As SmtpException
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            delamis13()
         Catch ex As Exception
             Timer42.Start()
         End Try

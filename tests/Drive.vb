@@ -371,6 +371,14 @@ Public Class Drive
                         Choisir(Function() F().SupprimerLeFichierSelectionnerToolStripMenuItem1, "Le fichier: notes.plm a bien été supprimer")
                         Assert.False(File.Exists(Path.Combine(dirve, "Photos/notes.txt")))
                         Assert.True(File.Exists(Path.Combine(dirve, "notes.txt")))
+
+                        ' le fichier n'est plus sur le serveur: l'échec est dit
+                        Deposer("Photos/film.mp4")
+                        Executer(Sub() F().ActualiserToolStripMenuItem.PerformClick())
+                        Executer(Sub() F().ListBox1.SelectedItem = "film.mp4")
+                        File.Delete(Path.Combine(dirve, "Photos/film.mp4"))
+                        Repondre(DialogResult.Yes)
+                        Choisir(Function() F().SupprimerLeFichierSelectionnerToolStripMenuItem1, "Une erreur est survenue merci de ressayer plus tard")
                     End Sub)
     End Sub
 

@@ -370,6 +370,17 @@ Public Class Playlist
         Assert.True(Attendre(Function() DernierMessage() = "La playlist: nuit a bien été signalez"))
         Assert.Equal(avant + 1, Directory.GetFiles(courrier).Length)
         Assert.Contains("Subject: Playlist signalez", File.ReadAllText(Directory.GetFiles(courrier).OrderBy(Function(f) File.GetLastWriteTime(f)).Last()))
+        ' le serveur de courrier ne répond pas comme prévu: l'échec est dit au lieu de réessayer sans fin
+        Net.ServicePointManager.ServerCertificateValidationCallback = Function() False
+        Try
+            OublierMessages()
+            Lancer(Sub() Fenetres.playliststore.SignalezLaPlaylistSelectionnezToolStripMenuItem2.PerformClick())
+            Assert.True(Attendre(Function() DernierMessage() <> ""))
+            Assert.False(Executer(Function() Fenetres.playliststore.Timer10.Enabled))
+        Finally
+            Net.ServicePointManager.ServerCertificateValidationCallback = Nothing
+        End Try
+        Assert.Equal(avant + 1, Directory.GetFiles(courrier).Length)
         Executer(Sub() Fenetres.playliststore.Close())
     End Sub
 

@@ -193,7 +193,7 @@ Public Class Tchat
                  End Sub)
         Assert.Equal(vbCrLf & "alice: bonjour bob", File.ReadAllText(discussion))
         Assert.Equal("", Executer(Function() t.TextBox2.Text))
-        ' bob répond: son lecteur réécrit message.txt, que le tchat d'alice relit (Timer26)
+        ' bob répond: son lecteur ajoute sa ligne à message.txt, que le tchat d'alice relit (Timer26)
         File.WriteAllText(discussion, File.ReadAllText(discussion) & vbCrLf & "bob: salut alice")
         Assert.True(Attendre(Function() t.TextBox1.Text.EndsWith("bob: salut alice")))
         ' alice répond avec Entrée
@@ -202,6 +202,13 @@ Public Class Tchat
                      Lever(t.TextBox2, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                  End Sub)
         Assert.Equal(vbCrLf & "alice: bonjour bob" & vbCrLf & "bob: salut alice" & vbCrLf & "alice: ça va ?", File.ReadAllText(discussion))
+        ' bob écrit juste avant qu'alice envoie, avant que son tchat relise la discussion: les deux lignes restent
+        Executer(Sub()
+                     File.AppendAllText(discussion, vbCrLf & "bob: oui")
+                     t.TextBox2.Text = "super"
+                     Lever(t.TextBox2, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                 End Sub)
+        Assert.EndsWith("bob: salut alice" & vbCrLf & "alice: ça va ?" & vbCrLf & "bob: oui" & vbCrLf & "alice: super", File.ReadAllText(discussion))
         ' Effacer les messages vide la discussion sur le serveur
         Repondre(DialogResult.Yes)
         Lancer(Sub() t.ToolStripMenuItem5.PerformClick())
@@ -260,5 +267,21 @@ Public Class Tchat
         Dim mail = Directory.GetFiles(courrier).OrderBy(Function(f) File.GetLastWriteTime(f)).Last()
         Assert.Equal(avant + 1, Directory.GetFiles(courrier).Length)
         Assert.Contains("nouvelle conversaton a supprimer: " & code, File.ReadAllText(mail))
+
+        ' le serveur de courrier ne répond pas comme prévu: l'échec est dit et la suppression se termine
+        Amis()
+        Executer(Sub() t.Close())
+        t = Ouvrir()
+        Executer(Sub() t.ListBox2.SelectedItem = "bob")
+        Net.ServicePointManager.ServerCertificateValidationCallback = Function() False
+        Try
+            OublierMessages()
+            Repondre(DialogResult.Yes)
+            Lancer(Sub() t.ToolStripMenuItem1.PerformClick())
+            Assert.True(Attendre(Function() DernierMessage() = "Vos message von être supprimer", 30), String.Join(" | ", Messages))
+        Finally
+            Net.ServicePointManager.ServerCertificateValidationCallback = Nothing
+        End Try
+        Assert.False(Directory.Exists(Serveur("Utilisateur/alice/amis/mes amis/bob")))
     End Sub
 End Class
